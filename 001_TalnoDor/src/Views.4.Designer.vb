@@ -1,0 +1,51 @@
+Partial Class Views
+    Inherits TalnoDor.BgForm2
+
+    Friend WithEvents ReportsRibbonTabItem As DevComponents.DotNetBar.RibbonTabItem
+    Friend WithEvents VAItemsButtonItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents AllCurentStockButtonItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ViewCurStockByButtonItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ChooseCategryComboBoxItem2 As DevComponents.DotNetBar.ComboBoxItem
+    Friend WithEvents RibbonBar2 As DevComponents.DotNetBar.RibbonBar
+    Friend WithEvents RibbonBar1 As DevComponents.DotNetBar.RibbonBar
+    Friend WithEvents QtyVByButtonItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents OOSComboBoxItem As DevComponents.DotNetBar.ComboBoxItem
+    Friend WithEvents RibbonBar3 As DevComponents.DotNetBar.RibbonBar
+    Friend WithEvents AllStockButtonItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents TSOutflowButtonItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents lastMonthStockButtonItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents RibbonBar7 As DevComponents.DotNetBar.RibbonBar
+    Friend WithEvents AllItemsButtonItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents OOSButtonItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents AllCustButtonItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ViewByButtonItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ChooseCategryComboBoxItem As DevComponents.DotNetBar.ComboBoxItem
+    Friend WithEvents LMRibbonBar10 As DevComponents.DotNetBar.RibbonBar
+    Friend WithEvents PrintDialog1 As System.Windows.Forms.PrintDialog
+    Friend WithEvents ViewStockButtonItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ReportsPanelEx As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents ViewsReportViewer As Microsoft.Reporting.WinForms.ReportViewer
+    Friend WithEvents RibbonBar6 As DevComponents.DotNetBar.RibbonBar
+    Friend WithEvents SalesButtonItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents YDaySalesButtonItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents CheckSalesButtonItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ItemContainer2 As DevComponents.DotNetBar.ItemContainer
+    Friend WithEvents ItemContainer3 As DevComponents.DotNetBar.ItemContainer
+    Friend WithEvents AllSaleButtonItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ItemContainer5 As DevComponents.DotNetBar.ItemContainer
+    Friend WithEvents SaleTYButtonItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents SaleLYButtonItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents SaleCYButtonItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ItemContainer4 As DevComponents.DotNetBar.ItemContainer
+    Friend WithEvents SaleTMButtonItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents SaleLMButtonItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents SaleCMButtonItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ItemContainer1 As DevComponents.DotNetBar.ItemContainer
+    Friend WithEvents SaleTDButtonItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents SaleYDButtonItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents SalelCDButtonItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ItemContainer6 As DevComponents.DotNetBar.ItemContainer
+    Friend WithEvents StockTMButtonItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents StockLMButtonItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents StockCMButtonItem As DevComponents.DotNetBar.ButtonItem
+End Class

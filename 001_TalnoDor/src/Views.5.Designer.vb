@@ -1,0 +1,54 @@
+Partial Class Views
+    Inherits TalnoDor.BgForm2
+
+    Friend WithEvents StockTSButtonItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents RibbonBar8 As DevComponents.DotNetBar.RibbonBar
+    Friend WithEvents RibbonBar12 As DevComponents.DotNetBar.RibbonBar
+    Friend WithEvents PrintButtonItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ClearButtonItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ItemContainer7 As DevComponents.DotNetBar.ItemContainer
+    Friend WithEvents ItemContainer8 As DevComponents.DotNetBar.ItemContainer
+    Friend WithEvents YInButtonItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents MInButtonItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents DInButtonItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ItemContainer9 As DevComponents.DotNetBar.ItemContainer
+    Friend WithEvents YOutButtonItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents MOutButtonItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents DOutButtonItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ColorPickerDropDown1 As DevComponents.DotNetBar.ColorPickerDropDown
+    Friend WithEvents InByDateButtonItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents CategoryButtonItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents InflowCatComboBoxItem As DevComponents.DotNetBar.ComboBoxItem
+    Friend WithEvents OutbyDateButtonItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents OutByCatButtonItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents OutflowCatComboBoxItem As DevComponents.DotNetBar.ComboBoxItem
+    Friend WithEvents RibbonBar13 As DevComponents.DotNetBar.RibbonBar
+    Friend WithEvents VCSalesButtonItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents RibbonBar10 As DevComponents.DotNetBar.RibbonBar
+    Friend WithEvents AllCustomersButtonX As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents RibbonPanel6 As DevComponents.DotNetBar.RibbonPanel
+    Friend WithEvents RibbonBar14 As DevComponents.DotNetBar.RibbonBar
+    Friend WithEvents AdvRibbonTabItem As DevComponents.DotNetBar.RibbonTabItem
+    Friend WithEvents SqlTextBoxItem As System.Windows.Forms.TextBox
+    Friend WithEvents ButtonItem4 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents SqlButtonItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ExOnlyButtonItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ExSavButtonItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents SavOnlyButtonItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ItemContainer11 As DevComponents.DotNetBar.ItemContainer
+    Friend WithEvents ComboBoxItem1 As DevComponents.DotNetBar.ComboBoxItem
+    Friend WithEvents ItemContainer10 As DevComponents.DotNetBar.ItemContainer
+    Friend WithEvents ExcStmtButtonItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents DelStmtButtonItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents Bar1 As DevComponents.DotNetBar.Bar
+    Friend WithEvents GetStmtsButtonItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents LYComboItem As DevComponents.Editors.ComboItem
+    Friend WithEvents TYComboItem As DevComponents.Editors.ComboItem
+    Friend WithEvents CYComboItem As DevComponents.Editors.ComboItem
+    Friend WithEvents LMInComboItem As DevComponents.Editors.ComboItem
+    Friend WithEvents TMInComboItem As DevComponents.Editors.ComboItem
+    Friend WithEvents CMInComboItem As DevComponents.Editors.ComboItem
+    Friend WithEvents YDInComboItem As DevComponents.Editors.ComboItem
+    Friend WithEvents TDInComboItem As DevComponents.Editors.ComboItem
+    Friend WithEvents CDInComboItem As DevComponents.Editors.ComboItem
+End Class

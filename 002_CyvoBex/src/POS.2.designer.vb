@@ -1,0 +1,62 @@
+Partial Class POS
+    Inherits DevComponents.DotNetBar.Office2007RibbonForm
+
+    Friend WithEvents RibbonControl1 As DevComponents.DotNetBar.RibbonControl
+    Friend WithEvents RibbonPanel1 As DevComponents.DotNetBar.RibbonPanel
+    Friend WithEvents PickerModeRibbonBar As DevComponents.DotNetBar.RibbonBar
+    Friend WithEvents RibbonPanel2 As DevComponents.DotNetBar.RibbonPanel
+    Friend WithEvents SingleSaleRibbonTabItem As DevComponents.DotNetBar.RibbonTabItem
+    Friend WithEvents CSalesRibbonTabItem As DevComponents.DotNetBar.RibbonTabItem
+    Friend WithEvents POSStartButton As DevComponents.DotNetBar.Office2007StartButton
+    Friend WithEvents ItemContainer1 As DevComponents.DotNetBar.ItemContainer
+    Friend WithEvents ItemContainer2 As DevComponents.DotNetBar.ItemContainer
+    Friend WithEvents ItemContainer3 As DevComponents.DotNetBar.ItemContainer
+    Friend WithEvents NewSalesButtonItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents OpenSalesButtonItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ResetIndexButtonItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents PrintTSalesButtonItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents CloseButtonItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents GalleryContainer1 As DevComponents.DotNetBar.GalleryContainer
+    Friend WithEvents labelItem8 As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents ItemContainer4 As DevComponents.DotNetBar.ItemContainer
+    Friend WithEvents ButtonItem12 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem13 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents RestSalesButtonItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents QatCustomizeItem1 As DevComponents.DotNetBar.QatCustomizeItem
+    Friend WithEvents PosPanel As System.Windows.Forms.Panel
+    Friend WithEvents ChooseCartGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents SelectPanel As System.Windows.Forms.Panel
+    Friend WithEvents CurrentPanelEx As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents AddtoCartButtonX As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Total1Label As System.Windows.Forms.Label
+    Friend WithEvents Quantity1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents WSPriceTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Price1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents NewItemButton As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ItemName1ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents ItemCode1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Item1CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents GrandTotalTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
+    Public WithEvents SellingCartDataGridView As DevComponents.DotNetBar.Controls.DataGridViewX
+    Friend WithEvents LeftCartPanel As System.Windows.Forms.Panel
+    Friend WithEvents ResetButin As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents CurrentSaleSumryPanelEx As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents TotalCostTextBox As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents TotalItemsOnCartLabel As System.Windows.Forms.Label
+    Friend WithEvents SaleButtonPanelEx As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents SellPrintButton As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents SellOnlyButton As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents CalcTotalButton As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents TotalPaidTextBox As DevComponents.DotNetBar.Controls.TextBoxX
+
+End Class

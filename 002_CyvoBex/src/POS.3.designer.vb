@@ -1,0 +1,57 @@
+Partial Class POS
+    Inherits DevComponents.DotNetBar.Office2007RibbonForm
+
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents SummaryPanel As System.Windows.Forms.Panel
+    Friend WithEvents SaleModeRibbonBar As DevComponents.DotNetBar.RibbonBar
+    Friend WithEvents WSCheckBox As DevComponents.DotNetBar.CheckBoxItem
+    Friend WithEvents RTLCheckBox As DevComponents.DotNetBar.CheckBoxItem
+    Friend WithEvents SMKTCheckBox As DevComponents.DotNetBar.CheckBoxItem
+    Friend WithEvents DiscountCheckBoxItem As DevComponents.DotNetBar.CheckBoxItem
+    Friend WithEvents SinglePButtonItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents MultiPButtonItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents CustomerRibbonBar As DevComponents.DotNetBar.RibbonBar
+    Friend WithEvents ItemContainer5 As DevComponents.DotNetBar.ItemContainer
+    Friend WithEvents LabelItem1 As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents CustomersComboBoxItem As DevComponents.DotNetBar.ComboBoxItem
+    Friend WithEvents NewCustomerButtonItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ItemContainer6 As DevComponents.DotNetBar.ItemContainer
+    Friend WithEvents LabelItem2 As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents CustomerTextBox As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents PrintDialog1 As System.Windows.Forms.PrintDialog
+    Friend WithEvents RibbonPanel3 As DevComponents.DotNetBar.RibbonPanel
+    Friend WithEvents SoldRibbonTabItem As DevComponents.DotNetBar.RibbonTabItem
+    Friend WithEvents TodayRibbonBar As DevComponents.DotNetBar.RibbonBar
+    Friend WithEvents SummaryPanelEx As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents CSalesSummaryDataGridView As DevComponents.DotNetBar.Controls.DataGridViewX
+    Friend WithEvents ItemsSoldPanelEx As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ViewToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OldSalesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TodayToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SelectDateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SelectDateRangeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PrintToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ReturnToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContextMenuStrip2 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents Remove1ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RemoveAllToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ItemContainer7 As DevComponents.DotNetBar.ItemContainer
+    Friend WithEvents ButtonItem14 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ItemContainer8 As DevComponents.DotNetBar.ItemContainer
+    Friend WithEvents ItemContainer10 As DevComponents.DotNetBar.ItemContainer
+    Friend WithEvents ItemContainer11 As DevComponents.DotNetBar.ItemContainer
+    Friend WithEvents ItemContainer12 As DevComponents.DotNetBar.ItemContainer
+    Friend WithEvents SetSalesButton As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents RghtCuSumPanel As System.Windows.Forms.Panel
+    Friend WithEvents RibbonBar2 As DevComponents.DotNetBar.RibbonBar
+    Friend WithEvents StatusBar As DevComponents.DotNetBar.Bar
+    Friend WithEvents NxtSalesButtonItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents StatusLabel As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents TVASButtonItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents itm0Label As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents RibbonBar1 As DevComponents.DotNetBar.RibbonBar
+    Friend WithEvents ResetButtonItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents LogoPictureBox As System.Windows.Forms.PictureBox
+End Class
