@@ -151,4 +151,30 @@ Public Class CheckItemInfo
 
         End Try
     End Sub
+
+    ''' <summary>The code of the item chosen in the grid, "" when none is.</summary>
+    Public ReadOnly Property Code() As String
+        Get
+            If QuickInfDataGridView.CurrentRow Is Nothing Then Return ""
+            Return CStr(QuickInfDataGridView.CurrentRow.Cells("ItemCode").Value)
+        End Get
+    End Property
+
+    ''' <summary>Lists the items whose brand name is like Text; False, after saying so, when there are none.</summary>
+    Public Function SearchItem(ByVal Text As String) As Boolean
+        ds.Clear()
+        ADA = New MySqlDataAdapter(queries.GetLikeItems(Text, "BrandName"), Acon)
+        ADA.Fill(ds, "Items")
+        Items = ds.Tables("Items")
+        QuickInfDataGridView.DataSource = Items
+        If Items.Rows.Count < 1 Then
+            MsgBox("No Item Found in Database", MsgBoxStyle.Exclamation, "Item Search")
+            Return False
+        End If
+        Return True
+    End Function
+
+    Private Sub QuickInfDataGridView_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles QuickInfDataGridView.CellDoubleClick
+        If Modal And e.RowIndex >= 0 Then Me.DialogResult = Windows.Forms.DialogResult.OK
+    End Sub
 End Class

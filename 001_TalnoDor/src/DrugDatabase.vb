@@ -44,9 +44,9 @@ Public Class DrugDatabase
                 Case 0
                     ' This sits inside the loop but runs only for table 0, so the dialog shows
                     ' once.
-                    If Category.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-                        GRows(0)("CategoryCode") = Category.CategoryCode
-                        GRows(count)("ItemCode") = CodeGen.GetNewCode(Category.CategoryCode)
+                    If New_Category.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+                        GRows(0)("CategoryCode") = New_Category.CategoryCode
+                        GRows(count)("ItemCode") = CodeGen.GetNewCode(New_Category.CategoryCode)
                     Else
                         Return False
                     End If

@@ -1,7 +1,8 @@
 Imports MySql.Data.MySqlClient
 Public Class NewCustomer
 
-    Private CustomerName, AgeRange, Sex, SMSNumber, PhoneNumber2, ContactAddress, OfficeAddress As String
+    Public CustomerName As String
+    Private AgeRange, Sex, SMSNumber, PhoneNumber2, ContactAddress, OfficeAddress As String
     Private Queries As New Sqltexts
     Private Acon As New MySqlConnection(My.Settings.OriginalConString), Acom As New MySqlCommand, ADA As New MySqlDataAdapter
     Private Items As New DataTable, Vendors As New DataTable

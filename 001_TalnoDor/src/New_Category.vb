@@ -2,7 +2,7 @@ Imports MySql.Data
 Imports MySql.Data.MySqlClient
 
 Public Class New_Category
-    Dim CategoryCode As String
+    Public CategoryCode As String
     Dim CategoryName As String
     Dim categoryLocation As String
     Private dateEntered As Date

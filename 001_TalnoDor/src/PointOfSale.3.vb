@@ -297,4 +297,28 @@ Partial Public Class PointOfSale
         End Try
     End Sub
 
+    ''' <summary>Copies the logged-in staff member's details from My.Settings.</summary>
+    Private Sub LoadStaffInf()
+        StaffName = My.Settings.Surname & " " & My.Settings.Firstname
+        StaffUserName = My.Settings.Username
+        StaffPassword = My.Settings.Password
+        StaffPrivilegeInt = My.Settings.PrivilegeInt
+        StaffPrivilegeString = My.Settings.PrivilegeString
+    End Sub
+
+    ''' <summary>Puts the cart's total into the cost box and, as the amount to collect, the paid box.</summary>
+    Private Sub Calculate()
+        TotalCostTextBox.Text = CStr(CartTotal(SellingCartDataGridView))
+        TotalPaidTextBox.Text = TotalCostTextBox.Text
+        TotalItemsOnCartLabel.Text = "Total Number of Items on Cart:     " & SellingCartDataGridView.RowCount
+    End Sub
+
+    Private Function NumberInCurrently(ByVal Code As String) As Double
+        Return StockQuantity(Acon, Code)
+    End Function
+
+    Private Sub FillCustomers()
+        Customers = LoadCustomers(Acon, CustomersComboBoxItem)
+    End Sub
+
 End Class

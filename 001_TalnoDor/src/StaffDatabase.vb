@@ -56,7 +56,7 @@ Public Class StaffDatabase
                     Try
                         GRows(c)(i) = ""
                     Catch ex As ArgumentException
-                        Dim t As New MySqlDateTime(Today.Year, Today.Month, Today.Day, Today.Hour, Today.Minute, Today.Second)
+                        Dim t As New MySqlDateTime(Today.Year, Today.Month, Today.Day, Today.Hour, Today.Minute, Today.Second, 0)
                         Try
                             GRows(c)(i) = Today
                         Catch e As Exception

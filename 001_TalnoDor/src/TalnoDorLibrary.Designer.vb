@@ -257,7 +257,7 @@ Partial Class TalnoDorLibrary
         Me.WebBrowser1.Name = "WebBrowser1"
         Me.WebBrowser1.Size = New System.Drawing.Size(480, 284)
         Me.WebBrowser1.TabIndex = 1
-        Me.WebBrowser1.Url = New System.Uri("http:\\www.google.com", System.UriKind.Absolute)
+        Me.WebBrowser1.Url = New System.Uri("http://www.google.com", System.UriKind.Absolute)
         '
         'TalnoDorLibrary
         '

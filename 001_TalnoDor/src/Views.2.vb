@@ -18,6 +18,8 @@ Partial Public Class Views
             StaffName = My.Settings.Surname + " " + My.Settings.Firstname
             StaffPassword = My.Settings.Password
             StaffUserName = My.Settings.Username
+            StaffPrivilegeInt = My.Settings.PrivilegeInt
+            StaffPrivilegeString = My.Settings.PrivilegeString
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
@@ -34,7 +36,7 @@ Partial Public Class Views
         ' Clear empties the rows but keeps the "Items" columns, so Fill adds its columns beside
         ' those of the previous view.
         ds.Clear()
-        ADA = New MySqlDataAdapter(GetGenItemInf, Acon)
+        ADA = New MySqlDataAdapter(Queries.GetGenItemInf, Acon)
 
         ADA.Fill(ds, "Items")
         Viewing = ds.Tables("Items")
@@ -48,6 +50,35 @@ Partial Public Class Views
         thread.Abort()
     End Sub
 
+    Sub ViewAllItemsByCategory()
+        Dim thread As New Thread(AddressOf Wait)
+        thread.Start()
+
+        ds.Clear()
+        ADA = New MySqlDataAdapter(Queries.GetCategoryItems(Category(ChooseCategryComboBoxItem.SelectedIndex, 0)), Acon)
+        ADA.Fill(ds, "Items")
+        Viewing = ds.Tables("Items")
+
+        ViewAllDataGridView.DataSource = Viewing
+        ViewAllDataGridView.RowsDefaultCellStyle.NullValue = "0"
+        thread.Abort()
+    End Sub
+
+
+    Sub ViewCurrentStockByCategory()
+        Dim thread As New Thread(AddressOf Wait)
+        thread.Start()
+
+        ds.Clear()
+        ADA = New MySqlDataAdapter(Queries.GetCategoryCurrentStock(Category(ChooseCategryComboBoxItem2.SelectedIndex, 0)), Acon)
+        ADA.Fill(ds, "Items")
+        Viewing = ds.Tables("Items")
+
+        ViewAllDataGridView.DataSource = Viewing
+        ViewAllDataGridView.RowsDefaultCellStyle.NullValue = "0"
+        thread.Abort()
+    End Sub
+
 
     Sub ViewAllCurrentStock()
         Dim thread As New Thread(AddressOf Wait)
@@ -55,7 +86,7 @@ Partial Public Class Views
 
 
         ds.Clear()
-        ADA = New MySqlDataAdapter(GetNumberRemaining, Acon)
+        ADA = New MySqlDataAdapter(Queries.GetNumberRemaining, Acon)
         ADA.Fill(ds, "Items")
         Viewing = ds.Tables("Items")
 
@@ -72,7 +103,7 @@ Partial Public Class Views
         thread.Start()
 
         ds.Clear()
-        ADA = New MySqlDataAdapter(GetOutOfStock, Acon)
+        ADA = New MySqlDataAdapter(Queries.GetOutOfStock, Acon)
         Try
 
             ADA.Fill(ds, "Items")
@@ -94,7 +125,7 @@ Partial Public Class Views
 
 
         ds.Clear()
-        ADA = New MySqlDataAdapter(GetOutflow(LDate, HDate, CategoryCode, ItemCode), Acon)
+        ADA = New MySqlDataAdapter(Queries.GetOutflow(LDate, HDate, CategoryCode, ItemCode), Acon)
         ADA.Fill(ds, "Items")
         Viewing = ds.Tables("Items")
 
@@ -123,7 +154,7 @@ Partial Public Class Views
 
         ' Fill reuses the "Items" table, so the old columns are stripped above to leave only the
         ' inflow columns.
-        ADA = New MySqlDataAdapter(GetInflow(LDate, HDate, CategoryCode, ItemCode), Acon)
+        ADA = New MySqlDataAdapter(Queries.GetInflow(LDate, HDate, CategoryCode, ItemCode), Acon)
         ADA.Fill(ds, "Items")
         Viewing = ds.Tables("Items")
         ViewAllDataGridView.DataSource = Viewing

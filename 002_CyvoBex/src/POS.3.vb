@@ -367,4 +367,94 @@ Partial Public Class POS
         End If
     End Function
 #End Region
+#Region "Cart"
+    Private Sub POS_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        Acon.ConnectionString = My.Settings.OriginalConString
+        Acom.Connection = Acon
+        LoadStaffInf()
+        SaleNo = CInt(Scalar(Acon, Queries.GetNxtPOSNo))
+        LoadItems()
+        FillCustomers()
+    End Sub
+
+    ''' <summary>Copies the logged-in staff member's details from My.Settings, as ResetPrice does.</summary>
+    Private Sub LoadStaffInf()
+        StaffName = My.Settings.Surname & " " & My.Settings.Firstname
+        StaffUserName = My.Settings.Username
+        StaffPassword = My.Settings.Password
+        StaffPrivilegeInt = My.Settings.PrivilegeInt
+        StaffPrivilegeString = My.Settings.PrivilegeString
+    End Sub
+
+    ''' <summary>
+    ''' Opens the sale area for the next customer: the sale number from Variables 'NxtPOSNo', its
+    ''' sale code, the customer text and the selling mode.
+    ''' </summary>
+    Private Sub SetSales()
+        SaleNo = CInt(Scalar(Acon, Queries.GetNxtPOSNo))
+        SCode = Now.DayOfYear & "C" & CStr(SaleNo) & Today.Year
+        CustomerTextBox.Text = "Customer:" & SaleNo
+        SaleType = "Current Selling Mode :" & StatusLabel.Text
+        FrmName = "Selling to Customer: " & SaleNo & ":    SALE CODE = " & SCode
+        Me.Text = FrmName
+        SelectPanel.Enabled = True
+        SetSalesButton.Enabled = False
+    End Sub
+
+    Private Sub LoadItems()
+        Items = LoadSaleItems(Acon, ItemName1ComboBox)
+    End Sub
+
+    Private Sub FillCustomers()
+        Customers = LoadCustomers(Acon, CustomersComboBoxItem)
+    End Sub
+
+    Private Function NumberInCurrently(ByVal Code As String) As Double
+        Return StockQuantity(Acon, Code)
+    End Function
+
+    ''' <summary>Puts the cart's total into the cost box and, as the amount to collect, the paid box.</summary>
+    Private Sub Calculate()
+        TotalCostTextBox.Text = CStr(CartTotal(SellingCartDataGridView))
+        TotalPaidTextBox.Text = TotalCostTextBox.Text
+        CurrentCustomerLabel.Text = SellingCartDataGridView.RowCount
+    End Sub
+
+    Private Sub ItemName1ComboBox_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ItemName1ComboBox.SelectedIndexChanged
+        ShowItem(ChosenItem(ItemName1ComboBox), WSCheckBox.Checked, ItemCode1TextBox, Price1TextBox, WSPriceTextBox, CostPrice1TextBox, Quantity1TextBox)
+        Total1Label.Text = LineTotal(Price1TextBox, Quantity1TextBox)
+    End Sub
+
+    Private Sub Quantity1TextBox_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quantity1TextBox.DoubleClick
+        Total1Label.Text = LineTotal(Price1TextBox, Quantity1TextBox)
+    End Sub
+
+    Private Sub Item1CheckBox_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Item1CheckBox.CheckedChanged
+        Total1Label.Text = If(Item1CheckBox.Checked, LineTotal(Price1TextBox, Quantity1TextBox), "")
+    End Sub
+
+    Private Sub AddtoCartButtonX_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles AddtoCartButtonX.Click
+        If AddToCart(SellingCartDataGridView, ChosenItem(ItemName1ComboBox), Price1TextBox, Quantity1TextBox) Then
+            CurrentCustomerLabel.Text = SellingCartDataGridView.RowCount
+            Quantity1TextBox.Text = ""
+        End If
+    End Sub
+
+    Private Sub CalcTotalButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CalcTotalButton.Click
+        Calculate()
+    End Sub
+
+    Private Sub SetSalesButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SetSalesButton.Click
+        SetSales()
+    End Sub
+
+    Private Sub SellOnlyButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SellOnlyButton.Click
+        SellNow()
+    End Sub
+
+    Private Sub SellPrintButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SellPrintButton.Click
+        Dim Receipt As String = SellNow()
+        If My.Computer.FileSystem.FileExists(Receipt) Then PrintSale(Receipt)
+    End Sub
+#End Region
 End Class

@@ -12,7 +12,7 @@ Partial Public Class POS
         Summary = ""
         Try
             dsd = New DataTable
-            ADA = New MySqlDataAdapter(GetDatePurchasesBySUN(LowDate, Highdate, Staff, AllUserSales, AllCustomers), Acon)
+            ADA = New MySqlDataAdapter(Queries.GetDatePurchasesBySUN(LowDate, Highdate, Staff, AllUserSales, AllCustomers), Acon)
             dsd.Clear()
             ADA.Fill(dsd)
             ' The grid and the combo box share one DataTable, so they share a position: picking a

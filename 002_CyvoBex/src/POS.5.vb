@@ -155,13 +155,20 @@ Partial Public Class POS
     End Sub
 
     Private Sub ReprintButtonX_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReprintButtonX.Click
+        ' The combo text "Customer:5" maps to the file name "Customer 5.Sales".
+        Dim CstName As String = CustPurchasesComboBox.Text.Replace("Customer:", "Customer ")
+        ' The folder name is the day of the year followed by the four-digit year, so day 36
+        ' gives "36" then the year. Only today's folder is read, so only today's sales can be
+        ' reprinted.
+        PrintSale(DDir & "\" & DateAndTime.Today.DayOfYear & Date.Today.Year & "\" & CstName & ".Sales")
+    End Sub
+
+    ''' <summary>
+    ''' Shows a saved .Sales receipt and, once confirmed, prints it on the POS printer (Yes) or on a
+    ''' printer chosen in the dialog (No).
+    ''' </summary>
+    Private Sub PrintSale(ByVal ItemsSold As String)
         Try
-            ' The combo text "Customer:5" maps to the file name "Customer 5.Sales".
-            Dim CstName As String = CustPurchasesComboBox.Text.Replace("Customer:", "Customer ")
-            ' The folder name is the day of the year followed by the four-digit year, so day 36
-            ' gives "36" then the year. Only today's folder is read, so only today's sales can be
-            ' reprinted.
-            Dim ItemsSold As String = DDir & "\" & DateAndTime.Today.DayOfYear & Date.Today.Year & "\" & CstName & ".Sales"
             Dim PrintTP As New PaperSize
             Dim PInvoice As New PaperSize
             Dim VarArray(3) As String

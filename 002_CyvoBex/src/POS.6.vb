@@ -90,7 +90,7 @@ Partial Public Class POS
         End If
     End Sub
 
-    Private Sub WSPrintButtonX_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub WSPrintButtonX_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WSPrintButtonX.Click
         ' Prints only when both totals are filled and SellOnlyButton is still enabled.
         If TotalCostTextBox.Text <> "" And TotalPaidTextBox.Text <> "" And SellOnlyButton.Enabled = True Then
             PrintSalesInvoice(My.Settings.ShopName & " " & My.Settings.GenericName, StaffUserName, CustomerTextBox.Text, 6, TotalCostTextBox.Text, TotalPaidTextBox.Text, SCode, CStr(Now), My.Settings.WSPrinterName, SellingCartDataGridView)
@@ -104,11 +104,11 @@ Partial Public Class POS
     Private Sub Price1TextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Price1TextBox.TextChanged
     End Sub
 
-    Private Sub SearchButtonItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SearchButtonItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SearchButtonItem.Click
         If Check.SearchItem(Trim(SearchTextBoxItem.Text)) = True Then
             ' Code is read even when the dialog is cancelled, because And does not short-circuit.
             If Check.ShowDialog = Windows.Forms.DialogResult.OK And Check.Code <> "" Then
-                ItemName1ComboBox.Text = Check.Code
+                ItemName1ComboBox.SelectedValue = Check.Code
                 Quantity1TextBox.Focus()
             End If
         Else

@@ -142,7 +142,7 @@ Namespace My
         
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("server=127.0.0.1;user id=talnodor;port=3306;database=dbase;Allow Zero DateTime=True")>  _
         Public Property OriginalConString() As String
             Get
                 Return CType(Me("OriginalConString"),String)
