@@ -321,4 +321,70 @@ Partial Public Class PointOfSale
         Customers = LoadCustomers(Acon, CustomersComboBoxItem)
     End Sub
 
+#Region "Cart"
+    Private Sub PointOfSale_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Acon = New MySqlConnection(My.Settings.OriginalConString)
+        Acom = New MySqlCommand With {.Connection = Acon}
+        Queries = New Sqltexts
+        Sold = New DataTable
+        Customers = New DataTable
+        ReDim ItemCodes(10), ItemNames(10), CategoryCodes(10), CostPrices(10), Quantities(10), Prices(10), Totals(10)
+        DDir = My.Settings.DocumentsPath
+        LoadStaffInf()
+        FrmName = NextSale(Acon, Queries.GetNxtPOSNo, SaleNo, SCode)
+        SaleType = StatusLabel.Text
+        Items = LoadSaleItems(Acon, ItemName1ComboBox)
+        FillCustomers()
+    End Sub
+
+    ''' <summary>Opens the sale area for the next customer, with its sale number and code and the selling mode.</summary>
+    Private Sub SetButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SetButton.Click, RestSalesButtonItem.Click
+        FrmName = NextSale(Acon, Queries.GetNxtPOSNo, SaleNo, SCode)
+        Text = FrmName
+        SaleType = StatusLabel.Text
+        SelectPanel.Enabled = True
+        SetButton.Enabled = False
+    End Sub
+
+    Private Sub ItemName1ComboBox_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ItemName1ComboBox.SelectedIndexChanged
+        ShowItem(ChosenItem(ItemName1ComboBox), WSCheckBox.Checked, ItemCode1TextBox, Price1TextBox, WSPriceTextBox, CostPrice1TextBox, Quantity1TextBox)
+        Total1Label.Text = LineTotal(Price1TextBox, Quantity1TextBox)
+    End Sub
+
+    Private Sub Quantity1TextBox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quantity1TextBox.LostFocus
+        Total1Label.Text = LineTotal(Price1TextBox, Quantity1TextBox)
+    End Sub
+
+    Private Sub Item1CheckBox_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Item1CheckBox.CheckedChanged
+        Total1Label.Text = If(Item1CheckBox.Checked, LineTotal(Price1TextBox, Quantity1TextBox), "")
+    End Sub
+
+    Private Sub AddtoCartButtonX_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles AddtoCartButtonX.Click
+        If AddToCart(SellingCartDataGridView, ChosenItem(ItemName1ComboBox), Price1TextBox, Quantity1TextBox) Then
+            TotalItemsOnCartLabel.Text = "Total Number of Items on Cart:     " & SellingCartDataGridView.RowCount
+            Quantity1TextBox.Text = ""
+        End If
+    End Sub
+
+    Private Sub CalcTotalButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CalcTotalButton.Click
+        Calculate()
+    End Sub
+
+    Private Sub SellOnlyButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SellOnlyButton.Click
+        SellNow()
+    End Sub
+
+    Private Sub SellPrintButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SellPrintButton.Click
+        Dim Receipt As String = SellNow()
+        If My.Computer.FileSystem.FileExists(Receipt) Then PrintSale(Receipt, Text, PrintDialog1, StatusLabel)
+    End Sub
+
+    Private Sub RemoveAllToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RemoveAllToolStripMenuItem.Click
+        If RemoveAllFromCart(SellingCartDataGridView, TotalPaidTextBox, TotalCostTextBox) Then TotalItemsOnCartLabel.Text = "Total Number of Items on Cart:     " & SellingCartDataGridView.RowCount
+    End Sub
+
+    Private Sub SelectDateRangeToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SelectDateRangeToolStripMenuItem.Click
+        ShowPurchasesInRange(Acon, Queries, SummaryDataGridView)
+    End Sub
+#End Region
 End Class

@@ -1,4 +1,5 @@
 Imports MySql.Data.MySqlClient
+Imports System.Drawing.Printing
 
 ''' <summary>
 ''' The cart steps that TalnoDor's PointOfSale and CyvoBex's POS share; both programs build this
@@ -18,6 +19,16 @@ Public Module SaleCart
         Finally
             Acon.Close()
         End Try
+    End Function
+
+    ''' <summary>
+    ''' Reads the next sale number (Sql gives Variables 'NxtPOSNo') into SaleNo, its code (day of
+    ''' year, "C", number, year) into SCode, and returns the point of sale's title for it.
+    ''' </summary>
+    Public Function NextSale(ByVal Acon As MySqlConnection, ByVal Sql As String, ByRef SaleNo As Integer, ByRef SCode As String) As String
+        SaleNo = CInt(Scalar(Acon, Sql))
+        SCode = Now.DayOfYear & "C" & CStr(SaleNo) & Today.Year
+        Return "Selling to Customer: " & SaleNo & ":    SALE CODE = " & SCode
     End Function
 
     ''' <summary>The quantity of an item now in stock (CurrentStock.StockQty), 0 when it has none.</summary>
@@ -100,4 +111,103 @@ Public Module SaleCart
         Next
         Return Customers
     End Function
+
+    ''' <summary>
+    ''' Shows a saved .Sales receipt and, once confirmed, prints it on the POS printer (Yes) or on a
+    ''' printer chosen in the dialog (No). Caption titles the printer question.
+    ''' </summary>
+    Public Sub PrintSale(ByVal ItemsSold As String, ByVal Caption As String, ByVal PrintDialog1 As PrintDialog, ByVal StatusLabel As DevComponents.DotNetBar.LabelItem)
+        Try
+            Dim PrintTP As New PaperSize
+            Dim PInvoice As New PaperSize
+            Dim VarArray(3) As String
+            Dim PDialog As New PrintDialog
+            Dim PrinterFont As Font
+            Dim ItsSold As String
+            Dim YesNoPOSOtherPrinter As MsgBoxResult
+            If ItemsSold <> "" Then
+                ' A missing file throws here, and the catch shows it under "Printing Error".
+                ItsSold = My.Computer.FileSystem.ReadAllText(ItemsSold)
+
+                ' The saved receipt text is shown in full so staff can confirm it before
+                ' reprinting.
+                Dim CustomText As MsgBoxResult = MsgBox(ItsSold, MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Reprint this Sale?")
+                If CustomText = MsgBoxResult.Yes Then
+                    ' Cancel skips both branches and nothing is printed.
+                    YesNoPOSOtherPrinter = MsgBox("Reprint This Customer Sales" & vbNewLine & "Select Yes to Print With 'Point of Sale Printer'!" & vbNewLine & "Select No to use Other Printer ", MsgBoxStyle.YesNoCancel + MsgBoxStyle.Exclamation, Caption)
+                    VarArray(0) = My.Settings.ShopName _
+                     & " " & My.Settings.GenericName _
+                     & vbNewLine & My.Settings.Address _
+                     & vbNewLine & My.Settings.PhoneNumber
+                    VarArray(1) = My.Settings.POSTnkYou & ", " & My.Settings.POSXtraNote
+                    VarArray(2) = ""
+                    If YesNoPOSOtherPrinter = MsgBoxResult.Yes Then
+                        'POS Print
+                        PrintTP.Height = 300
+                        PrintTP.Width = 250
+                        PInvoice.Height = PrintTP.Height * 0.98
+                        PInvoice.Width = PrintTP.Width * 0.98
+                        ' Receipt printing uses the POS font and the POS printer from settings,
+                        ' with no dialog.
+                        PrinterFont = New Font(My.Settings.POSFontName, My.Settings.POSFontSize, FontStyle.Regular, GraphicsUnit.Point)
+                        Dim PTobePrinted As New PrintMe(PrintTP, PInvoice, VarArray(0), VarArray(1), VarArray(2), My.Settings.POSPrinterName, PrinterFont, My.Resources.teadof, Nothing, ItsSold)
+                        PTobePrinted.Print()
+
+                    ElseIf YesNoPOSOtherPrinter = MsgBoxResult.No Then
+
+                        'Reg Print
+                        PrintTP.Height = 1169
+                        PrintTP.Width = 827
+                        PInvoice.Height = PrintTP.Height * 0.98
+                        PInvoice.Width = PrintTP.Width * 0.98
+                        PrintDialog1.ShowDialog()
+                        PrinterFont = New Font(My.Settings.WSFontName, My.Settings.WSFontSize, FontStyle.Regular, GraphicsUnit.Point)
+                        Dim PTobePrinted As New PrintMe(PrintTP, PInvoice, VarArray(0), VarArray(1), VarArray(2), PrintDialog1.PrinterSettings.PrinterName, PrinterFont, My.Resources.teadof, Nothing, ItsSold)
+                        PTobePrinted.Print()
+
+                    End If
+                End If
+            Else
+                StatusLabel.Text = "Items not Sold, Nothing to Print"
+            End If
+        Catch Ex As Exception
+            MsgBox(Ex.Message, MsgBoxStyle.Exclamation, "Printing Error")
+        End Try
+    End Sub
+
+    ''' <summary>After two confirmations empties the cart and its totals; True when it did.</summary>
+    Public Function RemoveAllFromCart(ByVal SellingCartDataGridView As DataGridView, ByVal TotalPaidTextBox As TextBox, ByVal TotalCostTextBox As TextBox) As Boolean
+        Dim Ans As MsgBoxResult
+        Ans = MsgBox("Are You sure You want to Remove All Items on the Current Selling Cart ", MsgBoxStyle.Question + MsgBoxStyle.YesNo)
+        If Ans = MsgBoxResult.Yes Then
+            ' Both answers must be Yes. Cancel or No at either prompt leaves the cart untouched.
+            Ans = MsgBox("Please ReCornfirm Delete All Items From Cart", MsgBoxStyle.YesNoCancel + MsgBoxStyle.Critical, "Delete All?")
+            If Ans = MsgBoxResult.Yes Then
+                SellingCartDataGridView.Rows.Clear()
+                TotalPaidTextBox.Text = ""
+                TotalCostTextBox.Text = ""
+                Return True
+            End If
+        End If
+        Return False
+    End Function
+
+    ''' <summary>Asks for two dates and shows the customer purchases between them in the grid.</summary>
+    Public Sub ShowPurchasesInRange(ByVal Acon As MySqlConnection, ByVal Queries As Sqltexts, ByVal CSalesSummaryDataGridView As DataGridView)
+        Try
+            ' CDate throws on unparsable or empty input, and the catch reports it as an invalid
+            ' date. The parsed date is turned back into a string in the current culture before it
+            ' reaches the query.
+            Dim Date1 As String = CDate(InputBox("Please Enter the Begining Date using the Format Below" & vbNewLine & "MM/DD/YYYY as in 1/1/2011"))
+            Dim Date2 As String = CDate(InputBox("Please Enter the Begining Date using the Format Below" & vbNewLine & "MM/DD/YYYY as in 12/31/2011"))
+            Dim CPur As New DataTable
+            Dim ADA As New MySqlDataAdapter(Queries.GetCustPurchases(Date1, Date2), Acon)
+            ADA.Fill(CPur)
+            CSalesSummaryDataGridView.DataSource = CPur
+        Catch Ex As Exception
+            ' Any failure in this block, including the query or the fill, ends up with this same
+            ' message.
+            MsgBox("You Entered an Invalid Date")
+        End Try
+    End Sub
 End Module

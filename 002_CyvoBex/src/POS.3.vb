@@ -391,12 +391,10 @@ Partial Public Class POS
     ''' sale code, the customer text and the selling mode.
     ''' </summary>
     Private Sub SetSales()
-        SaleNo = CInt(Scalar(Acon, Queries.GetNxtPOSNo))
-        SCode = Now.DayOfYear & "C" & CStr(SaleNo) & Today.Year
+        FrmName = NextSale(Acon, Queries.GetNxtPOSNo, SaleNo, SCode)
+        Me.Text = FrmName
         CustomerTextBox.Text = "Customer:" & SaleNo
         SaleType = "Current Selling Mode :" & StatusLabel.Text
-        FrmName = "Selling to Customer: " & SaleNo & ":    SALE CODE = " & SCode
-        Me.Text = FrmName
         SelectPanel.Enabled = True
         SetSalesButton.Enabled = False
     End Sub
@@ -450,6 +448,11 @@ Partial Public Class POS
 
     Private Sub SellOnlyButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SellOnlyButton.Click
         SellNow()
+    End Sub
+
+    ''' <summary>Prints a saved .Sales receipt (SaleCart.PrintSale).</summary>
+    Private Sub PrintSale(ByVal FileName As String)
+        SaleCart.PrintSale(FileName, Text, PrintDialog1, StatusLabel)
     End Sub
 
     Private Sub SellPrintButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SellPrintButton.Click

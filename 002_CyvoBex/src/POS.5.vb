@@ -64,21 +64,9 @@ Partial Public Class POS
         End Try
     End Sub
     Private Sub RemoveAllToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveAllToolStripMenuItem.Click
-
-        Dim Ans As MsgBoxResult
-        Ans = MsgBox("Are You sure You want to Remove All Items on the Current Selling Cart ", MsgBoxStyle.Question + MsgBoxStyle.YesNo)
-        If Ans = MsgBoxResult.Yes Then
-            ' Both answers must be Yes. Cancel or No at either prompt leaves the cart untouched.
-            Ans = MsgBox("Please ReCornfirm Delete All Items From Cart", MsgBoxStyle.YesNoCancel + MsgBoxStyle.Critical, "Delete All?")
-            If Ans = MsgBoxResult.Yes Then
-                SellingCartDataGridView.Rows.Clear()
-                ' RowCount includes the new-row placeholder when AllowUserToAddRows is on, so this
-                ' shows 0 or 1.
-                CurrentCustomerLabel.Text = SellingCartDataGridView.RowCount
-                TotalPaidTextBox.Text = ""
-                TotalCostTextBox.Text = ""
-            End If
-        End If
+        ' RowCount includes the new-row placeholder when AllowUserToAddRows is on, so this
+        ' shows 0 or 1.
+        If RemoveAllFromCart(SellingCartDataGridView, TotalPaidTextBox, TotalCostTextBox) Then CurrentCustomerLabel.Text = SellingCartDataGridView.RowCount
     End Sub
 
     Private Sub RestSalesButtonItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RestSalesButtonItem.Click
@@ -88,21 +76,7 @@ Partial Public Class POS
     End Sub
 
     Private Sub SelectDateRangeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectDateRangeToolStripMenuItem.Click
-        Try
-            ' CDate throws on unparsable or empty input, and the catch reports it as an invalid
-            ' date. The parsed date is turned back into a string in the current culture before it
-            ' reaches the query.
-            Dim Date1 As String = CDate(InputBox("Please Enter the Begining Date using the Format Below" & vbNewLine & "MM/DD/YYYY as in 1/1/2011"))
-            Dim Date2 As String = CDate(InputBox("Please Enter the Begining Date using the Format Below" & vbNewLine & "MM/DD/YYYY as in 12/31/2011"))
-            Dim CPur As New DataTable
-            ADA = New MySqlDataAdapter(Queries.GetCustPurchases(Date1, Date2), Acon)
-            ADA.Fill(CPur)
-            CSalesSummaryDataGridView.DataSource = CPur
-        Catch Ex As Exception
-            ' Any failure in this block, including the query or the fill, ends up with this same
-            ' message.
-            MsgBox("You Entered an Invalid Date")
-        End Try
+        ShowPurchasesInRange(Acon, Queries, CSalesSummaryDataGridView)
     End Sub
     ''' <summary>
     ''' Exactly one of the three panels is left visible. Any other string changes nothing.
@@ -162,70 +136,6 @@ Partial Public Class POS
         ' reprinted.
         PrintSale(DDir & "\" & DateAndTime.Today.DayOfYear & Date.Today.Year & "\" & CstName & ".Sales")
     End Sub
-
-    ''' <summary>
-    ''' Shows a saved .Sales receipt and, once confirmed, prints it on the POS printer (Yes) or on a
-    ''' printer chosen in the dialog (No).
-    ''' </summary>
-    Private Sub PrintSale(ByVal ItemsSold As String)
-        Try
-            Dim PrintTP As New PaperSize
-            Dim PInvoice As New PaperSize
-            Dim VarArray(3) As String
-            Dim PDialog As New PrintDialog
-            Dim PrinterFont As Font
-            Dim ItsSold As String
-            Dim YesNoPOSOtherPrinter As MsgBoxResult
-            If ItemsSold <> "" Then
-                ' A missing file throws here, and the catch shows it under "Printing Error".
-                ItsSold = My.Computer.FileSystem.ReadAllText(ItemsSold)
-
-                ' The saved receipt text is shown in full so staff can confirm it before
-                ' reprinting.
-                Dim CustomText As MsgBoxResult = MsgBox(ItsSold, MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Reprint this Sale?")
-                If CustomText = MsgBoxResult.Yes Then
-                    ' Cancel skips both branches and nothing is printed.
-                    YesNoPOSOtherPrinter = MsgBox("Reprint This Customer Sales" & vbNewLine & "Select Yes to Print With 'Point of Sale Printer'!" & vbNewLine & "Select No to use Other Printer ", MsgBoxStyle.YesNoCancel + MsgBoxStyle.Exclamation, Me.Text)
-                    VarArray(0) = My.Settings.ShopName _
-                     & " " & My.Settings.GenericName _
-                     & vbNewLine & My.Settings.Address _
-                     & vbNewLine & My.Settings.PhoneNumber
-                    VarArray(1) = My.Settings.POSTnkYou & ", " & My.Settings.POSXtraNote
-                    VarArray(2) = ""
-                    If YesNoPOSOtherPrinter = MsgBoxResult.Yes Then
-                        'POS Print
-                        PrintTP.Height = 300
-                        PrintTP.Width = 250
-                        PInvoice.Height = PrintTP.Height * 0.98
-                        PInvoice.Width = PrintTP.Width * 0.98
-                        ' Receipt printing uses the POS font and the POS printer from settings,
-                        ' with no dialog.
-                        PrinterFont = New Font(My.Settings.POSFontName, My.Settings.POSFontSize, FontStyle.Regular, GraphicsUnit.Point)
-                        Dim PTobePrinted As New PrintMe(PrintTP, PInvoice, VarArray(0), VarArray(1), VarArray(2), My.Settings.POSPrinterName, PrinterFont, My.Resources.teadof, Nothing, ItsSold)
-                        PTobePrinted.Print()
-
-                    ElseIf YesNoPOSOtherPrinter = MsgBoxResult.No Then
-
-                        'Reg Print
-                        PrintTP.Height = 1169
-                        PrintTP.Width = 827
-                        PInvoice.Height = PrintTP.Height * 0.98
-                        PInvoice.Width = PrintTP.Width * 0.98
-                        PrintDialog1.ShowDialog()
-                        PrinterFont = New Font(My.Settings.WSFontName, My.Settings.WSFontSize, FontStyle.Regular, GraphicsUnit.Point)
-                        Dim PTobePrinted As New PrintMe(PrintTP, PInvoice, VarArray(0), VarArray(1), VarArray(2), PrintDialog1.PrinterSettings.PrinterName, PrinterFont, My.Resources.teadof, Nothing, ItsSold)
-                        PTobePrinted.Print()
-
-                    End If
-                End If
-            Else
-                StatusLabel.Text = "Items not Sold, Nothing to Print"
-            End If
-        Catch Ex As Exception
-            MsgBox(Ex.Message, MsgBoxStyle.Exclamation, "Printing Error")
-        End Try
-    End Sub
-
 
     Private Sub SettingsButtonItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SettingsButtonItem.Click
         ' Level 7 with P022, or above 10. Both sides are always evaluated.

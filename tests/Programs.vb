@@ -1,0 +1,103 @@
+Imports System.Collections.ObjectModel
+Imports System.Reflection
+Imports MySql.Data.MySqlClient
+
+''' <summary>
+''' Starts the two programs the way they start themselves (My.Application's OnStartup and main form)
+''' against the test database, and reads that database. The database is `dbase` unless TALNODOR_DB
+''' names another copy of db/talnodor.sql.
+''' </summary>
+Public NotInheritable Class Programs
+    Public Shared ReadOnly Db As String = If(Environment.GetEnvironmentVariable("TALNODOR_DB"), "dbase")
+    Public Shared ReadOnly ConString As String = "server=127.0.0.1;user id=talnodor;port=3306;database=" & Db & ";Allow Zero DateTime=True"
+    Public Shared ReadOnly Documents As String = IO.Path.Combine(IO.Path.GetTempPath(), "talnodor-tests-" & Db)
+
+    ''' <summary>Runs a statement on the test database; @0, @1, ... are Values.</summary>
+    Public Shared Function Sql(statement As String, ParamArray values As Object()) As Integer
+        Using con As New MySqlConnection(ConString), cmd As New MySqlCommand(statement, con)
+            For i = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@" & i, values(i))
+            Next
+            con.Open()
+            Return cmd.ExecuteNonQuery()
+        End Using
+    End Function
+
+    ''' <summary>The first value of a query on the test database.</summary>
+    Public Shared Function Scalar(query As String, ParamArray values As Object()) As Object
+        Using con As New MySqlConnection(ConString), cmd As New MySqlCommand(query, con)
+            For i = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@" & i, values(i))
+            Next
+            con.Open()
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    ''' <summary>Settings both programs share in the tests: this machine's database, the PDF printer, a documents folder.</summary>
+    Public Shared Sub PrepareSettings(program As String)
+        IO.Directory.CreateDirectory(Documents)
+        For Each pair In {("POSPrinterName", "PDF"), ("WSPrinterName", "PDF"), ("DocumentsPath", Documents), ("POSFontName", "DejaVu Sans"), ("WSFontName", "DejaVu Sans")}
+            Ui.SetSetting(program, pair.Item1, pair.Item2)
+        Next
+        Ui.SetSetting(program, "SettingsSet", True)
+        If program = "TalnoDor" Then
+            Ui.SetSetting(program, "ServerName", "127.0.0.1")
+            Ui.SetSetting(program, "DatabaseName", Db)
+            Ui.SetSetting(program, "PosFontSize", 8)
+            Ui.SetSetting(program, "WSFontSize", 10)
+        Else
+            Ui.SetSetting(program, "OriginalConString", ConString)
+        End If
+    End Sub
+
+    ''' <summary>Runs the program's own OnStartup (with the given command line) and returns its result.</summary>
+    Public Shared Function RunStartup(program As String, ParamArray args As String()) As Object
+        Return Ui.Run(Function()
+                          Dim app = Application(program)
+                          app.GetType().GetProperty("InternalCommandLine", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(app, New ReadOnlyCollection(Of String)(args))
+                          Return Ui.CallPrivate(app, "OnStartup", New ApplicationServices.StartupEventArgs(New ReadOnlyCollection(Of String)(args)))
+                      End Function)
+    End Function
+
+    ''' <summary>The program's main form as its OnCreateMainForm makes it, shown.</summary>
+    Public Shared Function ShowMainForm(program As String) As Form
+        Return Ui.Run(Function()
+                          Dim app = Application(program)
+                          Ui.CallPrivate(app, "OnCreateMainForm")
+                          Dim main = CType(app.GetType().GetProperty("MainForm", BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(app), Form)
+                          main.Show()
+                          Return main
+                      End Function)
+    End Function
+
+    ''' <summary>TalnoDor from its start: the login (answered with user and password), then its main window.</summary>
+    Public Shared Function StartTalnoDor(Optional user As String = "admin", Optional password As String = "admin") As Form
+        PrepareSettings("TalnoDor")
+        Ui.OnForm("Choose_Database", Sub(f) LogIn(f, "UnTextBox", "PsWTextBox", user, password))
+        Ui.Answer("Connection to Database Succesfull!")
+        RunStartup("TalnoDor")
+        Return ShowMainForm("TalnoDor")
+    End Function
+
+    ''' <summary>CyvoBex from its start: the cashier's login, then the point of sale.</summary>
+    Public Shared Function StartCyvoBex(Optional user As String = "admin", Optional password As String = "admin") As Form
+        PrepareSettings("CyvoBex")
+        Ui.OnForm("VerifyUser", Sub(f) LogIn(f, "UnTextBox", "PsWTextBox", user, password))
+        RunStartup("CyvoBex")
+        Return ShowMainForm("CyvoBex")
+    End Function
+
+    Public Shared Sub LogIn(form As Form, userBox As String, passwordBox As String, user As String, password As String)
+        Ui.Find(Of TextBox)(form, userBox).Text = user
+        Ui.Find(Of TextBox)(form, passwordBox).Text = password
+        Ui.Click(form, "LoginButton")
+    End Sub
+
+    ''' <summary>The program's My.Application (it lives on the UI thread).</summary>
+    Private Shared Function Application(program As String) As Object
+        Dim asm = AppDomain.CurrentDomain.GetAssemblies().First(Function(a) a.GetName().Name = program)
+        Dim project = asm.GetType(program & ".My.MyProject")
+        Return project.GetProperty("Application", BindingFlags.Static Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(Nothing)
+    End Function
+End Class
