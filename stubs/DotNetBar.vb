@@ -217,6 +217,64 @@ Namespace DevComponents.DotNetBar
     ''' <summary>An Office 2007 styled form: a plain Windows Forms form.</summary>
     Public Class Office2007Form
         Inherits Form
+
+        Private PendingResult As DialogResult
+        Private PendingHide As Boolean
+        Private Posted As Boolean
+        Private WithEvents ResultTimer As New Timer With {.Interval = 1}
+
+        ''' <summary>
+        ''' As on Windows, a modal form ends with the result it holds only when the event being handled
+        ''' is over (a dialog that the handler opens does not end it), so a handler may set a result and
+        ''' take it back; Mono's own Form closes the moment a result is set.
+        ''' </summary>
+        Public Shadows Property DialogResult As DialogResult
+            Get
+                Return If(Posted, PendingResult, MyBase.DialogResult)
+            End Get
+            Set(value As DialogResult)
+                PendingResult = value
+                If Modal Then Post() Else MyBase.DialogResult = value
+            End Set
+        End Property
+
+        ''' <summary>Shows the form modally with no result yet, as on Windows (Mono keeps the last result).</summary>
+        Public Shadows Function ShowDialog() As DialogResult
+            MyBase.DialogResult = DialogResult.None
+            Return MyBase.ShowDialog()
+        End Function
+
+        ''' <summary>Hides the form; a modal one, when the event being handled is over, as it closes then.</summary>
+        Public Shadows Sub Hide()
+            If Not Modal Then MyBase.Hide() : Exit Sub
+            PendingHide = True
+            Post()
+        End Sub
+
+        Private Sub Post()
+            If Posted Then Exit Sub
+            Posted = True
+            BeginInvoke(New MethodInvoker(AddressOf Apply))
+        End Sub
+
+        Private Sub ResultTimer_Tick(sender As Object, e As EventArgs) Handles ResultTimer.Tick
+            Apply()
+        End Sub
+
+        ''' <summary>Applies the result and the hide once no handler of this form is running.</summary>
+        Private Sub Apply()
+            ' Still inside one of this form's handlers (a dialog it opened pumps the messages): wait.
+            If New StackTrace().GetFrames().Any(Function(f) f.GetMethod().DeclaringType Is Me.GetType() OrElse f.GetMethod().DeclaringType?.DeclaringType Is Me.GetType()) Then
+                ResultTimer.Start()
+                Exit Sub
+            End If
+            ResultTimer.Stop()
+            Posted = False
+            If PendingResult <> DialogResult.None Then MyBase.DialogResult = PendingResult
+            If PendingHide Then MyBase.Hide()
+            PendingResult = DialogResult.None
+            PendingHide = False
+        End Sub
     End Class
 
     ''' <summary>The form that hosts a RibbonControl: a plain Windows Forms form.</summary>

@@ -44,6 +44,7 @@ Public NotInheritable Class Ui
     Private Shared ReadOnly SeenList As New List(Of Prompt)()
     Private Shared ReadOnly LoopErrors As New List(Of Exception)()
     Private Shared ReadOnly Busy As New HashSet(Of Form)()      ' dialogs being answered right now (UI thread only)
+    Private Shared ReadOnly Answered As New Dictionary(Of Form, Date)()   ' when each dialog was last answered (UI thread only)
     Private Shared UiThread As Thread
     Private Shared Pump As Control
     Private Shared abandon As Boolean                           ' a Run timed out: close every modal form
@@ -131,8 +132,17 @@ Public NotInheritable Class Ui
             LoopErrors.Clear()   ' a previous test's leftovers must not fail this one
         End SyncLock
         Run(Sub()
+                Answered.Clear()
                 For Each f In Application.OpenForms.Cast(Of Form)().Reverse().ToList()
                     f.Dispose()
+                Next
+                ' Mono drops hidden forms from OpenForms: dispose the programs' default instances (My.Forms) too.
+                For Each asm In AppDomain.CurrentDomain.GetAssemblies().Where(Function(a) a.GetName().Name = "TalnoDor" OrElse a.GetName().Name = "CyvoBex")
+                    Dim forms = asm.GetType(asm.GetName().Name & ".My.MyProject")?.GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic)?.GetValue(Nothing)
+                    If forms Is Nothing Then Continue For
+                    For Each field In forms.GetType().GetFields(BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic).Where(Function(x) GetType(Form).IsAssignableFrom(x.FieldType))
+                        TryCast(field.GetValue(forms), Form)?.Dispose()
+                    Next
                 Next
             End Sub)
         SyncLock Gate
@@ -206,6 +216,8 @@ Public NotInheritable Class Ui
             If dialog Is Nothing Then Return
             If abandon Then
                 dialog.Dispose()
+            ElseIf Answered.ContainsKey(dialog) AndAlso Date.Now - Answered(dialog) < TimeSpan.FromMilliseconds(300) Then
+                Return   ' give a dialog that was just answered time to close before it counts as a new prompt
             ElseIf Busy.Add(dialog) Then
                 ' Answer after this Tick returns: the answer may open a nested modal loop, and Mono won't re-enter a busy timer.
                 Pump.BeginInvoke(New MethodInvoker(Sub() Respond(dialog)))
@@ -245,7 +257,8 @@ Public NotInheritable Class Ui
             Record(ex)
             dialog.Close()
         Finally
-            Busy.Remove(dialog)    ' a dialog still open after its answer counts as a new prompt on the next tick
+            Busy.Remove(dialog)    ' a dialog still open after its answer counts as a new prompt shortly after
+            Answered(dialog) = Date.Now
         End Try
     End Sub
 

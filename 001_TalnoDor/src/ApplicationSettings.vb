@@ -20,7 +20,7 @@ Public Class ApplicationSettings
             Table.Controls.Add(New Label With {.Text = Setting.Name, .AutoSize = True})
             Table.Controls.Add(Boxes(Setting.Name))
         Next
-        Dim SaveButton As New Button With {.Text = "Save"}
+        Dim SaveButton As New Button With {.Text = "Save", .Name = "SaveButton"}
         Dim CancelButtonX As New Button With {.Text = "Cancel", .DialogResult = DialogResult.Cancel}
         AddHandler SaveButton.Click, AddressOf SaveSettings
         Table.Controls.Add(SaveButton)

@@ -83,10 +83,12 @@ Public Class Choose_Database
                             Else
                                 MsgBox("Please Restart!", MsgBoxStyle.OkOnly, "Verifying ActivationCode")
                                 Application.Exit()
+                                Exit Sub
 
                             End If
                         Catch ex As Exception
                             Application.Exit()
+                            Exit Sub
                         End Try
                     End If
                 Loop
