@@ -71,6 +71,7 @@ Public Class NewClinicalDrug
             If Assign() = True Then
                 Try
                     Dim NewMsg As String
+                    Acom.CommandText = Queries.InsertPharmaInf(NewPharmInfCode, PharmaCologicalName, CBNameTextBox.Text, CGNameTextBox.Text, "", ChemicalConstituents, Pharmacology, Indications, Contraindications, "", "", PharmaDose, StaffUserName, Now)
                     ' GetNewPharmaCode closes the connection in its Finally, so it has to be
                     ' reopened here.
                     If Acon.State <> ConnectionState.Open Then Acon.Open()
