@@ -4,10 +4,16 @@ Imports TalnoDor
 
 ''' <summary>Issue 8: items, categories, generics, clinical entries, manufacturers, their search and deletion, from TalnoDor's main window.</summary>
 Public Class ItemsTests
+    Implements IDisposable
     Private Shared ReadOnly Rnd As New Random()
 
     Public Sub New()
         Ui.Reset()
+    End Sub
+
+    ' Leaves no used login form behind for the next test that starts TalnoDor (see Open).
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Ui.Run(Sub() Ui.MyForm(Of Choose_Database)().Dispose())
     End Sub
 
     ' Six capital letters no other test uses; codes made from it sort below the seed codes (PHI, GN, MN), so MAX() stays theirs.
