@@ -138,7 +138,6 @@ Public Module [Database]
     ''' </summary>
     Public Sub Backup(ByVal BackupPath As String)
 
-        Process.Start("C:\NucServ\bin\mysql\bin\mysqld.exe", "-u talnodor -p  --database=gdbase  -r ""C:\back.sql""")
         Dim Path As String = BackupPath
         Dim DateText As String = Now.ToShortDateString()
         ' Slashes are not allowed in file names; the short date follows the system culture, so
@@ -149,7 +148,7 @@ Public Module [Database]
 
         Dim port As String = "3306"
 
-        Dim db As String = "gdbase"
+        Dim db As String = My.Settings.DatabaseName
         Dim user As String = "talnodor"
         Dim password As String = ""
         Dim ConString As String = My.Settings.OriginalConString
@@ -185,6 +184,7 @@ Public Module [Database]
                 If Rd.GetString("Key") = "PRI" Then PKey = "primary key(" & Rd.GetString("Field") & ")"
                 output += "," & vbNewLine
             End While
+            If PKey = "" Then output = output.Remove(output.LastIndexOf(","), 1)
             output += PKey & vbNewLine & ");" + vbNewLine + vbNewLine
             Rd.Close()
             ' now we write all the data out in the form of insert statements
@@ -279,10 +279,16 @@ Public Module [Database]
     End Sub
 
     Public Sub Restore()
-        Dim myreader As String = My.Computer.FileSystem.ReadAllText("D:\myfile.TalnoDorBackup")
+        Dim myreader As String = My.Computer.FileSystem.ReadAllText(InputBox("Please Enter the Full Path of the Backup File to Restore", "Restore Database", "D:\myfile.TalnoDorBackup"))
 
 
         Acom.CommandText = myreader
+        Acom.Connection = Acon
+        If Acon.State <> ConnectionState.Open Then
+            Acon.Open()
+        End If
+        Acom.ExecuteNonQuery()
+        Acon.Close()
 
     End Sub
 

@@ -65,7 +65,7 @@ Public Class Transfer
                 Dim newStoreQty, newDepartment1Qty As Double
                 newStoreQty = StoreQty - NumberComboBox.SelectedItem
                 newDepartment1Qty = Department1Qty + NumberComboBox.SelectedItem
-                Acom.CommandText = queries.UpdateAllStock(NameComboBox.Text, newDepartment1Qty, StaffUserName, Now, "Transfer", newStoreQty)
+                Acom.CommandText = queries.UpdateAllStock(NameComboBox.SelectedValue, newDepartment1Qty, StaffUserName, Now, "Transfer", newStoreQty)
                 If Acon.State <> ConnectionState.Open Then Acon.Open()
                 Acom.ExecuteNonQuery()
                 TransferDataGridViewX1.Rows.Add(NameComboBox.Text, StoreQty, Department1Qty, newStoreQty, newDepartment1Qty)

@@ -51,11 +51,11 @@ Public Class VerifyMail
 
         ' Slot order must match the provider list order (Gmail, Yahoo, Hotmail), because the
         ' selected index picks the server and port.
-        SMTPName(0) = "smtp@gmail.com"
+        SMTPName(0) = "smtp.gmail.com"
         SMTPPort(0) = 587
-        SMTPName(1) = "smtp@yahoo.com"
+        SMTPName(1) = "smtp.yahoo.com"
         SMTPPort(1) = 587
-        SMTPName(2) = "smtp@hotmail.com"
+        SMTPName(2) = "smtp.hotmail.com"
         SMTPPort(2) = 587
     End Sub
     Private Sub VerifyButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VerifyButton.Click
