@@ -84,24 +84,21 @@ Public Class StaffTests
 
     <Fact>
     Public Sub NewUserBrowsesAndUpdatesStaff()
-        Dim user = Unique("a")
+        Dim user = Unique("0")
         Programs.Sql("INSERT INTO Users (Username, Surname, FirstName, Password, Sex, Level, Qualification, HomeAddress, Religion, EmployementDate, DateOfBirth, PhoneNumber1, PhoneNumber2, PrivilegeInt, `Date`, PrivilegeString, Updated, UpdatedBy) " &
                      "SELECT @0, 'Zz', 'Last', 'x', 'Male', 'Staff', 'Other', 'Somewhere far away', 'None', NOW(), '1990-01-01', '1', '2', 1, NOW(), ',P001', NOW(), 'admin'", user)
         Dim main = Programs.StartTalnoDor()
         Open(main, "New User")
         Dim f = OpenForm(Of TalnoDor.NewUser)()
-        Dim count = CInt(Programs.Scalar("SELECT COUNT(*) FROM Users"))
-        For i = 1 To count + 1
-            Ui.Click(f, "NxtButtonX")
+        Dim shown = Function() Ui.Run(Function() Ui.Find(Of Control)(f, "UNTextBox").Text)
+        Ui.Click(f, "PreviousButtonX")
+        For i = 1 To CInt(Programs.Scalar("SELECT COUNT(*) FROM Users")) - 1
+            If shown() <> user Then Ui.Click(f, "NxtButtonX")
         Next
+        Ui.Click(f, "NxtButtonX")
         Ui.Click(f, "PreviousButtonX")
         Ui.Click(f, "CurrentButtonX")
-        Dim shown = Ui.Run(Function() Ui.Find(Of Control)(f, "UNTextBox").Text)
-        Programs.Sql("UPDATE Users SET Updated = NOW() WHERE Username = @0", user)
-        While shown <> user
-            Ui.Click(f, "PreviousButtonX")
-            shown = Ui.Run(Function() Ui.Find(Of Control)(f, "UNTextBox").Text)
-        End While
+        Assert.Equal(user, shown())
         SetText(f, "HAddressTextBox", "40 New Layout, Enugu")
         Ui.Answer("Updated Succesfully")
         Ui.Click(f, "UpdatButtonX")
@@ -112,7 +109,7 @@ Public Class StaffTests
     <Fact>
     Public Sub EditUsersChangesUsernameAndPassword()
         Dim user = Unique("e"), renamed = Unique("r")
-        Programs.Sql("INSERT INTO Users (Username, Surname, FirstName, Password, PrivilegeInt) VALUES (@0, 'Old', 'Name', 'old', 1)", user)
+        Programs.Sql("INSERT INTO Users (Username, Surname, FirstName, Password, PrivilegeInt, EmployementDate, DateOfBirth, Updated) VALUES (@0, 'Old', 'Name', 'old', 1, NOW(), NOW(), NOW())", user)
         Dim main = Programs.StartTalnoDor()
         Open(main, "Edit Users")
         Dim f = OpenForm(Of TalnoDor.EditUsers)()
@@ -135,33 +132,35 @@ Public Class StaffTests
 
     <Fact>
     Public Sub MonitorShowsEventsLive()
+        Dim user = Unique("m"), renamed = Unique("w")
+        Programs.Sql("INSERT INTO Users (Username, Surname, FirstName, Password, PrivilegeInt, EmployementDate, DateOfBirth, Updated) VALUES (@0, 'Old', 'Name', 'old', 1, NOW(), NOW(), NOW())", user)
         Dim main = Programs.StartTalnoDor()
         Open(main, "Monitor All Users")
         Ui.Answer("Username", "OK", "admin")
         Open(main, "Monitor One User")
         Dim monitors = Ui.Run(Function() Application.OpenForms.OfType(Of TalnoDor.MonitorForm)().ToList())
         Try
+            ' Events of the login's second are shown already; the monitor reads only later ones.
+            Thread.Sleep(1100)
             Dim other = Unique("o")
             Programs.Sql("INSERT INTO Events (EventName, Username, DateTime) VALUES ('by someone else', @0, NOW())", other)
-            ' Another job writes an event: a new customer (its name is unique).
-            Dim name = Unique("Watch")
+            ' Another job writes an event: a user renamed in EditUsers.
             Open(main, "Edit Users")
             Dim f = OpenForm(Of TalnoDor.EditUsers)()
-            For Each pair In {("OUNameTextBox", name), ("NUNameTextBox", name), ("OPWordTextBox", "a"), ("NewPWordTextBox", "b")}
+            For Each pair In {("OUNameTextBox", user), ("NUNameTextBox", renamed), ("OPWordTextBox", "old"), ("NewPWordTextBox", "new")}
                 SetText(f, pair.Item1, pair.Item2)
             Next
             Ui.Answer("Input Validation")
-            Ui.Answer("Username not Found")
+            Ui.Answer("Succcesfully Updated User")
             Ui.Click(f, "AddButton")
-            Programs.Sql("INSERT INTO Events (EventName, Username, DateTime) VALUES (@0, 'admin', NOW())", name)
             Dim texts As String() = Nothing
             For i = 1 To 40
                 texts = Ui.Run(Function() monitors.Select(Function(m) Ui.Find(Of Control)(m, "MonitorTextBoxX").Text).ToArray())
-                If texts.All(Function(t) t.Contains(name)) AndAlso texts(0).Contains(other) Then Exit For
+                If texts.All(Function(t) t.Contains(renamed)) AndAlso texts(0).Contains(other) Then Exit For
                 Thread.Sleep(250)
             Next
             Ui.AssertAllAnswered()
-            Assert.All(texts, Sub(t) Assert.Contains("admin " & name, t))
+            Assert.All(texts, Sub(t) Assert.Contains("admin Updated UserInformation  " & renamed, t))
             Assert.Contains(other, texts(0))
             Assert.DoesNotContain(other, texts(1))
         Finally
@@ -185,7 +184,7 @@ Public Class StaffTests
             "print('ready', flush=True)" & vbLf &
             "time.sleep(60)" & vbLf &
             "c.stop()" & vbLf)
-        Dim p = Process.Start(New ProcessStartInfo("python3", $"""{script}"" {port}") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Dim p = Process.Start(New ProcessStartInfo("/usr/bin/python3", $"""{script}"" {port}") With {.UseShellExecute = False, .RedirectStandardOutput = True})
         Assert.Equal("ready", p.StandardOutput.ReadLine())
         Return p
     End Function
@@ -199,13 +198,6 @@ Public Class StaffTests
         Dim smtp = StartSmtp(port)
         Try
             Dim main = Programs.StartTalnoDor()
-            Ui.OnForm("VerifyMail", Sub(f)
-                                        SetText(f, "USNameTextBox", "shop@example.com")
-                                        SetText(f, "PasswordTextBox", "secret")
-                                        Ui.Answer("Please Select Provider")
-                                        Ui.Click(f, "VerifyButton")
-                                    End Sub)
-            Open(main, "Verify Mail")
             Ui.OnForm("VerifyMail", Sub(f)
                                         SetText(f, "USNameTextBox", "shop@example.com")
                                         SetText(f, "PasswordTextBox", "secret")

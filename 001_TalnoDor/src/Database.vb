@@ -217,6 +217,7 @@ Public Module [Database]
                                 ' Assigning Rd(f) to a String converts the value; types that
                                 ' cannot convert fall into the catch.
                                 fieldvalues(f) = Rd(f)
+                                If TypeOf Rd(f) Is MySqlDateTime Then fieldvalues(f) = Rd(f).Year & "-" & Rd(f).Month & "-" & Rd(f).Day & " " & Rd(f).Hour & ":" & Rd(f).Minute & ":" & Rd(f).Second
                             Catch e As InvalidCastException
                                 Dim type As String = Rd.GetDataTypeName(f)
                                 If type = "VARCHAR" Then
