@@ -373,8 +373,8 @@ VALUES ('VN0001', 'No Vendor Set', 'No Location Set', '0', 'admin', NOW());
 -- ---------------------------------------------------------------------------------------
 -- The program's account: no password, from this machine only (TCP to 127.0.0.1 or
 -- localhost, or the socket).
-CREATE OR REPLACE USER 'talnodor'@'localhost' IDENTIFIED BY '';
-CREATE OR REPLACE USER 'talnodor'@'127.0.0.1' IDENTIFIED BY '';
+CREATE USER IF NOT EXISTS 'talnodor'@'localhost' IDENTIFIED BY '';
+CREATE USER IF NOT EXISTS 'talnodor'@'127.0.0.1' IDENTIFIED BY '';
 GRANT ALL PRIVILEGES ON dbase.* TO 'talnodor'@'localhost';
 GRANT ALL PRIVILEGES ON dbase.* TO 'talnodor'@'127.0.0.1';
 FLUSH PRIVILEGES;

@@ -34,6 +34,13 @@ Namespace DevComponents.DotNetBar
             End Get
         End Property
 
+        ''' <summary>The item of that Name (as DotNetBar's SubItems("name")), Nothing when none is.</summary>
+        Default Public Overloads ReadOnly Property Item(name As String) As BaseItem
+            Get
+                Return Me.FirstOrDefault(Function(it) it IsNot Nothing AndAlso it.Name = name)
+            End Get
+        End Property
+
         Public Sub AddRange(items As BaseItem())
             _adding = True
             Try

@@ -8,6 +8,16 @@ Public Class CheckItemInfo
     Dim CbxItems As New DataTable
     Private queries As New Sqltexts
 
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    ''' <summary>For a program that keeps the connection string in its own settings: CyvoBex's item search.</summary>
+    Public Sub New(ByVal ConString As String)
+        Me.New()
+        Acon.ConnectionString = ConString
+    End Sub
+
     Private Sub Check_If_Available_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ADA = New MySqlDataAdapter(queries.GetItems, Acon)
         ADA.Fill(CbxItems)

@@ -38,7 +38,7 @@ Partial Public Class POS
     Dim Sold As New DataTable
     Dim Discount As Double = 0
     Dim PrintSales As New Printing.PrintDocument
-    Dim Check As New CheckItemInfo
+    Dim Check As New CheckItemInfo(My.Settings.OriginalConString)
     Dim Searhed As Integer = 0
 
     Public Sub New()
