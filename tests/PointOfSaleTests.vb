@@ -221,21 +221,29 @@ Public Class PointOfSaleTests
         Ui.AssertAllAnswered()
     End Sub
 
+    ' Mono's print dialog keeps its first answer into the next ShowDialog (see New), so each report has its own test.
     <Fact>
-    Public Sub PrintsTodaysSalesAndTheCustomerPurchases()
+    Public Sub PrintsTodaysSales()
+        Dim pos = PosWithCart(False, NewItem(20, 10))
+        Sell(pos)
+        Dim before = Pdfs()
+        Ui.OnForm("DialogForm", Sub(form) form.DialogResult = DialogResult.OK)
+        Press(pos, "PrntSalesButtonX")
+        Ui.AssertAllAnswered()
+        AssertPrinted(before)
+    End Sub
+
+    <Fact>
+    Public Sub PrintsTheCustomerPurchases()
         Dim pos = PosWithCart(False, NewItem(20, 10))
         Sell(pos)
         ClickMenu(pos, "OldSalesToolStripMenuItem")
         Dim before = Pdfs()
-        Ui.OnForm("DialogForm", Sub(form) form.DialogResult = DialogResult.OK)
-        Press(pos, "PrntSalesButtonX")
-        AssertPrinted(before)
-        before = Pdfs()
         Ui.Answer("Full name of the Report", "OK", "Customer Purchases")
         Ui.OnForm("DialogForm", Sub(form) form.DialogResult = DialogResult.OK)
         Press(pos, "PntCPurButtonX")
-        AssertPrinted(before)
         Ui.AssertAllAnswered()
+        AssertPrinted(before)
     End Sub
 
     <Fact>

@@ -792,6 +792,7 @@ Partial Class PointOfSale
         '
         'SoldDataGridView
         '
+        Me.SoldDataGridView.AllowUserToAddRows = False
         Me.SoldDataGridView.AllowUserToOrderColumns = True
         Me.SoldDataGridView.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
         Me.SoldDataGridView.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(194, Byte), Integer), CType(CType(217, Byte), Integer), CType(CType(247, Byte), Integer))
