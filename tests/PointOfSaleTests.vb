@@ -3,10 +3,24 @@ Imports DevComponents.DotNetBar
 
 ''' <summary>TalnoDor's Point of Sale from its start (log in, main window, Point of Sale): issue 6.</summary>
 Public Class PointOfSaleTests
+    Implements IDisposable
+
     Public Sub New()
         Ui.Reset()
-        ' Mono keeps a hidden dialog's DialogResult (OK after a login) into its next ShowDialog, where the
-        ' harness, waiting for None, would never see it: start each test with fresh login forms.
+        FreshLogins()
+    End Sub
+
+    ''' <summary>Also after each test, so that tests of other classes that run next get fresh ones too.</summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Try
+            FreshLogins()
+        Catch ex As TimeoutException
+        End Try
+    End Sub
+
+    ' Mono keeps a hidden dialog's DialogResult (OK after a login) into its next ShowDialog, where the
+    ' harness, waiting for None, would never see it: each test gets fresh login forms.
+    Private Shared Sub FreshLogins()
         Ui.Run(Sub()
                    Ui.MyForm(Of TalnoDor.Choose_Database)().Dispose()
                    Ui.MyForm(Of TalnoDor.VerifyUser)().Dispose()
