@@ -25,15 +25,14 @@ Public Class ExToExcel
                 xlsheet = xlwholk.Sheets("sheet1")
                 PBar.Visible = True
 
-                ' The last grid row is never written, so a grid of 5 rows fills 4 data rows.
-                Dim iCount As Integer = DGView.RowCount - 2
+                Dim iCount As Integer = DGView.RowCount - 1
                 PBar.Maximum = iCount
                 For i = 0 To DGView.ColumnCount - 1
                     xlsheet.Cells(1, i + 1) = DGView.Columns(i).HeaderText
                 Next
 
                 ' Sheet row 1 holds the headers, so grid row dr goes to sheet row dr + 2.
-                For r = 1 To DGView.RowCount - 1
+                For r = 1 To DGView.RowCount
                     For c = 0 To DGView.ColumnCount - 1
                         ' A cell whose Value is Nothing throws here and ends the export through
                         ' the Catch below.

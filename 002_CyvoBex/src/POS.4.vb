@@ -444,16 +444,34 @@ Partial Public Class POS
     End Sub
 
 
-    Private Sub OldSalesToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles OldSalesToolStripMenuItem.Click
-
+    ''' <summary>Shows the customer purchases of one day in the summary grid.</summary>
+    Private Sub ShowCustPurchases(ByVal PDate As Date)
+        Try
+            Dim CPur As New DataTable
+            ADA = New MySqlDataAdapter(Queries.GetCustPurchases(PDate), Acon)
+            ADA.Fill(CPur)
+            CSalesSummaryDataGridView.DataSource = CPur
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            StatusLabel.Text = ex.ToString
+        End Try
     End Sub
-    Private Sub TodayToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TodayToolStripMenuItem.Click
 
+    ' This item's text is "Today".
+    Private Sub OldSalesToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles OldSalesToolStripMenuItem.Click
+        ShowCustPurchases(Date.Today)
+    End Sub
+    ' This item's text is "Yesterday".
+    Private Sub TodayToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TodayToolStripMenuItem.Click
+        ShowCustPurchases(Date.Today.AddDays(-1))
     End Sub
 
     Private Sub SelectDateToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SelectDateToolStripMenuItem.Click
-
-
+        Try
+            ShowCustPurchases(CDate(InputBox("Please Enter the Date using the Format Below" & vbNewLine & "MM/DD/YYYY as in 1/1/2011")))
+        Catch ex As InvalidCastException
+            MsgBox("You Entered an Invalid Date")
+        End Try
     End Sub
 
 

@@ -201,13 +201,13 @@ Partial Public Class POS
             End If
         End If
     End Sub
-    Private Sub ExportButtonX_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ExportButtonX_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExportButtonX.Click
         Dim Export As ExToExcel
         Export = New ExToExcel(SoldDataGridViewX, "Daily Sales Record Spreadsheet", ToolStripProgressBar)
         Export.Export()
     End Sub
 
-    Private Sub PrintButtonX_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PrintButtonX_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintButtonX.Click
         Try
 
             Dim RxPrint As New PaperSize
@@ -260,7 +260,7 @@ Partial Public Class POS
 
             PrintDialog1.ShowDialog()
             Dim CustomPaper As New PaperSize("POS", 827, 1169)
-            Dim PTobePrinted As New PrintMe(RxPrint, PInvoice, PHead, PDescrip, Summary, PrintDialog1.PrinterSettings.PrinterName, printFont(PFontSize, FontStyle.Regular, 5, My.Settings.WSFontName), My.Resources.teadof, SoldDataGridViewX)
+            Dim PTobePrinted As New PrintMe(RxPrint, PInvoice, PHead, PDescrip, Summary, PrintDialog1.PrinterSettings.PrinterName, printFont(PFontSize, FontStyle.Regular, 5, My.Settings.WSFontName), My.Resources.teadof, CSalesSummaryDataGridView)
             PTobePrinted.Print()
         Catch Ex As Exception
             MsgBox(Ex.Message)
@@ -312,6 +312,11 @@ Partial Public Class POS
         Else
             MsgBox("Sorry You Do not have Sufficient Priviledge to perform This Operaton" & vbCr & "Please See TalnoDor Administrator", MsgBoxStyle.Exclamation, "TalnoDor Task Restrictions")
         End If
+    End Sub
+
+    Private Sub ResetStockButtonItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResetStockButtonItem.Click
+        ResetStockQuantity.ShowDialog()
+        LoadItems()
     End Sub
 
     Private Sub Price1TextBox_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Price1TextBox.DoubleClick

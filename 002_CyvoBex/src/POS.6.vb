@@ -33,7 +33,7 @@ Partial Public Class POS
 
     End Sub
 
-    Private Sub ButtonItem7_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ButtonItem7_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonItem13.Click
         Close()
     End Sub
 

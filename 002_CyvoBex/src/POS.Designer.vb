@@ -1,6 +1,8 @@
 Partial Class POS
     Inherits DevComponents.DotNetBar.Office2007RibbonForm
 
+    Friend WithEvents ResetStockButtonItem As DevComponents.DotNetBar.ButtonItem
+
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
@@ -43,6 +45,7 @@ Partial Class POS
         Me.RibbonPanel1 = New DevComponents.DotNetBar.RibbonPanel()
         Me.RibbonBar1 = New DevComponents.DotNetBar.RibbonBar()
         Me.ResetButtonItem = New DevComponents.DotNetBar.ButtonItem()
+        Me.ResetStockButtonItem = New DevComponents.DotNetBar.ButtonItem()
         Me.SettingsButtonItem = New DevComponents.DotNetBar.ButtonItem()
         Me.CustomerRibbonBar = New DevComponents.DotNetBar.RibbonBar()
         Me.ItemContainer5 = New DevComponents.DotNetBar.ItemContainer()
@@ -579,7 +582,7 @@ Partial Class POS
         Me.RibbonBar1.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
         Me.RibbonBar1.ContainerControlProcessDialogKey = True
         Me.RibbonBar1.Dock = System.Windows.Forms.DockStyle.Left
-        Me.RibbonBar1.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.ResetButtonItem, Me.SettingsButtonItem})
+        Me.RibbonBar1.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.ResetButtonItem, Me.ResetStockButtonItem, Me.SettingsButtonItem})
         Me.RibbonBar1.Location = New System.Drawing.Point(739, 0)
         Me.RibbonBar1.Name = "RibbonBar1"
         Me.RibbonBar1.Size = New System.Drawing.Size(179, 93)
@@ -599,6 +602,13 @@ Partial Class POS
         Me.ResetButtonItem.Name = "ResetButtonItem"
         Me.ResetButtonItem.SubItemsExpandWidth = 14
         Me.ResetButtonItem.Text = "Reset-POS"
+        '
+        'ResetStockButtonItem
+        '
+        Me.ResetStockButtonItem.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
+        Me.ResetStockButtonItem.Name = "ResetStockButtonItem"
+        Me.ResetStockButtonItem.SubItemsExpandWidth = 14
+        Me.ResetStockButtonItem.Text = "Reset-Stock"
         '
         'SettingsButtonItem
         '
@@ -1300,6 +1310,7 @@ Partial Class POS
         DataGridViewCellStyle1.SelectionForeColor = System.Drawing.SystemColors.HighlightText
         DataGridViewCellStyle1.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
         Me.CSalesSummaryDataGridView.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle1
+        Me.CSalesSummaryDataGridView.ContextMenuStrip = Me.ContextMenuStrip1
         Me.CSalesSummaryDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         DataGridViewCellStyle2.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         DataGridViewCellStyle2.BackColor = System.Drawing.SystemColors.Window
