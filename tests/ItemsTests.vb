@@ -57,10 +57,8 @@ Public Class ItemsTests
     Private Shared Function NewItem(tag As String, Optional generic As String = "GN00001") As String
         Dim code = "IT" & tag
         NewCategory("C" & tag)
-        Programs.Sql("INSERT INTO Items (ItemCode, ItemName, CategoryCode, GenericCode, ManufacturerCode, UpdatedBy, UpDated) VALUES (@0, @1, @2, @3, 'MN0001', 'admin', NOW())", code, "Item " & tag, "C" & tag, generic)
-        Programs.Sql("INSERT INTO Prices (ItemCode, RetailPrice, CostPrice, WholesalePrice, UpdatedBy, UpDated) VALUES (@0, 100, 70, 90, 'admin', NOW())", code)
-        Programs.Sql("INSERT INTO CurrentStock (ItemCode, StockQty, StockLimit, HowUpdated, UpdatedBy, UpDated) VALUES (@0, 50, 5, 'Starting Stock Amount', 'admin', NOW())", code)
-        Programs.Sql("INSERT INTO IndustryInf (ItemCode, BatchNumber, NafdacNumber, ManufactureDate, ExpiryDate, Storage, Warning, UpdatedBy, UpDated) VALUES (@0, 'B1', 'N1', CURDATE() - INTERVAL 30 DAY, CURDATE() + INTERVAL 700 DAY, 'Cool', 'Kids', 'admin', NOW())", code)
+        Programs.NewItem(code, "Item " & tag, "C" & tag, 100, 70, 90, 50)
+        If generic <> "GN00001" Then Programs.Sql("UPDATE Items SET GenericCode = @1 WHERE ItemCode = @0", code, generic)
         Return code
     End Function
 

@@ -28,9 +28,7 @@ Public Class PosSellTests
     ''' <summary>A new item on sale at Price with Qty in stock; returns its code. Names are unique per call.</summary>
     Private Shared Function NewItem(price As Double, qty As Double, Optional name As String = Nothing) As String
         Dim code = "PS" & Guid.NewGuid().ToString("N").Substring(0, 12)
-        Programs.Sql("INSERT INTO Items (ItemCode, ItemName, CategoryCode, GenericCode, ManufacturerCode, UpdatedBy, UpDated) VALUES (@0, @1, 'CT01', 'GN00001', 'MN0001', 'admin', NOW())", code, If(name, "Item " & code))
-        Programs.Sql("INSERT INTO Prices (ItemCode, RetailPrice, CostPrice, WholesalePrice) VALUES (@0, @1, @2, @3)", code, price, price / 2, price * 0.8)
-        Programs.Sql("INSERT INTO CurrentStock (ItemCode, StockQty, StockLimit) VALUES (@0, @1, 1)", code, qty)
+        Programs.NewItem(code, If(name, "Item " & code), "CT01", price, price / 2, price * 0.8, qty)
         Return code
     End Function
 

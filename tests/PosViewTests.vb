@@ -12,9 +12,7 @@ Public Class PosViewTests
     ''' <summary>Writes one sale by admin: an item with price and stock, its DailySales row and the CustPurchases row.</summary>
     Private Shared Function Sale(customer As String, sold As Date, total As Double, cost As Double, items As Integer, Optional debit As Double = 0, Optional credit As Double = 0) As String
         Dim code = "PV" & Guid.NewGuid().ToString("N").Substring(0, 10)
-        Programs.Sql("INSERT INTO Items (ItemCode, ItemName, CategoryCode) VALUES (@0, @1, 'PVC')", code, "Item " & code)
-        Programs.Sql("INSERT INTO Prices (ItemCode, RetailPrice, CostPrice, WholesalePrice) VALUES (@0, 50, 30, 45)", code)
-        Programs.Sql("INSERT INTO CurrentStock (ItemCode, StockQty) VALUES (@0, 100)", code)
+        Programs.NewItem(code, "Item " & code, "PVC", 50, 30, 45, 100)
         Programs.Sql("INSERT INTO DailySales (DayOfYear, SaleCode, ItemCode, Cost, Price, NumberSold, TotalCost, StaffName, `Date`) VALUES (@0, @1, @2, @3, @4, @5, @6, 'admin', @7)",
                      sold.DayOfYear, code, code, cost, total / items, items, total, sold)
         Programs.Sql("INSERT INTO CustPurchases (CustomerName, NoOfItemSold, SaleCode, SaleType, DateSold, TotalCost, TotalPaid, Credit, Debit) VALUES (@0, @1, @2, 'Retail', @3, @4, @4, @5, @6)",
@@ -48,7 +46,7 @@ Public Class PosViewTests
 
     ' ---- jobs ----
 
-    <Fact(Skip:="Hangs the UI thread of the next test when run in sequence (see the posviews report)")>
+    <Fact>
     Public Sub CustomerSalesShowTodaysYesterdaysAndAnotherDaysPurchases()
         Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
         Sale("Today " & tag, Now, 120, 80, 3)
@@ -82,7 +80,7 @@ Public Class PosViewTests
         Assert.Equal("NGN 25", Label(pos, "CSumLabelX"))
     End Sub
 
-    <Fact(Skip:="Hangs the UI thread of the next test when run in sequence (see the posviews report)")>
+    <Fact>
     Public Sub DoubleClickingAPurchaseShowsItsItemsAndBack()
         Dim code = Sale("Cust " & Guid.NewGuid().ToString("N").Substring(0, 6), Now, 150, 90, 3)
         Dim pos = Programs.StartCyvoBex()
@@ -105,7 +103,7 @@ Public Class PosViewTests
         Assert.Contains(code, Column(pos, "CSalesSummaryDataGridView", "SaleCode"))
     End Sub
 
-    <Fact(Skip:="Hangs the UI thread of the next test when run in sequence (see the posviews report)")>
+    <Fact>
     Public Sub SummaryGridContextMenuViewsPurchasesByDateAndTheirItems()
         Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
         Dim code = Sale("Today " & tag, Now, 40, 20, 1)
@@ -139,7 +137,7 @@ Public Class PosViewTests
         Assert.Equal({"Item " & code}, Column(pos, "CSalesSummaryDataGridView", "ItemName"))
     End Sub
 
-    <Fact(Skip:="Hangs the UI thread of the next test when run in sequence (see the posviews report)")>
+    <Fact>
     Public Sub ItemsSoldShowTodaysYesterdaysAndAnotherDaysSales()
         Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
         Dim today = Sale("T " & tag, Now, 60, 30, 2)
@@ -169,7 +167,7 @@ Public Class PosViewTests
         Assert.Equal(FormatCurrency(400 - 400 * vat) & vbCrLf & FormatNumber(40) & "%", Label(pos, "NetProfitLabelX"))
     End Sub
 
-    <Fact(Skip:="Hangs the UI thread of the next test when run in sequence (see the posviews report)")>
+    <Fact>
     Public Sub ExportsCustomerPurchasesAndItemsSoldToExcel()
         Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
         Dim code = Sale("Export " & tag, Now, 90, 60, 3)
@@ -181,7 +179,7 @@ Public Class PosViewTests
             Use(pos, job.Item1)
             Use(pos, job.Item2)
             Ui.Answer("Please Type In what to save the File", "OK", name)
-            Ui.Answer("You can find the file at this path")
+            Ui.Answer("")   ' "You can find the file at this path", or the error of opening it where no program opens .xls files
             Ui.Click(pos, job.Item3)
             Ui.AssertAllAnswered()
             Dim lines = IO.File.ReadAllLines(file)
@@ -192,7 +190,7 @@ Public Class PosViewTests
         Next
     End Sub
 
-    <Fact(Skip:="Hangs the UI thread of the next test when run in sequence (see the posviews report)")>
+    <Fact>
     Public Sub PrintsTheCustomerPurchasesAndItemsSoldReports()
         Sale("Print " & Guid.NewGuid().ToString("N").Substring(0, 6), Now, 90, 60, 3)
         Dim pos = Programs.StartCyvoBex()
@@ -202,7 +200,7 @@ Public Class PosViewTests
             Use(pos, job.Item1)
             Use(pos, job.Item2)
             Ui.Answer("Please Enter the Full name of the Report", "OK", "Report " & job.Item3)
-            Ui.OnForm("PrintDialog", Sub(f) f.DialogResult = DialogResult.OK)
+            Ui.OnForm("DialogForm", Sub(f) f.DialogResult = DialogResult.OK)
             Ui.Click(pos, job.Item3)
             Ui.AssertAllAnswered()
             Dim waited = Stopwatch.StartNew()
@@ -213,7 +211,7 @@ Public Class PosViewTests
         Next
     End Sub
 
-    <Fact(Skip:="Hangs the UI thread of the next test when run in sequence (see the posviews report)")>
+    <Fact>
     Public Sub ResetsAnItemsPrice()
         Dim code = Sale("Price " & Guid.NewGuid().ToString("N").Substring(0, 6), Now, 50, 30, 1)
         Dim pos = Programs.StartCyvoBex()
@@ -235,7 +233,7 @@ Public Class PosViewTests
         Assert.Equal(1L, CLng(Programs.Scalar("SELECT COUNT(*) FROM Events WHERE EventName LIKE @0", "Reset ItemPrice of ItemCode" & code & " %--50 to 65")))
     End Sub
 
-    <Fact(Skip:="Hangs the UI thread of the next test when run in sequence (see the posviews report)")>
+    <Fact>
     Public Sub ResetsAnItemsStockQuantity()
         Dim code = Sale("Stock " & Guid.NewGuid().ToString("N").Substring(0, 6), Now, 50, 30, 1)
         Dim pos = Programs.StartCyvoBex()
@@ -256,7 +254,7 @@ Public Class PosViewTests
         Assert.Equal(1L, CLng(Programs.Scalar("SELECT COUNT(*) FROM Events WHERE EventName LIKE @0", "%ItemCode" & code & " %")))
     End Sub
 
-    <Fact(Skip:="Hangs the UI thread of the next test when run in sequence (see the posviews report)")>
+    <Fact>
     Public Sub ResetsThePosIndexToOneOrToANumberTyped()
         Dim before = Programs.Scalar("SELECT ConstantValue FROM Variables WHERE ConstantName = 'NxtPOSNo'")
         Try
@@ -274,7 +272,7 @@ Public Class PosViewTests
         End Try
     End Sub
 
-    <Fact(Skip:="Hangs the UI thread of the next test when run in sequence (see the posviews report)")>
+    <Fact>
     Public Sub OptionsAndSettingsOpenTheSettingsAndCloseEndsThePointOfSale()
         Dim pos = Programs.StartCyvoBex()
         Ui.OnForm("ApplicationSettings", Sub(f) f.DialogResult = DialogResult.Cancel)
@@ -286,7 +284,7 @@ Public Class PosViewTests
         Assert.True(Ui.Run(Function() pos.IsDisposed OrElse Not pos.Visible))
     End Sub
 
-    <Fact(Skip:="Hangs the UI thread of the next test when run in sequence (see the posviews report)")>
+    <Fact>
     Public Sub AUserWithoutThePrivilegeIsRefused()
         Dim user = "pv" & Guid.NewGuid().ToString("N").Substring(0, 8)
         Programs.Sql("INSERT INTO Users (Username, Surname, FirstName, Password, PrivilegeInt, PrivilegeString) VALUES (@0, 'Low', 'Cashier', 'pw', 2, ',P001')", user)

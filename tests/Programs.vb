@@ -34,6 +34,17 @@ Public NotInheritable Class Programs
         End Using
     End Function
 
+    ''' <summary>
+    ''' An item with every row Add_New_Item writes for it (Items, Prices, CurrentStock, IndustryInf), so that
+    ''' EditExistingItem, which opens on the first item, can read any of them.
+    ''' </summary>
+    Public Shared Sub NewItem(code As String, name As String, category As String, retail As Double, cost As Double, wholesale As Double, qty As Double, Optional store As Double = 0, Optional department As Double = 0, Optional batch As String = "B1")
+        Sql("INSERT INTO Items (ItemCode, ItemName, CategoryCode, GenericCode, ManufacturerCode, UpdatedBy, UpDated) VALUES (@0, @1, @2, 'GN00001', 'MN0001', 'admin', NOW())", code, name, category)
+        Sql("INSERT INTO Prices (ItemCode, RetailPrice, CostPrice, WholesalePrice, UpdatedBy, UpDated) VALUES (@0, @1, @2, @3, 'admin', NOW())", code, retail, cost, wholesale)
+        Sql("INSERT INTO CurrentStock (ItemCode, StockQty, StockLimit, Store, Department1, HowUpdated, UpdatedBy, UpDated) VALUES (@0, @1, 1, @2, @3, 'Starting Stock Amount', 'admin', NOW())", code, qty, store, department)
+        Sql("INSERT INTO IndustryInf (ItemCode, BatchNumber, NafdacNumber, ManufactureDate, ExpiryDate, Storage, Warning, UpdatedBy, UpDated) VALUES (@0, @1, 'N1', CURDATE(), CURDATE() + INTERVAL 700 DAY, 'Cool', 'None', 'admin', NOW())", code, batch)
+    End Sub
+
     ''' <summary>Settings both programs share in the tests: this machine's database, the PDF printer, a documents folder.</summary>
     Public Shared Sub PrepareSettings(program As String)
         IO.Directory.CreateDirectory(Documents)

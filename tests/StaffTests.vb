@@ -36,10 +36,7 @@ Public Class StaffTests
     ' An item with its price, stock and industry rows, as Add_New_Item leaves them.
     Private Shared Function NewItem(Optional category As String = "CT0001", Optional store As Double = 0) As String
         Dim code = Unique("T")
-        Programs.Sql("INSERT INTO Items (ItemCode, ItemName, CategoryCode, GenericCode, ManufacturerCode, UpdatedBy, UpDated) VALUES (@0, @1, @2, 'GN00001', 'MN0001', 'admin', NOW())", code, "Item " & code, category)
-        Programs.Sql("INSERT INTO Prices (ItemCode, RetailPrice, CostPrice, WholesalePrice) VALUES (@0, 5, 3, 4)", code)
-        Programs.Sql("INSERT INTO CurrentStock (ItemCode, StockQty, Store, Department1) VALUES (@0, 5, @1, 2)", code, store)
-        Programs.Sql("INSERT INTO IndustryInf (ItemCode, BatchNumber) VALUES (@0, 'OLD')", code)
+        Programs.NewItem(code, "Item " & code, category, 5, 3, 4, 5, store, 2, "OLD")
         Return code
     End Function
 
@@ -309,7 +306,9 @@ Public Class StaffTests
 
     <Fact>
     Public Sub OptimizeRenumbersItemsInEveryTable()
-        Dim category = Unique("C"), index = New Random().Next(100, 999).ToString()
+        ' Optimize renumbers every category from its index: give the other tests' categories indexes of their own.
+        Dim category = Unique("C"), index = "99"
+        Programs.Sql("UPDATE Categories c JOIN (SELECT CategoryCode, ROW_NUMBER() OVER (ORDER BY CategoryCode) AS n FROM Categories) r USING (CategoryCode) SET c.CategoryIndex = 100 + r.n")
         Programs.Sql("INSERT INTO Categories (CategoryCode, CategoryName, CategoryIndex) VALUES (@0, @0, @1)", category, index)
         Dim first = NewItem(category), second = NewItem(category)
         If String.CompareOrdinal(first, second) > 0 Then

@@ -116,10 +116,7 @@ Public Class StartTests
         ' Edit Existing Item opens on the first item, so there must be one with all its rows.
         Dim code = "ZZ" & Guid.NewGuid().ToString("N").Substring(0, 6).ToUpper()
         Programs.Sql("INSERT INTO Categories (CategoryCode, CategoryName, Location, UpdatedBy, UpDated) VALUES (@0, @0, 'Shelf', 'admin', NOW())", code)
-        Programs.Sql("INSERT INTO Items (ItemCode, ItemName, CategoryCode, GenericCode, ManufacturerCode, UpdatedBy, UpDated) VALUES (@0, @0, @0, 'GN00001', 'MN0001', 'admin', NOW())", code)
-        Programs.Sql("INSERT INTO Prices (ItemCode, RetailPrice, CostPrice, WholesalePrice, UpdatedBy, UpDated) VALUES (@0, 100, 70, 90, 'admin', NOW())", code)
-        Programs.Sql("INSERT INTO CurrentStock (ItemCode, StockQty, StockLimit, HowUpdated, UpdatedBy, UpDated) VALUES (@0, 50, 5, 'Starting Stock Amount', 'admin', NOW())", code)
-        Programs.Sql("INSERT INTO IndustryInf (ItemCode, BatchNumber, NafdacNumber, ManufactureDate, ExpiryDate, Storage, Warning, UpdatedBy, UpDated) VALUES (@0, 'B1', 'N1', CURDATE(), CURDATE() + INTERVAL 700 DAY, 'Cool', 'None', 'admin', NOW())", code)
+        Programs.NewItem(code, code, code, 100, 70, 90, 50)
         Dim main = Programs.StartTalnoDor()
         Dim shown = {("Point of Sale", "PointOfSale"), ("Views", "Views"), ("Add New Item", "Add_New_Item"), ("Edit Existing Item", "EditExistingItem"),
                      ("Check Item Information", "CheckItemInfo"), ("Delete from Database", "DeleteDBObject"), ("Change Industry Information", "ChangeIndustry_Inf"),

@@ -212,7 +212,7 @@ Public NotInheritable Class Ui
     Private Shared Sub Tick(sender As Object, e As EventArgs)
         Try
             Dim dialog = Application.OpenForms.Cast(Of Form)().LastOrDefault(
-                Function(f) f.Modal AndAlso f.Visible AndAlso Not f.IsDisposed AndAlso f.DialogResult = DialogResult.None)
+                Function(f) f.Modal AndAlso f.Visible AndAlso Not f.IsDisposed)
             If dialog Is Nothing Then Return
             If abandon Then
                 dialog.Dispose()
