@@ -765,6 +765,23 @@ Namespace DevComponents.DotNetBar.Controls
     ''' <summary>A DataGridView (which already implements ISupportInitialize).</summary>
     Public Class DataGridViewX
         Inherits DataGridView
+
+        ' Mono's DataGridView keeps its columns when columns are added to or removed from the DataTable
+        ' it shows (the .NET one follows them) and then fails to paint: bind the table again instead.
+        Private _table As DataTable
+
+        Protected Overrides Sub OnDataSourceChanged(e As EventArgs)
+            If _table IsNot Nothing Then RemoveHandler _table.Columns.CollectionChanged, AddressOf TableColumnsChanged
+            _table = TryCast(DataSource, DataTable)
+            If _table IsNot Nothing Then AddHandler _table.Columns.CollectionChanged, AddressOf TableColumnsChanged
+            MyBase.OnDataSourceChanged(e)
+        End Sub
+
+        Private Sub TableColumnsChanged(sender As Object, e As System.ComponentModel.CollectionChangeEventArgs)
+            Dim table = _table
+            DataSource = Nothing
+            DataSource = table
+        End Sub
     End Class
 
     Public Class CheckBoxX

@@ -5,6 +5,8 @@
 Public Class PleaseWait
     Inherits System.Windows.Forms.Form
 
+    Private WithEvents AbortTimer As New Timer With {.Interval = 50}
+
     Public Sub New()
         Text = "TalnoDor"
         FormBorderStyle = Windows.Forms.FormBorderStyle.FixedDialog
@@ -14,12 +16,21 @@ Public Class PleaseWait
         Controls.Add(New Label With {.Text = "Please Wait...", .Dock = DockStyle.Fill, .TextAlign = ContentAlignment.MiddleCenter})
     End Sub
 
-    ''' <summary>Shows the form until its thread is aborted; the form is closed either way.</summary>
+    ''' <summary>
+    ''' Shows the form until its thread is asked to abort. The dialog runs inside a Finally block,
+    ''' where an abort waits: the form sees the request, closes itself, and the abort then ends the
+    ''' thread without breaking into a window operation.
+    ''' </summary>
     Public Shadows Function ShowDialog() As DialogResult
         Try
-            Return MyBase.ShowDialog()
         Finally
-            If Not IsDisposed Then Close()
+            AbortTimer.Start()
+            ShowDialog = MyBase.ShowDialog()
+            AbortTimer.Stop()
         End Try
     End Function
+
+    Private Sub AbortTimer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles AbortTimer.Tick
+        If (Threading.Thread.CurrentThread.ThreadState And Threading.ThreadState.AbortRequested) <> 0 Then Close()
+    End Sub
 End Class

@@ -1,0 +1,179 @@
+Imports System.Reflection
+Imports Xunit
+
+''' <summary>TalnoDor's Views form from the main window: inventory, customers, inflow and outflow, grid functions, reports, advanced, users.</summary>
+Public Class ViewsTests
+    ' One category with two items for the whole run: an item in stock and one out of stock, with an inflow,
+    ' an outflow and a sale to a known customer today (Views keeps only 23 categories, so the tests add one).
+    Private Shared ReadOnly Tag As String = Guid.NewGuid().ToString("N").Substring(0, 6)
+    Private Shared ReadOnly Cat As String = "0V" & Tag, InStock As String = "VwIn" & Tag, OutStock As String = "VwOut" & Tag
+    Private Shared ReadOnly Customer As String = "Vw Client " & Tag
+    Private Shared ReadOnly Rows As New Lazy(Of Boolean)(AddressOf AddRows)
+
+    Public Sub New()
+        Ui.Reset()
+        Assert.True(Rows.Value)
+    End Sub
+
+    Private Shared Function AddRows() As Boolean
+        Dim now = Date.Now
+        Programs.Sql("INSERT INTO Categories (CategoryCode, CategoryName, UpdatedBy, UpDated) VALUES (@0, @1, 'admin', @2)", Cat, "VwCat" & Tag, now)
+        For Each it In {(InStock, 50, #1/10/2020#), (OutStock, 0, #3/10/2020#)}
+            Programs.Sql("INSERT INTO Items (ItemCode, ItemName, CategoryCode, UpdatedBy, UpDated) VALUES (@0, @0, @1, 'admin', @2)", it.Item1, Cat, now)
+            Programs.Sql("INSERT INTO CurrentStock (ItemCode, StockQty, StockLimit, UpdatedBy, UpDated) VALUES (@0, @1, 5, 'admin', @2)", it.Item1, it.Item2, it.Item3)
+            Programs.Sql("INSERT INTO Prices (ItemCode, RetailPrice, CostPrice, WholesalePrice) VALUES (@0, 100, 80, 90)", it.Item1)
+        Next
+        Programs.Sql("INSERT INTO Incoming (ItemCode, QuantityBought, BoughtBy, DateBought, UpdatedBy, UpDated) VALUES (@0, 12, 'admin', @1, 'admin', @1)", InStock, now)
+        Programs.Sql("INSERT INTO Outgoing (ItemCode, OutMode, Quantity, DateOut, UpdatedBy, UpDated) VALUES (@0, 'Damaged', 3, @1, 'admin', @1)", InStock, now)
+        Programs.Sql("INSERT INTO DailySales (DayOfYear, SaleCode, ItemCode, Cost, Price, NumberSold, TotalCost, StaffName, `Date`) VALUES (1, @0, @1, 80, 100, 2, 200, 'admin', @2)", "VwS" & Tag, InStock, now)
+        Programs.Sql("INSERT INTO Customers (CustomerName, UpdatedBy, UpDated) VALUES (@0, 'admin', @1)", Customer, now)
+        Programs.Sql("INSERT INTO CustPurchases (CustomerName, NoOfItemSold, SaleCode, SaleType, DateSold) VALUES (@0, 2, @1, 'Retail', @2)", Customer, "VwS" & Tag, now)
+        Return True
+    End Function
+
+    ' ---- helpers ----
+
+    ''' <summary>
+    ''' Drops the program's default instance of a dialog. Under Mono a dialog hidden after ShowDialog leaves
+    ''' Application.OpenForms, so Ui.Reset does not close it and Ui cannot see it when it is shown again.
+    ''' </summary>
+    Private Shared Sub Fresh(Of T As Form)()
+        Dim f = Ui.MyForm(Of T)()
+        Ui.Run(Sub() f.Dispose())
+    End Sub
+
+    Private Shared Function OpenViews(Optional user As String = "admin", Optional password As String = "admin") As TalnoDor.Views
+        Fresh(Of TalnoDor.Choose_Database)()
+        Dim main = Programs.StartTalnoDor(user, password)
+        Ui.Run(Sub() main.Controls(0).Controls.OfType(Of Button)().First(Function(b) b.Text = "Views").PerformClick())
+        Return Ui.MyForm(Of TalnoDor.Views)()
+    End Function
+
+    Private Shared Function Field(Of T)(views As Form, name As String) As T
+        Return DirectCast(Ui.GetField(views, name), T)
+    End Function
+
+    Private Shared Sub Use(views As Form, name As String)
+        Ui.Run(Sub() Field(Of DevComponents.DotNetBar.BaseItem)(views, name).RaiseClick())
+    End Sub
+
+    Private Shared Sub Choose(views As Form, combo As String, text As String)
+        Ui.Run(Sub()
+                   Dim c = Field(Of DevComponents.DotNetBar.ComboBoxItem)(views, combo)
+                   c.SelectedIndex = c.Items.IndexOf(text)
+               End Sub)
+    End Sub
+
+    ''' <summary>The texts of a grid column, "" for empty cells.</summary>
+    Private Shared Function Cells(grid As DataGridView, header As String) As List(Of String)
+        Return Ui.Run(Function()
+                          Dim c = grid.Columns.Cast(Of DataGridViewColumn)().First(Function(x) x.HeaderText = header)
+                          Return grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).
+                              Select(Function(r) If(r.Cells(c.Index).Value, "").ToString()).ToList()
+                      End Function)
+    End Function
+
+    Private Shared Function Grid(views As TalnoDor.Views, Optional header As String = "ItemName") As List(Of String)
+        Return Cells(views.ViewAllDataGridView, header)
+    End Function
+
+    Private Shared Function Report(views As Form, header As String) As List(Of String)
+        Return Cells(Field(Of Microsoft.Reporting.WinForms.ReportViewer)(views, "ViewsReportViewer").Grid, header)
+    End Function
+
+    ''' <summary>Answers the DateTimePicker (CyvoBex's form) with a span.</summary>
+    Private Shared Sub Span(from As Date, [to] As Date)
+        Fresh(Of TalnoDor.DateTimePicker)()
+        Ui.OnForm("DateTimePicker", Sub(f)
+                                        Ui.GetField(f, "MonthCalendarAdv1").SelectedDate = from
+                                        Ui.GetField(f, "MonthCalendarAdv2").SelectedDate = [to]
+                                        Ui.Click(f, "ButtonX1")
+                                    End Sub)
+    End Sub
+
+    ''' <summary>Answers the MonthPicker with a day, a month (day 0) or a year (month 0), and its "Are You Sure" prompt.</summary>
+    Private Shared Sub Pick(day As Date, Optional what As String = "day")
+        Fresh(Of TalnoDor.MonthPicker)()
+        Ui.OnForm("MonthPicker", Sub(f)
+                                     If what = "day" Then Ui.GetField(f, "MonthCalendarAdv1").SelectedDate = day
+                                     If what = "month" Then Ui.Find(Of ComboBox)(f, "ComboBoxMonth").SelectedIndex = day.Month - 1
+                                     Ui.Find(Of ComboBox)(f, "ComboBoxYear").SelectedItem = CStr(day.Year)
+                                     Ui.Click(f, "SelectedButton")
+                                 End Sub)
+        Ui.Answer("Are You Sure", "Yes")
+    End Sub
+
+    ''' <summary>Like Ui.AssertAllAnswered, but lets pass the PleaseWait form that Views shows on its own thread while a grid fills.</summary>
+    Private Shared Sub AssertAnswered()
+        Dim pending = CType(GetType(Ui).GetField("Pending", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), IList)
+        Dim wrong = Ui.Seen.Where(Function(p) Not p.Expected AndAlso p.FormType <> "TalnoDor.PleaseWait").ToList()
+        Assert.True(wrong.Count = 0 AndAlso pending.Count = 0, String.Join(Environment.NewLine, Ui.Seen) & " / never used: " & pending.Count)
+    End Sub
+
+    ' ---- jobs ----
+
+    <Fact>
+    Public Sub ShopInventoryViewsItemsStockAndOutOfStock()
+        Dim v = OpenViews()
+        Use(v, "RibbonTabItem1")
+        Use(v, "VAItemsButtonItem")
+        Assert.Contains(InStock, Grid(v))
+        Assert.Contains(OutStock, Grid(v))
+        Choose(v, "ChooseCategryComboBoxItem", "VwCat" & Tag)
+        Assert.Equal({InStock, OutStock}, Grid(v).OrderBy(Function(x) x.Length))
+        Use(v, "AllCurentStockButtonItem")
+        Assert.Contains(InStock, Grid(v))
+        Choose(v, "ChooseCategryComboBoxItem2", "VwCat" & Tag)
+        Assert.Equal({"50", "0"}, Grid(v, "StockQty"))
+        Use(v, "OOSButtonItem")
+        Assert.Contains(OutStock, Grid(v))
+        Assert.DoesNotContain(InStock, Grid(v))
+        Choose(v, "OOSComboBoxItem", "VwCat" & Tag)
+        Assert.Equal({OutStock}, Grid(v))
+        Dim waits = Function() Ui.Run(Function() Application.OpenForms.OfType(Of TalnoDor.PleaseWait)().Count())
+        For i = 1 To 40
+            If waits() = 0 Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        Assert.Equal(0, waits())
+        AssertAnswered()
+    End Sub
+
+    <Fact>
+    Public Sub CustomersViewsAllCustomersAndTheirPurchases()
+        Dim v = OpenViews()
+        Use(v, "CustomersRibbonTabItem")
+        Use(v, "AllCustomersButtonX")
+        Assert.Contains(Customer, Grid(v, "CustomerName"))
+        Use(v, "VCSalesButtonItem")
+        Assert.Contains("VwS" & Tag, Grid(v, "SaleCode"))
+        AssertAnswered()
+    End Sub
+
+    <Fact>
+    Public Sub InflowAndOutflowViews()
+        Dim v = OpenViews()
+        Use(v, "InOutFlowRibbonTabItem3")
+        For Each kind In {("In", "QuantityBought", "12"), ("Out", "NumberPostedOut", "3")}
+            Pick(Today)
+            Use(v, If(kind.Item1 = "In", "InByDateButtonItem", "OutbyDateButtonItem"))
+            Assert.Contains(InStock, Grid(v))
+            Pick(Today)
+            Choose(v, kind.Item1 & "flowCatComboBoxItem", "VwCat" & Tag)
+            Assert.Equal({kind.Item3}, Grid(v, kind.Item2))
+            Span(Today.AddDays(-1), Today.AddDays(1))
+            Use(v, "TS" & kind.Item1 & "flowButtonItem")
+            Assert.Contains(InStock, Grid(v))
+            Span(Today.AddDays(-1), Today.AddDays(1))
+            Ui.Answer("ItemCode of the Inventory Item", "OK", InStock)
+            Use(v, kind.Item1 & "PerItemButtonItem")
+            Assert.Equal({kind.Item3}, Grid(v, kind.Item2))
+        Next
+        Span(Today.AddDays(-1), Today.AddDays(1))
+        Use(v, "AllStockButtonItem")
+        Dim names = Grid(v)
+        Dim row = names.IndexOf(InStock)
+        Assert.Equal({"50", "12", "3"}, {Grid(v, "CurrentStock")(row), Grid(v, "TotalIn")(row), Grid(v, "TotalOut")(row)})
+        AssertAnswered()
+    End Sub
+End Class
