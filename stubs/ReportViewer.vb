@@ -76,6 +76,8 @@ Namespace Microsoft.Reporting.WinForms
             Dim ds As ReportDataSource = _localReport.DataSources(0)
             _title.Text = If(String.IsNullOrEmpty(report), "", report & ": ") & ds.Name
             _grid.DataSource = Nothing
+            ' Mono's grid keeps the columns of a BindingSource's earlier list: make them anew.
+            _grid.Columns.Clear()
             _grid.DataSource = ds.Value
         End Sub
 

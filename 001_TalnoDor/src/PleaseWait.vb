@@ -8,12 +8,16 @@ Public Class PleaseWait
     Private WithEvents AbortTimer As New Timer With {.Interval = 50}
 
     Public Sub New()
-        Text = "TalnoDor"
+        ' The message is the caption: the form draws nothing, since drawing on this second thread
+        ' while the main thread draws corrupts memory under Mono.
+        Text = "Please Wait..."
         FormBorderStyle = Windows.Forms.FormBorderStyle.FixedDialog
         ControlBox = False
         StartPosition = FormStartPosition.CenterScreen
         ClientSize = New Size(260, 60)
-        Controls.Add(New Label With {.Text = "Please Wait...", .Dock = DockStyle.Fill, .TextAlign = ContentAlignment.MiddleCenter})
+    End Sub
+
+    Protected Overrides Sub OnPaintBackground(ByVal e As PaintEventArgs)
     End Sub
 
     ''' <summary>

@@ -38,7 +38,7 @@ End Function
 Public Function GetItemActivity(ByVal ItemCode As String) As String
     Return "create temporary table temp(ItemName varchar(50), Activity VARCHAR(255),ActivityDate DATETIME, ActivityStaff VARCHAR(30));" & _
     "INSERT INTO temp(SELECT  ItemName,concat('Inflow', ' of ',QuantityBought,' ', 'Items Bought by', incoming.boughtby, ' on ', datebought) AS Activity, incoming.updated as ActivityDate,  incoming.updatedby as ActivityStaff FROM `incoming` LEFT OUTER JOIN Items ON Incoming.ItemCode = Items.ItemCode WHERE Incoming.ItemCode = '" & ItemCode & "');" & _
-    "INSERT INTO temp(SELECT  ItemName,concat('Outflow', ' of ',Quantity,' ', 'Items on ', dateout) AS Activity, outgoing.updated as ActivityDate,  outgoing.updatedby as ActivityStaff FROM `outgoing` LEFT OUTER JOIN Items ON outgoing.ItemCode = Items.ItemCode WHERE outgoing.ItemCode = '" & ItemCode & "') AND (Items.ISActive = 1) ;Select * From temp;"
+    "INSERT INTO temp(SELECT  ItemName,concat('Outflow', ' of ',Quantity,' ', 'Items on ', dateout) AS Activity, outgoing.updated as ActivityDate,  outgoing.updatedby as ActivityStaff FROM `outgoing` LEFT OUTER JOIN Items ON outgoing.ItemCode = Items.ItemCode WHERE outgoing.ItemCode = '" & ItemCode & "' AND (Items.ISActive = 1));Select * From temp;"
 
 End Function
 Public Function GetCustPurchases(ByVal PDate As Date, Optional ByVal DTO As Date = #12:00:00 AM#) As String
@@ -114,10 +114,10 @@ Public Function GetUserInf(ByVal Value As String, ByVal Username As Boolean?) As
 End Function
 Public Function SelectAllEvents(ByVal DateFrom As Date, ByVal DateTo As Date, Optional ByVal Username As String = Nothing) As String
     If Username Is Nothing Or Username = "" Then
-        Return "Select * From Events WHERE (Username >= '" & DateFrom & "') AND ( DateTime >= '" & DateTo & "')"
+        Return "Select * From Events WHERE (DateTime >= '" & Format(DateFrom, "yyyy-MM-dd HH:mm:ss") & "') AND ( DateTime <= '" & Format(DateTo, "yyyy-MM-dd HH:mm:ss") & "')"
 
     Else
-        Return "Select * From Events WHERE (Username = '" & Username & "') AND (DateTime >= '" & DateFrom & "' <= '" & DateTo & "')"
+        Return "Select * From Events WHERE (Username = '" & Username & "') AND (DateTime >= '" & Format(DateFrom, "yyyy-MM-dd HH:mm:ss") & "') AND (DateTime <= '" & Format(DateTo, "yyyy-MM-dd HH:mm:ss") & "')"
 
     End If
 End Function

@@ -107,7 +107,7 @@ Partial Public Class Views
 
                         End Try
 
-                        If Number > itemValue Then
+                        If itemValue > Number Then
                             WantedNotfound = False
                             ColumCount = ColumCount + 1
                         Else
@@ -161,7 +161,7 @@ Partial Public Class Views
 
                         End Try
 
-                        If Number < itemValue Then
+                        If itemValue < Number Then
                             WantedNotfound = False
                             ColumCount = ColumCount + 1
                         Else
@@ -255,7 +255,7 @@ Partial Public Class Views
                         itemvaluetype = ViewAllDataGridView.Columns(0).ValueType
                         Dim itemValue As Date
                         itemValue = CDate(ViewAllDataGridView.Item(SelectedColumIndex, ColumCount).Value)
-                        If Date.Compare(Number, itemValue) > 0 Then
+                        If Date.Compare(itemValue, Number) > 0 Then
                             WantedNotfound = False
                             ColumCount = ColumCount + 1
                         Else
@@ -299,7 +299,7 @@ Partial Public Class Views
                         Dim itemvaluetype As Type
                         itemvaluetype = ViewAllDataGridView.Columns(0).ValueType
                         Dim itemValue As Object = CDate(ViewAllDataGridView.Item(SelectedColumIndex, ColumCount).Value)
-                        If Number < itemValue Then
+                        If itemValue < Number Then
                             WantedNotfound = False
                             ColumCount = ColumCount + 1
                         Else
