@@ -19,13 +19,14 @@ Public Class ViewsTests
         Dim now = Date.Now
         Programs.Sql("INSERT INTO Categories (CategoryCode, CategoryName, UpdatedBy, UpDated) VALUES (@0, @1, 'admin', @2)", Cat, "VwCat" & Tag, now)
         For Each it In {(InStock, 50, #1/10/2020#), (OutStock, 0, #3/10/2020#)}
-            Programs.Sql("INSERT INTO Items (ItemCode, ItemName, CategoryCode, UpdatedBy, UpDated) VALUES (@0, @0, @1, 'admin', @2)", it.Item1, Cat, now)
+            Programs.Sql("INSERT INTO Items (ItemCode, ItemName, CategoryCode, GenericCode, ManufacturerCode, UpdatedBy, UpDated) VALUES (@0, @0, @1, 'GN00001', 'MN0001', 'admin', @2)", it.Item1, Cat, now)
             Programs.Sql("INSERT INTO CurrentStock (ItemCode, StockQty, StockLimit, UpdatedBy, UpDated) VALUES (@0, @1, 5, 'admin', @2)", it.Item1, it.Item2, it.Item3)
             Programs.Sql("INSERT INTO Prices (ItemCode, RetailPrice, CostPrice, WholesalePrice) VALUES (@0, 100, 80, 90)", it.Item1)
         Next
         Programs.Sql("INSERT INTO Incoming (ItemCode, QuantityBought, BoughtBy, DateBought, UpdatedBy, UpDated) VALUES (@0, 12, 'admin', @1, 'admin', @1)", InStock, now)
         Programs.Sql("INSERT INTO Outgoing (ItemCode, OutMode, Quantity, DateOut, UpdatedBy, UpDated) VALUES (@0, 'Damaged', 3, @1, 'admin', @1)", InStock, now)
         Programs.Sql("INSERT INTO DailySales (DayOfYear, SaleCode, ItemCode, Cost, Price, NumberSold, TotalCost, StaffName, `Date`) VALUES (1, @0, @1, 80, 100, 2, 200, 'admin', @2)", "VwS" & Tag, InStock, now)
+        Programs.Sql("INSERT INTO Events (EventName, Username, `DateTime`) VALUES (@0, @1, @2), (@3, @1, '2020-01-10')", "Vw today " & Tag, "vw" & Tag, now, "Vw old " & Tag)
         Programs.Sql("INSERT INTO Customers (CustomerName, UpdatedBy, UpDated) VALUES (@0, 'admin', @1)", Customer, now)
         Programs.Sql("INSERT INTO CustPurchases (CustomerName, NoOfItemSold, SaleCode, SaleType, DateSold) VALUES (@0, 2, @1, 'Retail', @2)", Customer, "VwS" & Tag, now)
         Return True
@@ -54,7 +55,11 @@ Public Class ViewsTests
     End Function
 
     Private Shared Sub Use(views As Form, name As String)
-        Ui.Run(Sub() Field(Of DevComponents.DotNetBar.BaseItem)(views, name).RaiseClick())
+        Try
+            Ui.Run(Sub() Field(Of DevComponents.DotNetBar.BaseItem)(views, name).RaiseClick())
+        Catch ex As Exception
+            Throw New Exception(name, ex)
+        End Try
     End Sub
 
     Private Shared Sub Choose(views As Form, combo As String, text As String)
@@ -176,4 +181,77 @@ Public Class ViewsTests
         Assert.Equal({"50", "12", "3"}, {Grid(v, "CurrentStock")(row), Grid(v, "TotalIn")(row), Grid(v, "TotalOut")(row)})
         AssertAnswered()
     End Sub
+
+    <Fact>
+    Public Sub ReportsShowTheirRows()
+        Dim v = OpenViews()
+        Use(v, "ReportsRibbonTabItem")
+        Dim sale = "VwS" & Tag
+        For Each r In {("SaleTDButtonItem", True), ("SaleYDButtonItem", False), ("SalelCDButtonItem", True), ("SaleTMButtonItem", True),
+                       ("SaleLMButtonItem", False), ("SaleCMButtonItem", True), ("SaleTYButtonItem", True), ("SaleLYButtonItem", False),
+                       ("SaleCYButtonItem", True), ("AllSaleButtonItem", True)}
+            If r.Item1.StartsWith("SaleC") Then Pick(Today, If(r.Item1 = "SaleCMButtonItem", "month", "year"))
+            If r.Item1 = "SalelCDButtonItem" Then Pick(Today)
+            If r.Item1 = "AllSaleButtonItem" Then Span(Today.AddDays(-1), Today.AddDays(1))
+            Use(v, r.Item1)
+            Assert.True(r.Item2 = Report(v, "SaleCode").Contains(sale), r.Item1)
+        Next
+        For Each r In {"StockTMButtonItem", "StockCMButtonItem", "StockTSButtonItem"}
+            If r = "StockCMButtonItem" Then Pick(Today, "month")
+            If r = "StockTSButtonItem" Then Span(Today.AddDays(-1), Today.AddDays(1))
+            Use(v, r)
+            Assert.True(Report(v, "TotalIn")(Report(v, "ItemName").IndexOf(InStock)) = "12", r)
+        Next
+        For Each r In {("DOutButtonItem", "NumberPostedOut", "3"), ("MOutButtonItem", "NumberPostedOut", "3"), ("YOutButtonItem", "NumberPostedOut", "3"),
+                       ("DInButtonItem", "QuantityBought", "12"), ("MInButtonItem", "QuantityBought", "12"), ("YInButtonItem", "QuantityBought", "12")}
+            Pick(Today, If(r.Item1.StartsWith("D"), "day", If(r.Item1.StartsWith("M"), "month", "year")))
+            Use(v, r.Item1)
+            Assert.True(Report(v, r.Item2)(Report(v, "ItemName").IndexOf(InStock)) = r.Item3, r.Item1)
+        Next
+        Use(v, "AllItemsButtonItem")
+        Assert.Contains(OutStock, Report(v, "ItemName"))
+        Use(v, "PrintButtonItem")
+        Assert.Equal(Color.White, Ui.Run(Function() Field(Of Control)(v, "ViewsReportViewer").BackColor))
+        Ui.Run(Sub() Field(Of DevComponents.DotNetBar.ColorPickerDropDown)(v, "ColorPickerDropDown1").SelectedColor = Color.Teal)
+        Assert.Equal(Color.Teal, Ui.Run(Function() Field(Of Control)(v, "ViewsReportViewer").BackColor))
+        Use(v, "ClearButtonItem")
+        Assert.Null(Ui.Run(Function() Field(Of Microsoft.Reporting.WinForms.ReportViewer)(v, "ViewsReportViewer").Grid.DataSource))
+        AssertAnswered()
+    End Sub
+
+    <Fact>
+    Public Sub UserStatisticsShowTheActivitiesOfASpan()
+        Dim v = OpenViews()
+        Use(v, "UsersRibbonTabItem")
+        Span(Today.AddDays(-1), Today.AddDays(1))
+        Ui.Answer("The Username Please", "OK", "vw" & Tag)
+        Use(v, "AllUAButtonItem10")
+        Assert.Equal({"Vw today " & Tag}, Grid(v, "EventName"))
+        Span(Today.AddDays(-1), Today.AddDays(1))
+        Ui.Answer("The Username Please", "OK", "")
+        Use(v, "AllEventsButtonItem")
+        Assert.Contains("Vw today " & Tag, Grid(v, "EventName"))
+        Assert.DoesNotContain("Vw old " & Tag, Grid(v, "EventName"))
+        AssertAnswered()
+    End Sub
+
+    <Fact>
+    Public Sub ItemActivityHistoryOpensFromCheckItemInfo()
+        Fresh(Of TalnoDor.Choose_Database)()
+        Dim main = Programs.StartTalnoDor()
+        Ui.Run(Sub() main.Controls(0).Controls.OfType(Of Button)().First(Function(b) b.Text = "Check Item Information").PerformClick())
+        Dim check = Ui.MyForm(Of TalnoDor.CheckItemInfo)()
+        Assert.True(Ui.Run(Function() check.SearchItem(InStock)))
+        Dim activities As List(Of String) = Nothing
+        Ui.OnForm("Views", Sub(f)
+                               activities = Cells(CType(f, TalnoDor.Views).ViewAllDataGridView, "Activity")
+                               f.Close()
+                           End Sub)
+        Ui.Run(Sub() Field(Of ToolStripMenuItem)(check, "ViewItemActivityHistoryToolStripMenuItem").PerformClick())
+        Assert.Equal(2, activities.Count)
+        Assert.Contains(activities, Function(a) a.StartsWith("Inflow of 12"))
+        Assert.Contains(activities, Function(a) a.StartsWith("Outflow of 3"))
+        AssertAnswered()
+    End Sub
+
 End Class
