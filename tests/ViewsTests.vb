@@ -19,9 +19,8 @@ Public Class ViewsTests
         Dim now = Date.Now
         Programs.Sql("INSERT INTO Categories (CategoryCode, CategoryName, UpdatedBy, UpDated) VALUES (@0, @1, 'admin', @2)", Cat, "VwCat" & Tag, now)
         For Each it In {(InStock, 50, #1/10/2020#), (OutStock, 0, #3/10/2020#)}
-            Programs.Sql("INSERT INTO Items (ItemCode, ItemName, CategoryCode, GenericCode, ManufacturerCode, UpdatedBy, UpDated) VALUES (@0, @0, @1, 'GN00001', 'MN0001', 'admin', @2)", it.Item1, Cat, now)
-            Programs.Sql("INSERT INTO CurrentStock (ItemCode, StockQty, StockLimit, UpdatedBy, UpDated) VALUES (@0, @1, 5, 'admin', @2)", it.Item1, it.Item2, it.Item3)
-            Programs.Sql("INSERT INTO Prices (ItemCode, RetailPrice, CostPrice, WholesalePrice) VALUES (@0, 100, 80, 90)", it.Item1)
+            Programs.NewItem(it.Item1, it.Item1, Cat, 100, 80, 90, it.Item2)
+            Programs.Sql("UPDATE CurrentStock SET StockLimit = 5, UpDated = @1 WHERE ItemCode = @0", it.Item1, it.Item3)
         Next
         Programs.Sql("INSERT INTO Incoming (ItemCode, QuantityBought, BoughtBy, DateBought, UpdatedBy, UpDated) VALUES (@0, 12, 'admin', @1, 'admin', @1)", InStock, now)
         Programs.Sql("INSERT INTO Outgoing (ItemCode, OutMode, Quantity, DateOut, UpdatedBy, UpDated) VALUES (@0, 'Damaged', 3, @1, 'admin', @1)", InStock, now)

@@ -33,8 +33,8 @@ Partial Public Class Views
             Acon.Close()
         End Try
 
-        ' Category must already be sized for at least as many rows as the query returns. If the
-        ' fill fails, Tbl stays empty and the combos are left with no items.
+        ' If the fill fails, Tbl stays empty and the combos are left with no items.
+        ReDim Category(Tbl.Rows.Count, 2)
         For i As Integer = 0 To Tbl.Rows.Count - 1
             For a As Integer = 0 To 1
                 ' Column 0 of each category row is kept as its id and column 1 as its name. Every
