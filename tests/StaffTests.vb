@@ -214,6 +214,19 @@ Public Class StaffTests
     End Sub
 
     <Fact>
+    Public Sub VerifyMailAsksForAProvider()
+        Dim main = Programs.StartTalnoDor()
+        Ui.OnForm("VerifyMail", Sub(f)
+                                    SetText(f, "USNameTextBox", "shop@example.com")
+                                    SetText(f, "PasswordTextBox", "secret")
+                                    Ui.Answer("Please Select Provider")
+                                    Ui.Click(f, "VerifyButton")
+                                End Sub)
+        Open(main, "Verify Mail")
+        Ui.AssertAllAnswered()
+    End Sub
+
+    <Fact>
     Public Sub InflowRecordsStockAndAddsAVendor()
         Dim code = NewItem()
         Dim vendor = Unique("Vendor ")

@@ -216,7 +216,7 @@ Public NotInheritable Class Ui
             If dialog Is Nothing Then Return
             If abandon Then
                 dialog.Dispose()
-            ElseIf Answered.ContainsKey(dialog) AndAlso Date.Now - Answered(dialog) < TimeSpan.FromMilliseconds(300) Then
+            ElseIf Answered.ContainsKey(dialog) AndAlso Date.Now - Answered(dialog) < TimeSpan.FromSeconds(If(dialog.DialogResult = DialogResult.None, 0.3, 3)) Then
                 Return   ' give a dialog that was just answered time to close before it counts as a new prompt
             ElseIf Busy.Add(dialog) Then
                 ' Answer after this Tick returns: the answer may open a nested modal loop, and Mono won't re-enter a busy timer.
