@@ -840,6 +840,30 @@ Namespace DevComponents.DotNetBar.Controls
             DataSource = Nothing
             DataSource = table
         End Sub
+
+        ' Mono's Rows.RemoveAt on a bound grid drops a grid row but leaves the record in the data
+        ' source, so the grid then shows the wrong records (the .NET one deletes the record).
+        Protected Overrides Function CreateRowsInstance() As DataGridViewRowCollection
+            Return New BoundRows(Me)
+        End Function
+
+        Private Class BoundRows
+            Inherits DataGridViewRowCollection
+
+            Public Sub New(grid As DataGridView)
+                MyBase.New(grid)
+            End Sub
+
+            Public Overrides Sub RemoveAt(index As Integer)
+                Dim manager = TryCast(If(DataGridView.DataSource Is Nothing, Nothing,
+                    DataGridView.BindingContext(DataGridView.DataSource, DataGridView.DataMember)), CurrencyManager)
+                If manager Is Nothing OrElse index >= manager.Count Then
+                    MyBase.RemoveAt(index)
+                Else
+                    manager.RemoveAt(index)
+                End If
+            End Sub
+        End Class
     End Class
 
     Public Class CheckBoxX

@@ -30,9 +30,8 @@ Public Class ExToExcel
                 Next
 
                 R = 0
-                ' Sheet row 1 holds the headers, so grid row R goes to sheet row R + 2. The last
-                ' grid row is skipped: with 10 grid rows, rows 0 to 8 land in sheet rows 2 to 10.
-                For row = 1 To (DGView.RowCount - 1)
+                ' Sheet row 1 holds the headers, so grid row R goes to sheet row R + 2.
+                For row = 1 To DGView.RowCount
                     For Col = 0 To DGView.ColumnCount - 1
                         ' A cell whose Value is Nothing throws here, and the Catch below ends the
                         ' export.
