@@ -181,6 +181,72 @@ Public Class ViewsTests
         AssertAnswered()
     End Sub
 
+    ''' <summary>Shows all items, keeps this run's two by a text filter, then runs one filter on a column.</summary>
+    Private Shared Function Filter(v As TalnoDor.Views, header As String, text As String, button As String) As List(Of String)
+        Use(v, "VAItemsButtonItem")
+        For Each f In {("ItemName", Tag, "TXTButtonItem"), (header, text, button)}
+            Choose(v, "ViewSearchComboBox", f.Item1)
+            Ui.Run(Sub() Field(Of DevComponents.DotNetBar.TextBoxItem)(v, "ViewSearchTextBox").Text = f.Item2)
+            Use(v, f.Item3)
+        Next
+        Return Grid(v)
+    End Function
+
+    <Fact>
+    Public Sub GridFiltersByTextNumberAndDateAndDeletesRowsAndColumns()
+        Dim v = OpenViews()
+        Ui.Answer("Sorry more than one column needed for search!")
+        Use(v, "TXTButtonItem")
+        Use(v, "VAItemsButtonItem")
+        Ui.Answer("Input Search String")
+        Use(v, "NoEqButtonItem")
+        Assert.Equal({InStock, OutStock}, Filter(v, "ItemName", Tag, "TXTButtonItem"))
+        Assert.Equal({InStock}, Filter(v, "StockQty", "50", "NoEqButtonItem"))
+        Assert.Equal({InStock}, Filter(v, "StockQty", "10", "NoGrtrButtonItem"))
+        Assert.Equal({OutStock}, Filter(v, "StockQty", "10", "NoLessButtonItem"))
+        Dim day = Function(d As Date) Ui.Run(Function() d.ToShortDateString())
+        Assert.Equal({InStock}, Filter(v, "UpDated", day(#1/10/2020#), "DTEqButtonItem"))
+        Assert.Equal({OutStock}, Filter(v, "UpDated", day(#2/1/2020#), "DTGtrButtonItem"))
+        Assert.Equal({InStock}, Filter(v, "UpDated", day(#2/1/2020#), "DTLessButtonItem"))
+        Filter(v, "ItemName", Tag, "TXTButtonItem")
+        Ui.Run(Sub()
+                   v.ViewAllDataGridView.CurrentCell = v.ViewAllDataGridView.Rows(0).Cells("StockQty")
+                   Field(Of ToolStripMenuItem)(v, "DeleteRowToolStripMenuItem").PerformClick()
+                   Field(Of ToolStripMenuItem)(v, "DeleteColumnToolStripMenuItem").PerformClick()
+               End Sub)
+        Assert.Equal({OutStock}, Grid(v))
+        Assert.DoesNotContain("StockQty", Ui.Run(Function() v.ViewAllDataGridView.Columns.Cast(Of DataGridViewColumn)().Select(Function(c) c.HeaderText).ToList()))
+        AssertAnswered()
+    End Sub
+
+    <Fact>
+    Public Sub ExportsTheGridToExcelAndPrintsIt()
+        Dim v = OpenViews()
+        Filter(v, "ItemName", Tag, "TXTButtonItem")
+        Dim name = "VwExport" & Tag
+        Ui.Answer("Please Type In what to save", "OK", name)
+        Ui.Answer("", "OK")    ' where the file is, or that no program opens .xls files on this machine
+        Use(v, "ExportButton")
+        Dim folder = CStr(Ui.Setting("TalnoDor", "DocumentsPath")).Replace("\", "/")
+        Dim file = IO.Directory.GetFiles(folder).Concat(IO.Directory.GetFiles(IO.Path.GetDirectoryName(folder))).First(Function(f) f.Contains(name))
+        Dim text = IO.File.ReadAllText(file)
+        Assert.Contains("ItemName", text)
+        Assert.Contains(InStock, text)
+        Assert.Contains(OutStock, text)
+
+        Dim pdfs = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        Dim before = If(IO.Directory.Exists(pdfs), IO.Directory.GetFiles(pdfs).Length, 0)
+        Ui.Answer("Full name of the Report", "OK", "Views " & Tag)
+        Ui.Answer("Print", "OK")
+        Use(v, "PrintRptButton")
+        For i = 1 To 100
+            If IO.Directory.Exists(pdfs) AndAlso IO.Directory.GetFiles(pdfs).Length > before Then Exit For
+            Threading.Thread.Sleep(200)
+        Next
+        Assert.True(IO.Directory.GetFiles(pdfs).Length > before, "no PDF printed")
+        AssertAnswered()
+    End Sub
+
     <Fact>
     Public Sub ReportsShowTheirRows()
         Dim v = OpenViews()
@@ -219,6 +285,29 @@ Public Class ViewsTests
     End Sub
 
     <Fact>
+    Public Sub AdvancedRunsSavesAndReusesTypedSql()
+        Dim v = OpenViews()
+        Use(v, "AdvRibbonTabItem")
+        Dim box = Field(Of TextBox)(v, "SqlTextBoxItem")
+        Ui.Run(Sub() box.Text = "SELECT ItemName FROM Items WHERE ItemCode = 0x" & String.Concat(InStock.Select(Function(ch) AscW(ch).ToString("x2"))))
+        Use(v, "SqlButtonItem")
+        Assert.Equal({InStock}, Grid(v))
+        Ui.Answer("Please Input The name", "OK", "VwStmt" & Tag)
+        Ui.Answer("Saving Statement is Succesfull")
+        Use(v, "SavOnlyButtonItem")
+        Assert.Equal(1, CInt(Programs.Scalar("SELECT COUNT(*) FROM Variables WHERE ConstantName LIKE @0 AND ConstantValue LIKE @1", "VwStmt" & Tag & "%TalnoDorSeequel", "%0x%")))
+        Ui.Run(Sub() box.Text = "SELECT 1")
+        Use(v, "GetStmtsButtonItem")
+        Ui.Run(Sub()
+                   Dim combo = Field(Of DevComponents.DotNetBar.ComboBoxItem)(v, "ComboBoxItem1").ComboBoxEx
+                   combo.SelectedIndex = combo.Items.Cast(Of DataRowView)().ToList().FindIndex(Function(r) CStr(r("ConstantName")).StartsWith("VwStmt" & Tag))
+               End Sub)
+        Use(v, "ExcStmtButtonItem")
+        Assert.Equal({InStock}, Grid(v))
+        AssertAnswered()
+    End Sub
+
+    <Fact>
     Public Sub UserStatisticsShowTheActivitiesOfASpan()
         Dim v = OpenViews()
         Use(v, "UsersRibbonTabItem")
@@ -253,4 +342,15 @@ Public Class ViewsTests
         AssertAnswered()
     End Sub
 
+
+    <Fact>
+    Public Sub UserWithoutPrivilegeIsTurnedAwayFromShopInventory()
+        Dim user = "vwlow" & Tag
+        Programs.Sql("INSERT INTO Users (Username, Surname, FirstName, Password, Level, PrivilegeInt, PrivilegeString) VALUES (@0, 'Low', 'Staff', 'pw', 'Sales Person', 2, ',P001,P002')", user)
+        Dim v = OpenViews(user, "pw")
+        Ui.Answer("Sorry You Do not have Sufficient Priviledge")
+        Use(v, "RibbonTabItem1")
+        Assert.False(Ui.Run(Function() Field(Of Control)(v, "InventoryRibbonPanel").Enabled))
+        AssertAnswered()
+    End Sub
 End Class
