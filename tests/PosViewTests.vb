@@ -217,6 +217,7 @@ Public Class PosViewTests
         Dim pos = Programs.StartCyvoBex()
         Dim rows = 0
         Ui.OnForm("ResetPrice", Sub(f)
+                                    CType(Ui.GetField(f, "ItemNameComboBox"), ComboBox).SelectedIndex = -1
                                     CType(Ui.GetField(f, "ItemNameComboBox"), ComboBox).SelectedValue = code
                                     Assert.Equal("50", CType(Ui.GetField(f, "oldRPriceTextBoxX"), Control).Text)
                                     CType(Ui.GetField(f, "NewrtlPriceTextBoxX"), Control).Text = "65"
@@ -239,6 +240,7 @@ Public Class PosViewTests
         Dim pos = Programs.StartCyvoBex()
         Dim shown = ""
         Ui.OnForm("ResetStockQuantity", Sub(f)
+                                            CType(Ui.GetField(f, "ItemNameComboBox"), ComboBox).SelectedIndex = -1
                                             CType(Ui.GetField(f, "ItemNameComboBox"), ComboBox).SelectedValue = code
                                             shown = CType(Ui.GetField(f, "CurrentStockTextBoxX"), Control).Text
                                             CType(Ui.GetField(f, "ResetTextBoxX"), Control).Text = "42"

@@ -1,13 +1,7 @@
 ''' <summary>
-''' Base of the Views form: the logged-in staff member's details, copied from My.Settings by its Load.
+''' Base of the Views form: the logged-in staff member's details, copied from My.Settings by its
+''' Load, as in BgForm1.
 ''' </summary>
 Public Class BgForm2
-    Inherits System.Windows.Forms.Form
-
-    Public StaffName As String
-    Public StaffUserName As String
-    Public StaffPassword As String
-    Public StaffPrivilegeString As String
-    Public StaffPrivilegeInt As Integer
-    Public StaffLoggedIn As Boolean
+    Inherits BgForm1
 End Class
