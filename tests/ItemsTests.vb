@@ -72,6 +72,8 @@ Public Class ItemsTests
         NewCategory(t)
         Dim form = Open(Of Add_New_Item)("Add New Item")
         Ui.Answer("This seems to be a new Category", "Yes")
+        ' From no choice, as a user picks it: the new category may be the one already shown.
+        Ui.Run(Sub() Ui.Find(Of ComboBox)(form, "CategoryComboBox").SelectedIndex = -1)
         Choose(form, "CategoryComboBox", t)
         Dim code = t(0) & t(2) & "00001"
         Assert.Equal(code, Ui.Find(Of TextBox)(form, "ItmCodTextBox").Text)

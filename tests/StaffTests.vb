@@ -245,7 +245,9 @@ Public Class StaffTests
         Ui.Click(f, "NewVendorButton")
         Dim vendorCode = CStr(Programs.Scalar("SELECT VendorCode FROM Vendors WHERE VendorName = @0", vendor))
         Ui.Run(Sub()
+                   Ui.Find(Of ComboBox)(f, "ItmNameComboBox").SelectedIndex = -1
                    Ui.Find(Of ComboBox)(f, "ItmNameComboBox").SelectedValue = code
+                   Ui.Find(Of ComboBox)(f, "VendorComboBox").SelectedIndex = -1
                    Ui.Find(Of ComboBox)(f, "VendorComboBox").SelectedValue = vendorCode
                End Sub)
         For Each pair In {("AmountPurchasedTextBox", "10"), ("TotalCostTextBox", "100"), ("UnitPriceTextBox", "10"), ("NewUnitPriceTextBox", "12"),
