@@ -4,16 +4,10 @@ Imports TalnoDor
 
 ''' <summary>Issue 8: items, categories, generics, clinical entries, manufacturers, their search and deletion, from TalnoDor's main window.</summary>
 Public Class ItemsTests
-    Implements IDisposable
     Private Shared ReadOnly Rnd As New Random()
 
     Public Sub New()
         Ui.Reset()
-    End Sub
-
-    ' Leaves no used login form behind for the next test that starts TalnoDor (see Open).
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Ui.Run(Sub() Ui.MyForm(Of Choose_Database)().Dispose())
     End Sub
 
     ' Six capital letters no other test uses; codes made from it sort below the seed codes (PHI, GN, MN), so MAX() stays theirs.
@@ -24,10 +18,7 @@ Public Class ItemsTests
     End Function
 
     ' Logs in and clicks the main window's button for the job; returns the form it opened.
-    ' The login form of an earlier start is hidden, not closed, so Ui.Reset leaves it; Mono's ShowDialog would
-    ' reuse it with its old DialogResult (Yes) and never end its modal loop, so a fresh one is made first.
     Private Shared Function Open(Of T As Form)(job As String) As T
-        Ui.Run(Sub() Ui.MyForm(Of Choose_Database)().Dispose())
         Dim main = Programs.StartTalnoDor()
         Ui.Run(Sub() main.Controls(0).Controls.OfType(Of Button)().First(Function(b) b.Text = job).PerformClick())
         Return Ui.MyForm(Of T)()

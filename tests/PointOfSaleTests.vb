@@ -3,28 +3,8 @@ Imports DevComponents.DotNetBar
 
 ''' <summary>TalnoDor's Point of Sale from its start (log in, main window, Point of Sale): issue 6.</summary>
 Public Class PointOfSaleTests
-    Implements IDisposable
-
     Public Sub New()
         Ui.Reset()
-        FreshLogins()
-    End Sub
-
-    ''' <summary>Also after each test, so that tests of other classes that run next get fresh ones too.</summary>
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Try
-            FreshLogins()
-        Catch ex As TimeoutException
-        End Try
-    End Sub
-
-    ' Mono keeps a hidden dialog's DialogResult (OK after a login) into its next ShowDialog, where the
-    ' harness, waiting for None, would never see it: each test gets fresh login forms.
-    Private Shared Sub FreshLogins()
-        Ui.Run(Sub()
-                   Ui.MyForm(Of TalnoDor.Choose_Database)().Dispose()
-                   Ui.MyForm(Of TalnoDor.VerifyUser)().Dispose()
-               End Sub)
     End Sub
 
     ''' <summary>A new item on sale at Price with Qty in stock; returns its code.</summary>
@@ -153,7 +133,6 @@ Public Class PointOfSaleTests
         Ui.OnForm("VerifyUser", Sub(form) Programs.LogIn(form, "UnTextBox", "PsWTextBox", "admin", "admin"))
         Ui.Answer("Calculate your Sales")
         Press(pos, "SellOnlyButton")
-        Ui.Run(Sub() Ui.MyForm(Of TalnoDor.VerifyUser)().Dispose())
         Ui.OnForm("VerifyUser", Sub(form) Programs.LogIn(form, "UnTextBox", "PsWTextBox", "admin", "admin"))
         Dim code = Sell(pos)
         Ui.AssertAllAnswered()

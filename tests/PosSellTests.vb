@@ -2,27 +2,8 @@ Imports Xunit
 
 ''' <summary>CyvoBex's point of sale from its start: the login, the sale, the cart, selling, receipts, search (issue 4).</summary>
 Public Class PosSellTests
-    Implements IDisposable
-
     Public Sub New()
         Ui.Reset()
-        FreshLogins()
-    End Sub
-
-    ''' <summary>Also after each test, so that tests of other classes that run next get fresh ones too.</summary>
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Try
-            FreshLogins()
-        Catch ex As TimeoutException
-        End Try
-    End Sub
-
-    ' Mono keeps a hidden dialog's DialogResult (OK after a login) into its next ShowDialog, where the
-    ' harness, waiting for None, would never see it: each test gets fresh login forms.
-    Private Shared Sub FreshLogins()
-        Ui.Run(Sub()
-                   Ui.MyForm(Of CyvoBex.VerifyUser)().Dispose()
-               End Sub)
     End Sub
 
     ''' <summary>A new item on sale at Price with Qty in stock; returns its code. Names are unique per call.</summary>

@@ -6,14 +6,7 @@ Imports Xunit
 ''' <summary>TalnoDor's staff, stock in and out, maintenance, mail, library and media jobs, each from the main window.</summary>
 Public Class StaffTests
     Public Sub New()
-        Restart()
-    End Sub
-
-    ' The login form of an earlier start is only hidden, so Reset leaves it: its DialogResult is still Yes and a
-    ' second ShowDialog of it would never end under Mono. Drop it so that the program makes a new one.
-    Private Shared Sub Restart()
         Ui.Reset()
-        Ui.Run(Sub() Ui.MyForm(Of TalnoDor.Choose_Database)().Dispose())
     End Sub
 
     Private Shared Function Unique(prefix As String) As String
@@ -73,7 +66,7 @@ Public Class StaffTests
         Ui.AssertAllAnswered()
         Assert.Equal(",P001,P002,P003,P004,P005,P006,P007,P008", Programs.Scalar("SELECT PrivilegeString FROM Users WHERE Username = @0", user))
 
-        Restart()
+        Ui.Reset()
         Programs.StartTalnoDor(user, "pw1")
         Ui.AssertAllAnswered()
         Assert.Equal(user, Ui.Setting("TalnoDor", "Username"))

@@ -34,8 +34,8 @@ Public Class ViewsTests
     ' ---- helpers ----
 
     ''' <summary>
-    ''' Drops the program's default instance of a dialog. Under Mono a dialog hidden after ShowDialog leaves
-    ''' Application.OpenForms, so Ui.Reset does not close it and Ui cannot see it when it is shown again.
+    ''' Drops the program's default instance of a dialog that one test shows again: under Mono it keeps its
+    ''' last result, and a fresh one is answered at once.
     ''' </summary>
     Private Shared Sub Fresh(Of T As Form)()
         Dim f = Ui.MyForm(Of T)()
@@ -43,7 +43,6 @@ Public Class ViewsTests
     End Sub
 
     Private Shared Function OpenViews(Optional user As String = "admin", Optional password As String = "admin") As TalnoDor.Views
-        Fresh(Of TalnoDor.Choose_Database)()
         Dim main = Programs.StartTalnoDor(user, password)
         Ui.Run(Sub() main.Controls(0).Controls.OfType(Of Button)().First(Function(b) b.Text = "Views").PerformClick())
         Return Ui.MyForm(Of TalnoDor.Views)()
@@ -325,7 +324,6 @@ Public Class ViewsTests
 
     <Fact>
     Public Sub ItemActivityHistoryOpensFromCheckItemInfo()
-        Fresh(Of TalnoDor.Choose_Database)()
         Dim main = Programs.StartTalnoDor()
         Ui.Run(Sub() main.Controls(0).Controls.OfType(Of Button)().First(Function(b) b.Text = "Check Item Information").PerformClick())
         Dim check = Ui.MyForm(Of TalnoDor.CheckItemInfo)()
