@@ -34,13 +34,20 @@ Public Class PointOfSaleTests
     Private Shared Function OpenPos(Optional multiSale As Boolean = False) As Form
         Dim main = Programs.StartTalnoDor()
         Ui.SetSetting("TalnoDor", "POSMultiSale", multiSale)
+        Return ShowPos(main)
+    End Function
+
+    Private Shared Function ShowPos(main As Form) As Form
         Ui.Run(Sub() main.Controls(0).Controls.OfType(Of Button)().First(Function(b) b.Text = "Point of Sale").PerformClick())
         Return Ui.MyForm(Of TalnoDor.PointOfSale)()
     End Function
 
     ''' <summary>Point of Sale with a sale set, a customer by serial and the items in the cart, 2 of each.</summary>
     Private Shared Function PosWithCart(multiSale As Boolean, ParamArray codes As String()) As Form
-        Dim pos = OpenPos(multiSale)
+        Return FillCart(OpenPos(multiSale), codes)
+    End Function
+
+    Private Shared Function FillCart(pos As Form, ParamArray codes As String()) As Form
         ClickItem(pos, "SetButton")
         ClickItem(pos, "SerialButtonItem")
         For Each code In codes
@@ -160,10 +167,12 @@ Public Class PointOfSaleTests
     End Sub
 
     <Fact>
-    Public Sub ViewsTodaysSales()
+    Public Sub APointOfSaleOpenedAgainShowsTodaysSales()
         Dim a = NewItem(20, 10)
         Dim pos = PosWithCart(False, a)
         Sell(pos)
+        Ui.Run(Sub() pos.Close())
+        pos = ShowPos(Ui.Run(Function() Application.OpenForms.OfType(Of TalnoDor.Loading)().First()))
         Press(pos, "ViewSalesButton")
         Assert.Contains(Grid(pos, "SoldDataGridView").Rows.Cast(Of DataRow)(), Function(r) CStr(r("ItemName")) = "Item " & a)
         Ui.AssertAllAnswered()
@@ -265,5 +274,19 @@ Public Class PointOfSaleTests
         Assert.Equal(0, Ui.Run(Function() F(Of DataGridView)(pos, "SellingCartDataGridView").RowCount))
         Assert.Equal(Now.DayOfYear & "C" & (no + 1) & Today.Year, Ui.GetField(pos, "SCode"))
         Assert.Equal("", F(Of TextBox)(pos, "TotalCostTextBox").Text)
+    End Sub
+
+    <Fact>
+    Public Sub ResetSalesClearsTheCartForTheNextCustomerToBeSold()
+        Dim a = NewItem(20, 10), b = NewItem(30, 10)
+        Dim pos = PosWithCart(False, a)
+        Sell(pos)
+        Ui.Answer("Reset to Next Customer", "Yes")
+        ClickItem(pos, "RestSalesButtonItem")
+        Assert.Equal(0, Ui.Run(Function() F(Of DataGridView)(pos, "SellingCartDataGridView").RowCount))
+        Assert.Equal("", F(Of TextBox)(pos, "TotalCostTextBox").Text)
+        Dim code = Sell(FillCart(pos, b))
+        Ui.AssertAllAnswered()
+        Assert.Equal(1L, CLng(Programs.Scalar("SELECT COUNT(*) FROM DailySales WHERE SaleCode = @0 AND ItemCode = @1", code, b)))
     End Sub
 End Class

@@ -99,6 +99,28 @@ Public NotInheritable Class Programs
         Return ShowMainForm("CyvoBex")
     End Function
 
+    ''' <summary>A machine where the program never ran: its saved settings are gone and it reads their defaults.</summary>
+    Public Shared Sub ForgetSettings(program As String)
+        ' Mono's provider keeps them in a user.config below the local application data folder.
+        For Each saved In IO.Directory.GetFiles(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "user.config", IO.SearchOption.AllDirectories)
+            If IO.File.ReadAllText(saved).Contains("<" & program & ".My.MySettings>") Then IO.File.Delete(saved)
+        Next
+        Ui.Run(Sub() Ui.Settings(program).Reload())
+    End Sub
+
+    ''' <summary>The next start of the program: a new process reads the settings that the last one saved.</summary>
+    Public Shared Sub ReadSavedSettings(program As String)
+        Ui.Run(Sub() Ui.Settings(program).Reload())
+    End Sub
+
+    ''' <summary>A normal close: the main window closes and My.Application's shutdown saves the settings.</summary>
+    Public Shared Sub Close(program As String, main As Form)
+        Ui.Run(Sub()
+                   main.Close()
+                   Ui.CallPrivate(Application(program), "OnShutdown")
+               End Sub)
+    End Sub
+
     Public Shared Sub LogIn(form As Form, userBox As String, passwordBox As String, user As String, password As String)
         Ui.Find(Of TextBox)(form, userBox).Text = user
         Ui.Find(Of TextBox)(form, passwordBox).Text = password

@@ -9,7 +9,10 @@ Public Class StartTests
         Programs.PrepareSettings("TalnoDor")
     End Sub
 
+    Private madeDocuments As String
+
     Public Sub Dispose() Implements IDisposable.Dispose
+        If madeDocuments IsNot Nothing AndAlso IO.Directory.Exists(madeDocuments) Then IO.Directory.Delete(madeDocuments, True)
         SetVariable("ExpiryDate", "150")
         Programs.Sql("UPDATE Variables SET ConstantValue = NOW() WHERE ConstantName = 'LstOpnDate'")
     End Sub
@@ -95,6 +98,29 @@ Public Class StartTests
         Ui.AssertAllAnswered()
         Assert.True(CBool(Ui.Setting("TalnoDor", "SettingsSet")))
         Assert.Equal("Thank you, come again", Ui.Setting("TalnoDor", "POSTnkYou"))
+    End Sub
+
+    <Fact>
+    Public Sub TheSettingsSavedAtTheFirstLoginServeTheNextStarts()
+        Programs.ForgetSettings("TalnoDor")
+        ' Without a documents path the login makes Documents\TalnoDor, which then wins over the other tests' path.
+        Dim made = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "TalnoDor")
+        If Not IO.Directory.Exists(made) Then madeDocuments = made
+        LogIn("admin", "admin")
+        Ui.OnForm("ApplicationSettings", Sub(f) Ui.Click(f, "SaveButton"))
+        Ui.Answer("Connection to Database Succesfull!")
+        Programs.RunStartup("TalnoDor")
+        Programs.Close("TalnoDor", Programs.ShowMainForm("TalnoDor"))
+        For Each start In {"second", "third"}
+            Programs.ReadSavedSettings("TalnoDor")
+            LogIn("admin", "admin")
+            Ui.Answer("Connection to Database Succesfull!")
+            Programs.RunStartup("TalnoDor")
+            Dim main = Programs.ShowMainForm("TalnoDor")
+            Ui.AssertAllAnswered()
+            Assert.True(CBool(Ui.Setting("TalnoDor", "loaded")), start & " start")
+            Programs.Close("TalnoDor", main)
+        Next
     End Sub
 
     <Fact>

@@ -402,7 +402,8 @@ Public NotInheritable Class Ui
     Public Shared Function Settings(assemblyName As String) As ApplicationSettingsBase
         Dim asm = AppDomain.CurrentDomain.GetAssemblies().FirstOrDefault(Function(a) a.GetName().Name = assemblyName)
         If asm Is Nothing Then asm = Assembly.Load(assemblyName)
-        Return DirectCast(MyType(asm, "MySettings").GetProperty("Default", BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic).GetValue(Nothing), ApplicationSettingsBase)
+        ' Made on the UI thread: the first use of My.Settings joins its save to that thread's My.Application shutdown.
+        Return Run(Function() DirectCast(MyType(asm, "MySettings").GetProperty("Default", BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic).GetValue(Nothing), ApplicationSettingsBase))
     End Function
 
     Public Shared Function Setting(assemblyName As String, name As String) As Object

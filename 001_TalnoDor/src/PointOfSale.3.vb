@@ -256,7 +256,7 @@ Partial Public Class PointOfSale
     End Sub
 #End Region
 
-    Private Sub ResetButin_Click(sender As Object, e As EventArgs) Handles ResetButin.Click
+    Private Sub ResetButin_Click(sender As Object, e As EventArgs) Handles ResetButin.Click, RestSalesButtonItem.Click
         Dim KillSales As MsgBoxResult = MsgBox("Are You sure You want to Reset to Next Customer", MsgBoxStyle.Question + MsgBoxStyle.AbortRetryIgnore + MsgBoxStyle.OkCancel, "Reset?")
         If KillSales = DialogResult.Yes Then
             SellOnlyButton.Enabled = True
@@ -335,10 +335,11 @@ Partial Public Class PointOfSale
         SaleType = StatusLabel.Text
         Items = LoadSaleItems(Acon, ItemName1ComboBox)
         FillCustomers()
+        Reload()
     End Sub
 
     ''' <summary>Opens the sale area for the next customer, with its sale number and code and the selling mode.</summary>
-    Private Sub SetButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SetButton.Click, RestSalesButtonItem.Click
+    Private Sub SetButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SetButton.Click
         FrmName = NextSale(Acon, Queries.GetNxtPOSNo, SaleNo, SCode)
         Text = FrmName
         SaleType = StatusLabel.Text
