@@ -841,6 +841,15 @@ Namespace DevComponents.DotNetBar.Controls
             DataSource = table
         End Sub
 
+        ' Mono's DataGridView never raises CellContentDoubleClick; .NET's raises it when a cell's content is
+        ' double-clicked. Mono does raise CellMouseDoubleClick for the cell under the pointer.
+        Protected Overrides Sub OnCellMouseDoubleClick(e As DataGridViewCellMouseEventArgs)
+            MyBase.OnCellMouseDoubleClick(e)
+            If e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 AndAlso Type.GetType("Mono.Runtime") IsNot Nothing Then
+                OnCellContentDoubleClick(New DataGridViewCellEventArgs(e.ColumnIndex, e.RowIndex))
+            End If
+        End Sub
+
         ' Mono's Rows.RemoveAt on a bound grid drops a grid row but leaves the record in the data
         ' source, so the grid then shows the wrong records (the .NET one deletes the record).
         Protected Overrides Function CreateRowsInstance() As DataGridViewRowCollection

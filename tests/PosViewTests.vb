@@ -90,15 +90,10 @@ Public Class PosViewTests
         Ui.Answer("Do you want to Load this Sales", "Yes")
         Dim grid = CType(Ui.GetField(pos, "CSalesSummaryDataGridView"), DataGridView)
         Dim row = Column(pos, "CSalesSummaryDataGridView", "SaleCode").IndexOf(code)
-        Dim doubleClick = Sub()
-                              grid.CurrentCell = grid.Rows(row).Cells(0)
-                              Ui.CallPrivate(grid, "OnCellContentDoubleClick", New DataGridViewCellEventArgs(0, row))
-                          End Sub
-        Ui.Run(doubleClick)
+        Ui.DoubleClickCell(grid, row, 0)
         Assert.Equal({"Item " & code}, Column(pos, "CSalesSummaryDataGridView", "ItemName"))
         Assert.Equal({"3"}, Column(pos, "CSalesSummaryDataGridView", "NumberSold"))
-        row = 0
-        Ui.Run(doubleClick)
+        Ui.DoubleClickCell(grid, 0, 0)
         Ui.AssertAllAnswered()
         Assert.Contains(code, Column(pos, "CSalesSummaryDataGridView", "SaleCode"))
     End Sub

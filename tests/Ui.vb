@@ -327,6 +327,24 @@ Public NotInheritable Class Ui
             End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Double-clicks a grid's cell as the mouse does: the cell is selected and so shown, the pointer moves onto it and
+    ''' the grid gets a double-click's button messages (down, up, double-click, up), from which Mono raises its events.
+    ''' </summary>
+    Public Shared Sub DoubleClickCell(grid As DataGridView, row As Integer, column As Integer)
+        Run(Sub()
+                grid.CurrentCell = grid.Rows(row).Cells(column)   ' scrolls it into view
+                Dim cell = grid.GetCellDisplayRectangle(column, row, False)
+                If cell.IsEmpty Then Throw New InvalidOperationException($"Cell ({row}, {column}) of {grid.Name} is not shown.")
+                Dim x = cell.X + cell.Width \ 2, y = cell.Y + cell.Height \ 2
+                Cursor.Position = grid.PointToScreen(New Point(x, y))
+                Dim wndProc = GetType(Control).GetMethod("WndProc", BindingFlags.Instance Or BindingFlags.NonPublic)
+                For Each message In {&H201, &H202, &H203, &H202}   ' WM_LBUTTONDOWN, WM_LBUTTONUP, WM_LBUTTONDBLCLK, WM_LBUTTONUP
+                    wndProc.Invoke(grid, {Windows.Forms.Message.Create(grid.Handle, message, New IntPtr(If(message = &H202, 0, 1)), New IntPtr(y << 16 Or x))})
+                Next
+            End Sub)
+    End Sub
+
     Private Const AnyMember As BindingFlags = BindingFlags.Instance Or BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.DeclaredOnly
 
     Private Shared Function Hierarchy(target As Object) As IEnumerable(Of Type)
