@@ -71,17 +71,9 @@ Public Class PointOfSaleTests
         Return Ui.Run(Function() CType(F(Of DataGridView)(pos, name).DataSource, DataTable))
     End Function
 
-    Private Shared Function Pdfs() As Integer
-        Dim dir = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
-        Return If(IO.Directory.Exists(dir), IO.Directory.GetFiles(dir, "*.pdf").Length, 0)
-    End Function
-
-    Private Shared Sub AssertPrinted(before As Integer)
-        Dim deadline = Now.AddSeconds(20)
-        While Pdfs() <= before AndAlso Now < deadline
-            Threading.Thread.Sleep(300)
-        End While
-        Assert.True(Pdfs() > before, "No PDF was printed.")
+    ''' <summary>The report printed since <paramref name="before"/> shows its name, a column header, a row's value and the footer.</summary>
+    Private Shared Sub AssertReportPrinted(before As String(), name As String, header As String, value As String)
+        Programs.AssertPrinted(before, name, header, value, "This Report was Printed By Administrator System on")
     End Sub
 
     <Fact>
@@ -155,15 +147,16 @@ Public Class PointOfSaleTests
 
     <Fact>
     Public Sub SellAndPrintPrintsTheReceipt()
-        Dim pos = PosWithCart(False, NewItem(20, 10))
+        Dim code = NewItem(20, 10)
+        Dim pos = PosWithCart(False, code)
         Press(pos, "CalcTotalButton")
-        Dim before = Pdfs()
+        Dim before = Programs.Pdfs()
         Ui.Answer("Cornfirm Money Collected", "Yes")
         Ui.Answer("Reprint this Sale?", "Yes")
         Ui.Answer("Reprint This Customer Sales", "Yes")
         Press(pos, "SellPrintButton")
         Ui.AssertAllAnswered()
-        AssertPrinted(before)
+        Programs.AssertPrinted(before, "Item " & code, "Total Paid is : 40", "Sales Person Administrator System")
     End Sub
 
     <Fact>
@@ -224,26 +217,27 @@ Public Class PointOfSaleTests
     ' Mono's print dialog keeps its first answer into the next ShowDialog (see New), so each report has its own test.
     <Fact>
     Public Sub PrintsTodaysSales()
-        Dim pos = PosWithCart(False, NewItem(20, 10))
+        Dim code = NewItem(20, 10)
+        Dim pos = PosWithCart(False, code)
         Sell(pos)
-        Dim before = Pdfs()
+        Dim before = Programs.Pdfs()
         Ui.OnForm("DialogForm", Sub(form) form.DialogResult = DialogResult.OK)
         Press(pos, "PrntSalesButtonX")
         Ui.AssertAllAnswered()
-        AssertPrinted(before)
+        AssertReportPrinted(before, "Computer Sales Invoice", "ItemName", code)
     End Sub
 
     <Fact>
     Public Sub PrintsTheCustomerPurchases()
         Dim pos = PosWithCart(False, NewItem(20, 10))
-        Sell(pos)
+        Dim code = Sell(pos)
         ClickMenu(pos, "OldSalesToolStripMenuItem")
-        Dim before = Pdfs()
+        Dim before = Programs.Pdfs()
         Ui.Answer("Full name of the Report", "OK", "Customer Purchases")
         Ui.OnForm("DialogForm", Sub(form) form.DialogResult = DialogResult.OK)
         Press(pos, "PntCPurButtonX")
         Ui.AssertAllAnswered()
-        AssertPrinted(before)
+        AssertReportPrinted(before, "Customer Purchases", "SaleCode", code)
     End Sub
 
     <Fact>

@@ -40,17 +40,9 @@ Public Class PosSellTests
         Return Ctl(Of DataGridView)(pos, "SellingCartDataGridView")
     End Function
 
-    Private Shared Function Pdfs() As Integer
-        Dim dir = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
-        Return If(IO.Directory.Exists(dir), IO.Directory.GetFiles(dir, "*.pdf").Length, 0)
-    End Function
-
-    Private Shared Sub AssertPrinted(before As Integer)
-        Dim deadline = Now.AddSeconds(20)
-        While Pdfs() <= before AndAlso Now < deadline
-            Threading.Thread.Sleep(300)
-        End While
-        Assert.True(Pdfs() > before, "No PDF was printed.")
+    ''' <summary>The receipt printed since <paramref name="before"/> shows its item, what was paid and who sold it.</summary>
+    Private Shared Sub AssertReceiptPrinted(before As String(), code As String, paid As String)
+        Programs.AssertPrinted(before, "ITEM " & code.ToUpper(), "Total Paid is : NGN " & paid, "Sales Person: admin")
     End Sub
 
     <Fact>
@@ -142,25 +134,30 @@ Public Class PosSellTests
 
     <Fact>
     Public Sub SellAndPrintPrintsTheReceipt()
-        Dim pos = StartWithCart(NewItem(20, 10))
+        Dim code = NewItem(20, 10)
+        Dim pos = StartWithCart(code)
         Ui.Run(Sub() Ctl(Of Button)(pos, "CalcTotalButton").PerformClick())
-        Dim before = Pdfs()
+        Dim before = Programs.Pdfs()
         Ui.Answer("Cornfirm Money Collected", "Yes")
         Ui.Answer("Reprint this Sale?", "Yes")
         Ui.Answer("Reprint This Customer Sales", "Yes")
         Ui.Run(Sub() Ctl(Of Button)(pos, "SellPrintButton").PerformClick())
         Ui.AssertAllAnswered()
-        AssertPrinted(before)
+        AssertReceiptPrinted(before, code, "40.00")
     End Sub
 
     <Fact>
     Public Sub PrintsTheWholesaleInvoice()
-        Dim pos = StartWithCart(NewItem(20, 10))
-        Ui.Run(Sub() Ctl(Of Button)(pos, "CalcTotalButton").PerformClick())
-        Dim before = Pdfs()
+        Dim code = NewItem(20, 10)
+        Dim pos = StartWithCart(code)
+        Ui.Run(Sub()
+                   Item(pos, "CustomerTextBox").Text = "Mrs Ade Wholesale"
+                   Ctl(Of Button)(pos, "CalcTotalButton").PerformClick()
+               End Sub)
+        Dim before = Programs.Pdfs()
         Ui.Run(Sub() Ctl(Of Button)(pos, "WSPrintButtonX").PerformClick())
         Ui.AssertAllAnswered()
-        AssertPrinted(before)
+        Programs.AssertPrinted(before, "Customer: Mrs Ade Wholesale", code, "Total Paid: 40")
     End Sub
 
     <Fact>
@@ -205,33 +202,35 @@ Public Class PosSellTests
 
     <Fact>
     Public Sub ReprintsAReceiptOfToday()
-        Dim pos = StartWithCart(NewItem(20, 10))
+        Dim code = NewItem(20, 10)
+        Dim pos = StartWithCart(code)
         Dim receipt = SellOne(pos)
         Ui.Run(Sub() Ctl(Of ComboBox)(pos, "CustPurchasesComboBox").Text = "Customer:" & CInt(Ui.GetField(pos, "SaleNo")))
-        Dim before = Pdfs()
+        Dim before = Programs.Pdfs()
         Ui.Answer("Reprint this Sale?", "Yes")
         Ui.Answer("Reprint This Customer Sales", "Yes")
         Ui.Run(Sub() Ctl(Of Button)(pos, "ReprintButtonX").PerformClick())
         Ui.AssertAllAnswered()
         Assert.Contains("Total Cost is : NGN 40.00", Ui.Seen.First(Function(p) p.Caption = "Reprint this Sale?").Message)
-        AssertPrinted(before)
+        AssertReceiptPrinted(before, code, "40.00")
     End Sub
 
     <Fact>
     Public Sub OpensAndPrintsASavedSalesFile()
-        Dim pos = StartWithCart(NewItem(20, 10))
+        Dim code = NewItem(20, 10)
+        Dim pos = StartWithCart(code)
         Dim receipt = SellOne(pos)
         Dim dialog = Ctl(Of OpenFileDialog)(pos, "OpenFileDialog1")
         Ui.OnForm("DialogForm", Sub(f)
                                          dialog.FileName = receipt
                                          f.DialogResult = DialogResult.Cancel
                                      End Sub)
-        Dim before = Pdfs()
+        Dim before = Programs.Pdfs()
         Ui.Answer("Reprint this Sale?", "Yes")
         Ui.Answer("Reprint This Customer Sales", "Yes")
         Ui.Run(Sub() CType(Item(pos, "OpenSalesButtonItem"), DevComponents.DotNetBar.ButtonItem).RaiseClick())
         Ui.AssertAllAnswered()
-        AssertPrinted(before)
+        AssertReceiptPrinted(before, code, "40.00")
     End Sub
 
     <Fact>

@@ -187,22 +187,17 @@ Public Class PosViewTests
 
     <Fact>
     Public Sub PrintsTheCustomerPurchasesAndItemsSoldReports()
-        Sale("Print " & Guid.NewGuid().ToString("N").Substring(0, 6), Now, 90, 60, 3)
+        Dim code = Sale("Print " & Guid.NewGuid().ToString("N").Substring(0, 6), Now, 90, 60, 3)
         Dim pos = Programs.StartCyvoBex()
-        Dim pdfs = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
-        For Each job In {("CSalesRibbonTabItem", "TVASButtonItem", "SumryPrintButtonX"), ("SoldRibbonTabItem", "TVAButtonItem", "PrintButtonX")}
-            Dim before = If(IO.Directory.Exists(pdfs), IO.Directory.GetFiles(pdfs).Length, 0)
+        For Each job In {("CSalesRibbonTabItem", "TVASButtonItem", "SumryPrintButtonX", "SaleCode"), ("SoldRibbonTabItem", "TVAButtonItem", "PrintButtonX", "ItemName")}
+            Dim before = Programs.Pdfs()
             Use(pos, job.Item1)
             Use(pos, job.Item2)
             Ui.Answer("Please Enter the Full name of the Report", "OK", "Report " & job.Item3)
             Ui.OnForm("DialogForm", Sub(f) f.DialogResult = DialogResult.OK)
             Ui.Click(pos, job.Item3)
             Ui.AssertAllAnswered()
-            Dim waited = Stopwatch.StartNew()
-            While IO.Directory.GetFiles(pdfs).Length = before AndAlso waited.Elapsed.TotalSeconds < 20
-                Threading.Thread.Sleep(200)
-            End While
-            Assert.True(IO.Directory.GetFiles(pdfs).Length > before, job.Item3 & " printed nothing")
+            Programs.AssertPrinted(before, "Report " & job.Item3, job.Item4, code, "This Report was Printed By Administrator System on")
         Next
     End Sub
 

@@ -62,6 +62,43 @@ Public NotInheritable Class Programs
         End If
     End Sub
 
+    ''' <summary>The PDFs that the printer PDF (scripts/printer.sh) has written so far, under ~/PDF.</summary>
+    Public Shared Function Pdfs() As String()
+        Dim folder = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        Return If(IO.Directory.Exists(folder), IO.Directory.GetFiles(folder, "*.pdf"), Array.Empty(Of String)())
+    End Function
+
+    ''' <summary>
+    ''' Waits for the first PDF printed since <paramref name="before"/> was taken and checks that its text, as
+    ''' pdftotext reads it in the order drawn, holds every part. White space and hyphens do not count: narrow
+    ''' cells wrap their text, and break a long word with a hyphen that may read as a control character.
+    ''' </summary>
+    Public Shared Sub AssertPrinted(before As String(), ParamArray parts As String())
+        Dim deadline = Date.Now.AddSeconds(30)
+        Do
+            Dim pdf = Pdfs().Except(before).OrderBy(Function(f) IO.File.GetLastWriteTime(f)).FirstOrDefault()
+            If pdf IsNot Nothing Then
+                Using reader = Process.Start(New ProcessStartInfo("pdftotext", $"-raw ""{pdf}"" -") With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
+                    Dim text = Squeeze(reader.StandardOutput.ReadToEnd())
+                    reader.WaitForExit()
+                    ' A PDF that cups-pdf is still writing does not read yet.
+                    If reader.ExitCode = 0 Then
+                        For Each part In parts
+                            Xunit.Assert.Contains(Squeeze(part), text)
+                        Next
+                        Return
+                    End If
+                End Using
+            End If
+            If Date.Now > deadline Then Throw New Xunit.Sdk.XunitException("No PDF was printed.")
+            Threading.Thread.Sleep(300)
+        Loop
+    End Sub
+
+    Private Shared Function Squeeze(text As String) As String
+        Return System.Text.RegularExpressions.Regex.Replace(text, "[\s\p{C}-]", "")
+    End Function
+
     ''' <summary>Runs the program's own OnStartup (with the given command line) and returns its result.</summary>
     Public Shared Function RunStartup(program As String, ParamArray args As String()) As Object
         Return Ui.Run(Function()

@@ -271,23 +271,13 @@ Public Class StaffTests
         Ui.Click(f, "TransferButton")
         Assert.Equal((7.0, 5.0), (CDbl(Programs.Scalar("SELECT Store FROM CurrentStock WHERE ItemCode = @0", code)),
                                   CDbl(Programs.Scalar("SELECT StockQty FROM CurrentStock WHERE ItemCode = @0", code))))
-        Dim pdfs = PdfFiles()
+        Dim before = Programs.Pdfs()
         Ui.Answer("Full name of the Report", "OK", "Transfer List")
         Ui.Answer("Print", "OK")
         Ui.Click(f, "ButtonX1")
         Ui.AssertAllAnswered()
-        Dim printed = False
-        For i = 1 To 60
-            If PdfFiles().Except(pdfs).Any() Then printed = True : Exit For
-            Thread.Sleep(500)
-        Next
-        Assert.True(printed, "No PDF was written")
+        Programs.AssertPrinted(before, "Transfer List", "FORMER STORE VALUE", code, "This Report was Printed By Administrator System on")
     End Sub
-
-    Private Shared Function PdfFiles() As String()
-        Return {"/root/PDF", Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")}.Distinct().
-            Where(Function(d) Directory.Exists(d)).SelectMany(Function(d) Directory.GetFiles(d, "*.pdf")).ToArray()
-    End Function
 
     <Fact>
     Public Sub NewCustomerFromThePointOfSale()

@@ -188,17 +188,13 @@ Public Class StartTests
     <Fact>
     Public Sub ReprintsASavedSaleOnThePointOfSalePrinter()
         Dim sale = IO.Path.Combine(Programs.Documents, "Customer 7.Sales")
-        IO.File.WriteAllText(sale, "Corner Chemist" & vbCrLf & "PARACETAMOL 2 x 50 = 100")
-        Dim pdfs = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
-        Dim before = If(IO.Directory.Exists(pdfs), IO.Directory.GetFiles(pdfs).Length, 0)
+        IO.File.WriteAllText(sale, "1" & vbTab & "PT7" & vbTab & "PARACETAMOL 500" & vbCrLf & vbTab & "50" & vbTab & "2" & vbTab & "100" & vbCrLf & vbCrLf &
+                             "Total Cost is : 100" & vbCrLf & "Total Paid is : 100" & vbCrLf & "Sales was Made  at - 12/1/2026 10:00:00" & vbCrLf & "Sales Person Administrator System")
+        Dim before = Programs.Pdfs()
         Ui.Answer("Do You want to Print this Sales?", "Yes")
         Ui.Answer("Select Yes to Print With 'Point of Sale Printer'!", "Yes")
         Assert.False(CBool(Programs.RunStartup("TalnoDor", sale)))
         Ui.AssertAllAnswered()
-        Dim printed = Date.Now.AddSeconds(20)
-        Do Until (IO.Directory.Exists(pdfs) AndAlso IO.Directory.GetFiles(pdfs).Length > before) OrElse Date.Now > printed
-            Threading.Thread.Sleep(200)
-        Loop
-        Assert.True(IO.Directory.GetFiles(pdfs).Length > before, "no PDF printed")
+        Programs.AssertPrinted(before, "PARACETAMOL 500", "Total Paid is : 100", "Sales Person Administrator System")
     End Sub
 End Class

@@ -233,16 +233,11 @@ Public Class ViewsTests
         Assert.Contains(InStock, text)
         Assert.Contains(OutStock, text)
 
-        Dim pdfs = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
-        Dim before = If(IO.Directory.Exists(pdfs), IO.Directory.GetFiles(pdfs).Length, 0)
+        Dim before = Programs.Pdfs()
         Ui.Answer("Full name of the Report", "OK", "Views " & Tag)
         Ui.Answer("Print", "OK")
         Use(v, "PrintRptButton")
-        For i = 1 To 100
-            If IO.Directory.Exists(pdfs) AndAlso IO.Directory.GetFiles(pdfs).Length > before Then Exit For
-            Threading.Thread.Sleep(200)
-        Next
-        Assert.True(IO.Directory.GetFiles(pdfs).Length > before, "no PDF printed")
+        Programs.AssertPrinted(before, "Views " & Tag, "ItemName", InStock, "This Report was Printed By Administrator System on")
         AssertAnswered()
     End Sub
 

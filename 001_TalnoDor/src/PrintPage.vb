@@ -6,10 +6,15 @@ Imports System.Drawing.Printing
 ''' </summary>
 Partial Public Class PrintMe
 
+    ' Text is drawn without a clipping box, which on Mono's printer Graphics can come out smaller than
+    ' the text and cut it away; the layout rectangle's width still wraps the text.
+    Private Shared ReadOnly Unclipped As New StringFormat(StringFormatFlags.NoClip)
+
     ''' <summary>
-    ''' Draws the logo and header on the first page, then the grid's rows or the text from where the
-    ''' last page stopped, then the footer and thank-you message, in the given font inside the
-    ''' margined paper size (the page margins when none is given).
+    ''' Draws the logo and header on the first page, then the grid's rows (under its column headers
+    ''' on every page) and the totals, or the text's lines, from where the last page stopped, then the
+    ''' footer and thank-you message, in the given font inside the margined paper size (the page
+    ''' margins when none is given). What does not fit goes on to the next page, the footer too.
     ''' </summary>
     Private Sub PrintMe_PrintPage(ByVal sender As Object, ByVal e As PrintPageEventArgs)
         Dim PFont As Font = If(prntFont, New Font("Times New Roman", 10))
@@ -17,10 +22,14 @@ Partial Public Class PrintMe
         If prntMarginedPaperSize IsNot Nothing And prntPaperSize IsNot Nothing Then
             Area = New RectangleF((prntPaperSize.Width - prntMarginedPaperSize.Width) / 2, (prntPaperSize.Height - prntMarginedPaperSize.Height) / 2, prntMarginedPaperSize.Width, prntMarginedPaperSize.Height)
         End If
+        ' The page is laid out in points, from the hundredths of an inch that paper sizes are given in:
+        ' Mono's printer Graphics places and measures text in points whatever its page unit says.
+        e.Graphics.PageUnit = GraphicsUnit.Point
+        Area = New RectangleF(Area.X * 0.72F, Area.Y * 0.72F, Area.Width * 0.72F, Area.Height * 0.72F)
         Dim LineHeight As Single = PFont.GetHeight(e.Graphics)
         Dim Footer As String = prntFooter
         If prntIsDatagrid Then Footer = Footer & vbCrLf & prntThankYouMessage
-        Dim Bottom As Single = Area.Bottom - e.Graphics.MeasureString(Footer, PFont, CInt(Area.Width)).Height
+        Dim Bottom As Single = Area.Bottom - DrawText(e, Footer, PFont, Area.Left, 0, Area.Width, False)
         Dim Y As Single = Area.Top
 
         If PageNo = 0 Then
@@ -30,55 +39,70 @@ Partial Public Class PrintMe
             End If
             Dim Header As String = prntHeader
             If prntCashier <> "" Then Header = Header & vbCrLf & "Cashier: " & prntCashier & vbCrLf & "Customer: " & prntCustomer & vbCrLf & "Sale Code: " & prntString & vbCrLf & PrntSaleDateTime
-            Y += DrawText(e, Header, PFont, Area, Y)
+            Y += DrawText(e, Header, PFont, Area.Left, Y, Area.Width)
         End If
         PageNo += 1
 
+        ' The body, a row of cells a line: the grid's visible columns, or one cell across the page.
+        Dim Body As New List(Of String())
         If prntIsDatagrid Then
             Dim Columns As New List(Of DataGridViewColumn)
             For Each Column As DataGridViewColumn In prntDataGrid.Columns
                 If Column.Visible Then Columns.Add(Column)
             Next
-            Dim Width As Single = Area.Width / Math.Max(1, Columns.Count)
-            For i As Integer = 0 To Columns.Count - 1
-                e.Graphics.DrawString(Columns(i).HeaderText, New Font(PFont, FontStyle.Bold), Brushes.Black, New RectangleF(Area.Left + i * Width, Y, Width, LineHeight))
+            For Each Row As DataGridViewRow In prntDataGrid.Rows
+                If Not Row.IsNewRow Then Body.Add(Columns.Select(Function(Column) CStr(Row.Cells(Column.Index).FormattedValue)).ToArray())
             Next
-            Y += LineHeight
-            Do While NextRow < prntDataGrid.Rows.Count
-                If Y + LineHeight > Bottom Then
-                    e.HasMorePages = True
-                    Exit Sub
-                End If
-                For i As Integer = 0 To Columns.Count - 1
-                    e.Graphics.DrawString(CStr(prntDataGrid.Rows(NextRow).Cells(Columns(i).Index).FormattedValue), PFont, Brushes.Black, New RectangleF(Area.Left + i * Width, Y, Width, LineHeight))
-                Next
-                Y += LineHeight
-                NextRow += 1
-            Loop
-            If prntCashier <> "" Then Y += DrawText(e, "Total Cost: " & TotalCost & vbCrLf & "Total Paid: " & TotalPaid, PFont, Area, Y)
+            If prntCashier <> "" Then
+                Body.Add({"Total Cost: " & TotalCost})
+                Body.Add({"Total Paid: " & TotalPaid})
+            End If
+            If NextRow < Body.Count And Columns.Count > 0 Then
+                Y += DrawRow(e, Columns.Select(Function(Column) Column.HeaderText).ToArray(), New Font(PFont, FontStyle.Bold), Area, Y)
+            End If
         ElseIf prntIsString And prntString <> "" Then
-            ' For text NextRow counts the characters already printed.
-            Dim Fitted, Lines As Integer
-            Dim Rest As String = prntString.Substring(NextRow)
-            e.Graphics.MeasureString(Rest, PFont, New SizeF(Area.Width, Math.Max(LineHeight, Bottom - Y)), StringFormat.GenericTypographic, Fitted, Lines)
-            Y += DrawText(e, Rest.Substring(0, Fitted), PFont, Area, Y)
-            NextRow += Fitted
-            If NextRow < prntString.Length Then
+            For Each Line As String In prntString.Split({vbCrLf, vbLf}, StringSplitOptions.None)
+                Body.Add({Line})
+            Next
+        End If
+        Dim PageTop As Single = Y
+
+        ' NextRow counts the lines of the body already printed.
+        Do While NextRow < Body.Count
+            Dim Height As Single = Math.Max(LineHeight, DrawRow(e, Body(NextRow), PFont, Area, Y, False))
+            If Y + Height > Bottom And Y > PageTop Then
                 e.HasMorePages = True
                 Exit Sub
             End If
+            DrawRow(e, Body(NextRow), PFont, Area, Y)
+            Y += Height
+            NextRow += 1
+        Loop
+        If Y > Bottom And Y > Area.Top Then
+            ' The footer goes alone on the next page.
+            e.HasMorePages = True
+            Exit Sub
         End If
 
-        DrawText(e, Footer, PFont, Area, Math.Max(Y, Bottom))
+        DrawText(e, Footer, PFont, Area.Left, Bottom, Area.Width)
         e.HasMorePages = False
         NextRow = 0
         PageNo = 0
     End Sub
 
-    ''' <summary>Draws wrapped text at Top and returns the height it took.</summary>
-    Private Function DrawText(ByVal e As PrintPageEventArgs, ByVal Text As String, ByVal PFont As Font, ByVal Area As RectangleF, ByVal Top As Single) As Single
-        Dim Height As Single = e.Graphics.MeasureString(Text, PFont, CInt(Area.Width)).Height
-        e.Graphics.DrawString(Text, PFont, Brushes.Black, New RectangleF(Area.Left, Top, Area.Width, Height))
+    ''' <summary>Draws (or only measures) a row's cells side by side across the area and returns the height it takes.</summary>
+    Private Function DrawRow(ByVal e As PrintPageEventArgs, ByVal Cells As String(), ByVal PFont As Font, ByVal Area As RectangleF, ByVal Top As Single, Optional ByVal Draw As Boolean = True) As Single
+        Dim Width As Single = Area.Width / Cells.Length
+        Dim Height As Single = 0
+        For i As Integer = 0 To Cells.Length - 1
+            Height = Math.Max(Height, DrawText(e, Cells(i), PFont, Area.Left + i * Width, Top, Width, Draw))
+        Next
         Return Height
+    End Function
+
+    ''' <summary>Draws (or only measures) text wrapped to Width at Left, Top and returns the height it takes.</summary>
+    Private Function DrawText(ByVal e As PrintPageEventArgs, ByVal Text As String, ByVal PFont As Font, ByVal Left As Single, ByVal Top As Single, ByVal Width As Single, Optional ByVal Draw As Boolean = True) As Single
+        If Draw Then e.Graphics.DrawString(Text, PFont, Brushes.Black, New RectangleF(Left, Top, Width, 0), Unclipped)
+        Return e.Graphics.MeasureString(Text, PFont, New SizeF(Width, 0), Unclipped).Height
     End Function
 End Class
