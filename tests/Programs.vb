@@ -142,7 +142,7 @@ Public NotInheritable Class Programs
         For Each saved In IO.Directory.GetFiles(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "user.config", IO.SearchOption.AllDirectories)
             If IO.File.ReadAllText(saved).Contains("<" & program & ".My.MySettings>") Then IO.File.Delete(saved)
         Next
-        Ui.Run(Sub() Ui.Settings(program).Reload())
+        ReadSavedSettings(program)
     End Sub
 
     ''' <summary>The next start of the program: a new process reads the settings that the last one saved.</summary>

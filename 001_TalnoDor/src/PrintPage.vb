@@ -29,7 +29,7 @@ Partial Public Class PrintMe
         Dim LineHeight As Single = PFont.GetHeight(e.Graphics)
         Dim Footer As String = prntFooter
         If prntIsDatagrid Then Footer = Footer & vbCrLf & prntThankYouMessage
-        Dim Bottom As Single = Area.Bottom - DrawText(e, Footer, PFont, Area.Left, 0, Area.Width, False)
+        Dim Bottom As Single = Area.Bottom - TextHeight(e, Footer, PFont, Area.Width)
         Dim Y As Single = Area.Top
 
         If PageNo = 0 Then
@@ -39,7 +39,8 @@ Partial Public Class PrintMe
             End If
             Dim Header As String = prntHeader
             If prntCashier <> "" Then Header = Header & vbCrLf & "Cashier: " & prntCashier & vbCrLf & "Customer: " & prntCustomer & vbCrLf & "Sale Code: " & prntString & vbCrLf & PrntSaleDateTime
-            Y += DrawText(e, Header, PFont, Area.Left, Y, Area.Width)
+            DrawRow(e, {Header}, PFont, Area, Y)
+            Y += TextHeight(e, Header, PFont, Area.Width)
         End If
         PageNo += 1
 
@@ -58,7 +59,10 @@ Partial Public Class PrintMe
                 Body.Add({"Total Paid: " & TotalPaid})
             End If
             If NextRow < Body.Count And Columns.Count > 0 Then
-                Y += DrawRow(e, Columns.Select(Function(Column) Column.HeaderText).ToArray(), New Font(PFont, FontStyle.Bold), Area, Y)
+                Dim Headers As String() = Columns.Select(Function(Column) Column.HeaderText).ToArray()
+                Dim HeaderFont As New Font(PFont, FontStyle.Bold)
+                DrawRow(e, Headers, HeaderFont, Area, Y)
+                Y += RowHeight(e, Headers, HeaderFont, Area)
             End If
         ElseIf prntIsString And prntString <> "" Then
             For Each Line As String In prntString.Split({vbCrLf, vbLf}, StringSplitOptions.None)
@@ -69,7 +73,7 @@ Partial Public Class PrintMe
 
         ' NextRow counts the lines of the body already printed.
         Do While NextRow < Body.Count
-            Dim Height As Single = Math.Max(LineHeight, DrawRow(e, Body(NextRow), PFont, Area, Y, False))
+            Dim Height As Single = Math.Max(LineHeight, RowHeight(e, Body(NextRow), PFont, Area))
             If Y + Height > Bottom And Y > PageTop Then
                 e.HasMorePages = True
                 Exit Sub
@@ -84,25 +88,27 @@ Partial Public Class PrintMe
             Exit Sub
         End If
 
-        DrawText(e, Footer, PFont, Area.Left, Bottom, Area.Width)
+        DrawRow(e, {Footer}, PFont, Area, Bottom)
         e.HasMorePages = False
         NextRow = 0
         PageNo = 0
     End Sub
 
-    ''' <summary>Draws (or only measures) a row's cells side by side across the area and returns the height it takes.</summary>
-    Private Function DrawRow(ByVal e As PrintPageEventArgs, ByVal Cells As String(), ByVal PFont As Font, ByVal Area As RectangleF, ByVal Top As Single, Optional ByVal Draw As Boolean = True) As Single
+    ''' <summary>Draws a row's cells side by side across the area, each wrapped to its share of the width.</summary>
+    Private Sub DrawRow(ByVal e As PrintPageEventArgs, ByVal Cells As String(), ByVal PFont As Font, ByVal Area As RectangleF, ByVal Top As Single)
         Dim Width As Single = Area.Width / Cells.Length
-        Dim Height As Single = 0
         For i As Integer = 0 To Cells.Length - 1
-            Height = Math.Max(Height, DrawText(e, Cells(i), PFont, Area.Left + i * Width, Top, Width, Draw))
+            e.Graphics.DrawString(Cells(i), PFont, Brushes.Black, New RectangleF(Area.Left + i * Width, Top, Width, 0), Unclipped)
         Next
-        Return Height
+    End Sub
+
+    ''' <summary>The height a row takes: that of its tallest cell.</summary>
+    Private Function RowHeight(ByVal e As PrintPageEventArgs, ByVal Cells As String(), ByVal PFont As Font, ByVal Area As RectangleF) As Single
+        Return Cells.Max(Function(Cell) TextHeight(e, Cell, PFont, Area.Width / Cells.Length))
     End Function
 
-    ''' <summary>Draws (or only measures) text wrapped to Width at Left, Top and returns the height it takes.</summary>
-    Private Function DrawText(ByVal e As PrintPageEventArgs, ByVal Text As String, ByVal PFont As Font, ByVal Left As Single, ByVal Top As Single, ByVal Width As Single, Optional ByVal Draw As Boolean = True) As Single
-        If Draw Then e.Graphics.DrawString(Text, PFont, Brushes.Black, New RectangleF(Left, Top, Width, 0), Unclipped)
+    ''' <summary>The height that text wrapped to Width takes.</summary>
+    Private Function TextHeight(ByVal e As PrintPageEventArgs, ByVal Text As String, ByVal PFont As Font, ByVal Width As Single) As Single
         Return e.Graphics.MeasureString(Text, PFont, New SizeF(Width, 0), Unclipped).Height
     End Function
 End Class
