@@ -95,6 +95,9 @@ Public Class ItemsTests
         SetText(form, "ItemNameTextBox", "Item " & t, "StockQtyTextBox", "0")
         Ui.Answer("Stock Quantity not Valid")
         Ui.Click(form, "AddItemButton")
+        SetText(form, "StockQtyTextBox", "ten")
+        Ui.Answer("Stock Quantity not Valid")
+        Ui.Click(form, "AddItemButton")
         Ui.AssertAllAnswered()
         Assert.Equal(0L, Programs.Scalar("SELECT COUNT(*) FROM Items WHERE ItemName = @0", "Item " & t))
     End Sub

@@ -89,28 +89,28 @@ Public Class Add_New_Item
             Return False
         End If
 
-        If (StockQtyTextBox.Text <> "") AndAlso (StockQtyTextBox.Text > 0.1) Then
+        If (StockQtyTextBox.Text <> "") AndAlso IsNumeric(StockQtyTextBox.Text) AndAlso (StockQtyTextBox.Text > 0.1) Then
             StockQty = StockQtyTextBox.Text
         Else
             MsgBox("Stock Quantity not Valid", , "Data Input Error")
             Return False
         End If
 
-        If (StockLimitTextBox.Text <> "") AndAlso (StockLimitTextBox.Text > 0.1) Then
+        If (StockLimitTextBox.Text <> "") AndAlso IsNumeric(StockLimitTextBox.Text) AndAlso (StockLimitTextBox.Text > 0.1) Then
             StockLimit = StockLimitTextBox.Text
         Else
             MsgBox("Stock Limit not Valid", , "Data Input Error")
             Return False
         End If
 
-        If (UnitPriceTextBox.Text <> "") AndAlso (UnitPriceTextBox.Text > 0.1) Then
+        If (UnitPriceTextBox.Text <> "") AndAlso IsNumeric(UnitPriceTextBox.Text) AndAlso (UnitPriceTextBox.Text > 0.1) Then
             UnitPrice = UnitPriceTextBox.Text
         Else
             MsgBox("Unit Price not Valid", , "Data Input Error")
             Return False
         End If
 
-        If WSPriceTextBox.Text <> "" Then
+        If WSPriceTextBox.Text <> "" AndAlso IsNumeric(WSPriceTextBox.Text) Then
             WSPrice = WSPriceTextBox.Text
         Else
             MsgBox("Wholesale Price not Valid", , "Data Input Error")
@@ -317,6 +317,7 @@ Public Class Add_New_Item
                 If Acon.State <> ConnectionState.Open Then
                     Acon.Open()
                 End If
+                Acom.ExecuteNonQuery()
             Catch ex2 As Exception
             End Try
 
@@ -341,6 +342,7 @@ Public Class Add_New_Item
                 If Acon.State <> ConnectionState.Open Then
                     Acon.Open()
                 End If
+                Acom.Transaction = Acon.BeginTransaction()
                 Acom.ExecuteNonQuery()
                 Acom.CommandText = Queries.InsertIndustryInfs(NewItemCode, BatchNo, NafdacNo, ManDate, ExpDate, Storage, Warning, StaffUserName, Now)
                 If Acon.State <> ConnectionState.Open Then
@@ -357,6 +359,8 @@ Public Class Add_New_Item
                     Acon.Open()
                 End If
                 Acom.ExecuteNonQuery()
+                Acom.Transaction.Commit()
+                Acom.Transaction = Nothing
                 ClearAll()
                 msg = "You have Succcesfully added A New Item to your Shop Inventory" & vbCr & "Item Code = : " & NewItemCode & vbCr & "Item Name = : " & ItemName
                 MsgBox(msg)
@@ -369,6 +373,13 @@ Public Class Add_New_Item
                 Acom.ExecuteNonQuery()
 
             Catch ex As Exception
+                Try
+                    If Acom.Transaction IsNot Nothing Then
+                        Acom.Transaction.Rollback()
+                    End If
+                Catch exr As Exception
+                End Try
+                Acom.Transaction = Nothing
                 Try
                     MsgBox(ex.Message, , "User Error")
                     Acom.CommandText = Queries.InsertError(StaffUserName, ex.Message, ex.StackTrace, Now)
@@ -457,7 +468,7 @@ Public Class Add_New_Item
         ItemNameTextBox.Text = ""
         GenericNameComboBox.SelectedIndex = 0
         ManComboBox.SelectedIndex = 0
-        ManDateTimePicker.Value = Today.AddMonths(6)
+        ManDateTimePicker.Value = Today
         ExpDateTimePicker.Value = Today.AddYears(2)
         BatchNoTextBox.Text = "NYS"
         NafdacNoTextBox.Text = "NYS"
