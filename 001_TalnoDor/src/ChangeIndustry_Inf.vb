@@ -48,6 +48,7 @@ Public Class ChangeIndustry_Inf
 
     Private Sub UpdateButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateButton.Click
         Dim QueriesRan As Integer
+        Try
         For Each Row As DataGridViewRow In QuickInfDataGridView.Rows
             Acom.CommandText = queries.UpdateIndustryInf(CStr(Row.Cells("ItemCode").Value), CStr(Row.Cells("BatchNumber").Value), _
                                       CStr(Row.Cells("NafdacNumber").Value), ConvertToRealDate(Row.Cells("ManufactureDate").Value), _
@@ -62,6 +63,8 @@ Public Class ChangeIndustry_Inf
             Acom.ExecuteNonQuery()
         Next
         MsgBox("Industry Information Of : " & QueriesRan & " Items Updated")
+        Finally
         Acon.Close()
+        End Try
     End Sub
 End Class
