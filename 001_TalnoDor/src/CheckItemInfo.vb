@@ -158,7 +158,7 @@ Public Class CheckItemInfo
             Dim activities As New Views
             activities.GetItemActivity(CStr(QuickInfDataGridView.CurrentRow.Cells("ItemCode").Value))
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
