@@ -47,15 +47,20 @@ Public Class StartTests
 
     <Fact>
     Public Sub RefusesAWrongPasswordAndAnEmptyFieldThenAcceptsTheRightOne()
+        Dim clerk = "c" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Programs.Sql("INSERT INTO Users (Username, Surname, FirstName, Password, PrivilegeInt, PrivilegeString, EmployementDate, DateOfBirth, Updated) VALUES (@0, 'Clerk', 'Only', 'pw', 1, ',P001', NOW(), NOW(), NOW())", clerk)
         LogIn("admin", "wrong")
         Ui.Answer("Username or Password for :  admin is Not valid")
         LogIn("admin", "")
         Ui.Answer("Empty Field")
+        LogIn(clerk, "pw")
+        Ui.Answer("Sorry You Do not have Sufficient Priviledge")
         LogIn("admin", "admin")
         Ui.Answer("Connection to Database Succesfull!")
         Programs.RunStartup("TalnoDor")
         Ui.AssertAllAnswered()
         Assert.True(CBool(Ui.Setting("TalnoDor", "loaded")))
+        Assert.Equal("admin", Ui.Setting("TalnoDor", "Username"))
     End Sub
 
     <Fact>

@@ -145,6 +145,7 @@ Public Class Choose_Database
                         PrivilegeString = UsersDT.Rows(0).Item("PrivilegeString")
                         Password = UsersDT.Rows(0).Item("Password")
                         LoginTime = Now()
+                        If PrivilegeInt > 0 And PrivilegeString.IndexOf("P002") >= 0 Or PrivilegeInt = 10 Then
                         My.Settings.Surname = Surname
                         My.Settings.Firstname = Firstname
                         My.Settings.Password = Password
@@ -164,7 +165,6 @@ Public Class Choose_Database
                             End If
 
                         End If
-                        If PrivilegeInt > 0 And PrivilegeString.IndexOf("P002") >= 0 Or PrivilegeInt = 10 Then
 
                             Try
                                 Acom.CommandText = Queries.InsertEvent(Surname + " " + Firstname + " logged In", UnTextBox.Text, Now())
@@ -238,6 +238,7 @@ Public Class Choose_Database
 
             My.Settings.Password = ""
             My.Settings.Username = ""
+            Username = ""
             UNLabel.Text = Username
             MsgBox("Succesful Logout")
         End If
@@ -245,6 +246,10 @@ Public Class Choose_Database
     End Sub
 
     Private Sub ReButtonX_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReButtonX.Click
+        If Acon Is Nothing Then
+            MsgBox("Please Login First")
+            Exit Sub
+        End If
         If UnTextBox.Text <> "" And PsWTextBox.Text <> "" Then
             ADA = New MySqlDataAdapter(Queries.GetUserInf(UCase(UnTextBox.Text), True), Acon)
             UsersDT.Clear()
