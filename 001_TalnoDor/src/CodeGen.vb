@@ -48,6 +48,7 @@ Module CodeGen
                 If Acon.State <> ConnectionState.Open Then
                     Acon.Open()
                 End If
+                Acom.ExecuteNonQuery()
             Catch
             End Try
 
