@@ -330,6 +330,8 @@ Public Class StaffTests
     Public Sub BackupWritesTheScriptAndRestoreRunsIt()
         Dim vendor = Unique("VB")
         Programs.Sql("INSERT INTO Vendors (VendorCode, VendorName, VendorAddress, VendorSMS, UpdatedBy, UpDated) VALUES (@0, 'Backed up', 'It''s here', '1', 'admin', NOW())", vendor)
+        Programs.Sql("INSERT INTO Vendors (VendorCode, VendorName, VendorAddress, VendorSMS, UpdatedBy, UpDated) VALUES (@0, 'No number', 'Here', NULL, 'admin', NOW())", vendor & "N")
+        Dim code = NewItem()
         Dim main = Programs.StartTalnoDor()
         For Each old In Directory.GetFiles(Programs.Documents, "*.TalnoDorBackup")
             File.Delete(old)
@@ -347,6 +349,8 @@ Public Class StaffTests
         Assert.Equal("Backed up", Programs.Scalar("SELECT VendorName FROM Vendors WHERE VendorCode = @0", vendor))
         Assert.Equal("It's here", Programs.Scalar("SELECT VendorAddress FROM Vendors WHERE VendorCode = @0", vendor))
         Assert.Equal("admin", Programs.Scalar("SELECT Password FROM Users WHERE Username = 'admin'"))
+        Assert.Equal(DBNull.Value, Programs.Scalar("SELECT VendorSMS FROM Vendors WHERE VendorCode = @0", vendor & "N"))
+        Assert.True(CBool(Programs.Scalar("SELECT ISActive FROM Items WHERE ItemCode = @0", code)))
     End Sub
 
     <Fact>

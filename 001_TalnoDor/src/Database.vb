@@ -1,6 +1,7 @@
 Imports MySql.Data.Types
 Imports MySql.Data.MySqlClient
 Imports System.IO
+Imports System.Globalization
 
 Public Module [Database]
     Dim Acon As New MySqlConnection(My.Settings.OriginalConString) 'Here is the connection made to the db, It is placed at the bottom
@@ -158,6 +159,7 @@ Public Module [Database]
         Dim TableCom As MySqlCommand = Cn.CreateCommand()
         Mycms.CommandText = "SHOW TABLES FROM " & db
 
+        Try
         Cn.Open()
         Dim Rd As MySqlDataReader = Mycms.ExecuteReader()
         Dim output As String = ""
@@ -181,11 +183,12 @@ Public Module [Database]
                 If Rd.GetString("Null") <> "YES" Then output += " NOT NULL"
                 If Not IsDBNull(Rd("Default")) Then output += " DEFAULT '" & MySqlHelper.EscapeString(Rd.GetString("Default")) & "'"
                 If Rd.GetString("Extra") <> Nothing Then output += " " + Rd.GetString("Extra").ToUpper
-                If Rd.GetString("Key") = "PRI" Then PKey = "primary key(" & Rd.GetString("Field") & ")"
+                If Rd.GetString("Key") = "PRI" Then PKey &= If(PKey = "", "", ", ") & "`" & Rd.GetString("Field") & "`"
                 output += "," & vbNewLine
             End While
             If PKey = "" Then output = output.Remove(output.LastIndexOf(","), 1)
-            output += PKey & vbNewLine & ");" + vbNewLine + vbNewLine
+            If PKey <> "" Then output += "primary key(" & PKey & ")"
+            output += vbNewLine & ");" + vbNewLine + vbNewLine
             Rd.Close()
             ' now we write all the data out in the form of insert statements
             TableCom.CommandText = "SELECT * FROM " & tables(i)
@@ -202,8 +205,9 @@ Public Module [Database]
                 fields = Rd.FieldCount - 1
 
 
-                ' Both arrays are sized to this record's column count, indexed from 0 to fields.
+                ' The arrays are sized to this record's column count, indexed from 0 to fields.
                 Dim fieldnames(fields), fieldvalues(fields) As String
+                Dim isbinary(fields) As Boolean
 
                 ' for each field, we also get its value
                 For f As Integer = 0 To fields
@@ -214,9 +218,18 @@ Public Module [Database]
                         ' a string for displaying
                         If (Rd(f) IsNot System.DBNull.Value) Then
                             Try
-                                ' Assigning Rd(f) to a String converts the value; types that
-                                ' cannot convert fall into the catch.
-                                fieldvalues(f) = Rd(f)
+                                ' Dates, numbers, true/false and binary data are written in a form MySQL
+                                ' reads back; other values are converted to a String.
+                                If TypeOf Rd(f) Is DateTime Then
+                                    fieldvalues(f) = CDate(Rd(f)).ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture)
+                                ElseIf TypeOf Rd(f) Is Byte() Then
+                                    fieldvalues(f) = BitConverter.ToString(DirectCast(Rd(f), Byte())).Replace("-", "")
+                                    isbinary(f) = True
+                                ElseIf TypeOf Rd(f) Is Boolean Then
+                                    fieldvalues(f) = If(CBool(Rd(f)), "1", "0")
+                                Else
+                                    fieldvalues(f) = Convert.ToString(Rd(f), CultureInfo.InvariantCulture)
+                                End If
                                 If TypeOf Rd(f) Is MySqlDateTime Then fieldvalues(f) = Rd(f).Year & "-" & Rd(f).Month & "-" & Rd(f).Day & " " & Rd(f).Hour & ":" & Rd(f).Minute & ":" & Rd(f).Second
                             Catch e As InvalidCastException
                                 Dim type As String = Rd.GetDataTypeName(f)
@@ -255,13 +268,19 @@ Public Module [Database]
                 Next
 
                 For f As Integer = 0 To fields
-                    ' Escaping is needed because each value is wrapped in single quotes below;
-                    ' Nothing is left as it is.
-                    If fieldvalues(f) IsNot Nothing Then fieldvalues(f) = MySqlHelper.EscapeString(fieldvalues(f))
+                    ' Each value becomes a SQL literal: Nothing as NULL, binary data as a hex
+                    ' literal, and the rest escaped inside single quotes.
+                    If fieldvalues(f) Is Nothing Then
+                        fieldvalues(f) = "NULL"
+                    ElseIf isbinary(f) Then
+                        fieldvalues(f) = "X'" & fieldvalues(f) & "'"
+                    Else
+                        fieldvalues(f) = "'" & MySqlHelper.EscapeString(fieldvalues(f)) & "'"
+                    End If
                 Next
 
                 ' then we write out the field names and values
-                output += Join(fieldnames, ", ") + ")" & vbNewLine & "VALUES ('" & Join(fieldvalues, "', '") & "');" + vbNewLine
+                output += Join(fieldnames, ", ") + ")" & vbNewLine & "VALUES (" & Join(fieldvalues, ", ") & ");" + vbNewLine
             End While
             Rd.Close()
             output += vbNewLine + vbNewLine
@@ -277,6 +296,9 @@ Public Module [Database]
         outfile.Write(output)
         outfile.Close()
         MsgBox("Backup Succesfull & Please Check " & FullPath)
+        Finally
+            Cn.Dispose()
+        End Try
     End Sub
 
     Public Sub Restore()
