@@ -94,6 +94,7 @@ Public Class DeleteDBObject
                             Acon.Open()
                         End If
                         Acom.ExecuteNonQuery()
+                        ItemRadioButton_CheckedChanged(Nothing, EventArgs.Empty)
                     Else
                         MsgBox("Not Found", MsgBoxStyle.Exclamation)
                     End If
@@ -108,6 +109,7 @@ Public Class DeleteDBObject
                             Acon.Open()
                         End If
                         Acom.ExecuteNonQuery()
+                        ItemRadioButton_CheckedChanged(Nothing, EventArgs.Empty)
                     Else
                         MsgBox("Not Found", MsgBoxStyle.Exclamation)
                     End If
@@ -122,12 +124,14 @@ Public Class DeleteDBObject
                             Acon.Open()
                         End If
                         Acom.ExecuteNonQuery()
+                        ItemRadioButton_CheckedChanged(Nothing, EventArgs.Empty)
                     Else
                         MsgBox("Not Found", MsgBoxStyle.Exclamation)
                     End If
                     Acon.Close()
                 End If
             Catch ex As Exception
+                MsgBox("Could not delete " & DeleteComboBox.Text & ": " & ex.Message, MsgBoxStyle.Critical)
                 Try
                     Acom.CommandText = Queries.InsertError(My.Settings.Username, ex.Message, ex.StackTrace, Now)
                     If Acon.State <> ConnectionState.Open Then
