@@ -176,11 +176,14 @@ Public Class EditExistingItem
 
         Dim result As DialogResult = New_Category.ShowDialog()
         If result = Windows.Forms.DialogResult.OK Then
+            Dim wasLoaded As Boolean = Me.Loaded
+            Me.Loaded = False
             Me.FillcategoriesCombo()
             Dim temp As Integer = Me.Drugs.DrugBindingSource.Position
             Me.Drugs.FillDataSet()
             Me.Drugs.DrugBindingSource.Position = temp
             Me.Current(temp)
+            Me.Loaded = wasLoaded
         Else : MsgBox("No New category Added")
         End If
     End Sub
@@ -277,7 +280,7 @@ Public Class EditExistingItem
                 .DrugPrice.RetailPrice = CDbl(Me.RtlPriceTextBox.Text)
                 .DrugStock.StockQty = CDbl(Me.StockQtyTextBox.Text)
                 .DrugStock.StockLimit = CDbl(Me.StockLimitTextBox.Text)
-                .DrugGenericName.GenericCode = CType(Me.GenericNameComboBox.SelectedValue, String)
+                .DrugGenericName.GenericCode = If(Me.GenericNameComboBox.SelectedValue IsNot Nothing, CType(Me.GenericNameComboBox.SelectedValue, String), Me.GenericCode)
                 .DrugIndustryInf.IStorage = Me.StorageTextBox.Text
                 .DrugIndustryInf.IWarning = Me.WarningTextBox.Text
                 .DrugIndustryInf.IManufactureDate = Me.ManDateTimePicker.Value
@@ -325,11 +328,11 @@ Public Class EditExistingItem
 
     Private Sub AddNewButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddNewButton.Click
         Try
-            Add_New_Item.Show()
+            Add_New_Item.ShowDialog()
             Dim temp As Integer = Me.Drugs.DrugBindingSource.Position
             Me.Drugs.FillDataSet()
             Me.Drugs.DrugBindingSource.Position = temp
-            Me.Current(CInt(Me.BindingNavigatorPositionItem.Text))
+            Me.Current(temp)
         Catch mye As MySqlException
             MsgBox("connection to sever disconnected")
         Catch ex As Exception
@@ -358,6 +361,7 @@ Public Class EditExistingItem
     Private Sub UpdateButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateButton.Click
         Dim Updated As Boolean = False
         Dim Drug As Drug
+        Try
         Drug = CType(Me.Drugs.GetCurrentObject, Drug)
         If Me.AssignToObject(Drug) Then
             If Me.Drugs.UpdateCurrent(Drug) = True Then
@@ -386,7 +390,6 @@ Public Class EditExistingItem
                 Updated = True
             End If
         End If
-        Try
             If Updated Then
                 Dim temp As Integer = Me.Drugs.DrugBindingSource.Position
                 Me.Drugs.FillDataSet()
