@@ -33,9 +33,8 @@ Public Class ExToExcel
                 ' Sheet row 1 holds the headers, so grid row R goes to sheet row R + 2.
                 For row = 1 To DGView.RowCount
                     For Col = 0 To DGView.ColumnCount - 1
-                        ' A cell whose Value is Nothing throws here, and the Catch below ends the
-                        ' export.
-                        oEXLSHEET.Cells(row + 1, Col + 1) = DGView.Item(Col, R).Value.ToString
+                        ' A cell whose Value is Nothing is written as an empty string.
+                        oEXLSHEET.Cells(row + 1, Col + 1) = Convert.ToString(DGView.Item(Col, R).Value)
                     Next
                     R = R + 1
                     PBar.Value += 1
