@@ -116,7 +116,7 @@ Public Class Inflow
             End Try
 
             MsgBox(ex.Message)
-            Return -1
+            Return Double.NaN
         Finally
 
             Try
@@ -138,11 +138,16 @@ Public Class Inflow
             While Counter <> Num
                 Dim ItemName, ItemCode As String
                 ItemCode = CType(Me.IncomingDataGridViewX.Rows(Counter).Cells("ItemCodeCol").Value, String)
+                ItemName = CType(Me.IncomingDataGridViewX.Rows(Counter).Cells(1).Value, String)
                 Dim AmountIncoming, UnitPrice, TotalCost, NewNumber, OldNumber As Double
                 AmountIncoming = CDbl(Me.IncomingDataGridViewX.Rows(Counter).Cells("AmountIncomingCol").Value)
                 UnitPrice = CDbl(Me.IncomingDataGridViewX.Rows(Counter).Cells("UnitCostPriceCol").Value)
                 TotalCost = CDbl(Me.IncomingDataGridViewX.Rows(Counter).Cells("TotalCostPriceCol").Value)
                 OldNumber = NumberInStock(ItemCode)
+                If Double.IsNaN(OldNumber) Then
+                    Done = False
+                    Exit While
+                End If
                 NewNumber = OldNumber + AmountIncoming
                 Dim ManDate, ExpDate As Date, BatchNo As String
                 ManDate = CDate(Me.IncomingDataGridViewX.Rows(Counter).Cells("ManDateCol").Value)
@@ -157,7 +162,7 @@ Public Class Inflow
                         End If
                         Acom.ExecuteNonQuery()
 
-                        Acom.CommandText = Queries.InsertEvent("Updated the Stock Quantity for " & ItemCode & ItmNameComboBox.Text & " during Inflow", _
+                        Acom.CommandText = Queries.InsertEvent("Updated the Stock Quantity for " & ItemCode & ItemName & " during Inflow", _
                                                                 StaffUserName, Date.Now)
                         If Acon.State <> ConnectionState.Open Then
                             Acon.Open()
@@ -170,7 +175,7 @@ Public Class Inflow
                         End If
                         Acom.ExecuteNonQuery()
 
-                        Acom.CommandText = Queries.InsertEvent("Updated the Price for " & ItemCode & ItmNameComboBox.Text & " during Inflow to " & TotalCost _
+                        Acom.CommandText = Queries.InsertEvent("Updated the Price for " & ItemCode & ItemName & " during Inflow to " & TotalCost _
                                                                     , StaffUserName, Date.Now)
                         If Acon.State <> ConnectionState.Open Then
                             Acon.Open()
@@ -184,7 +189,7 @@ Public Class Inflow
                         End If
                         Acom.ExecuteNonQuery()
 
-                        Acom.CommandText = Queries.InsertEvent("Updated the Industry Inf For for " & ItemCode & ItmNameComboBox.Text, StaffUserName, Date.Now)
+                        Acom.CommandText = Queries.InsertEvent("Updated the Industry Inf For for " & ItemCode & ItemName, StaffUserName, Date.Now)
                         If Acon.State <> ConnectionState.Open Then
                             Acon.Open()
                         End If
@@ -206,6 +211,8 @@ Public Class Inflow
                         Catch
 
                         End Try
+                        Done = False
+                        Exit While
                     Finally
                         Try
                             Acon.Close()
@@ -216,9 +223,16 @@ Public Class Inflow
                 End If
                 Counter += 1
             End While
-            Dim Message As String = "Item Incomed Succesfully"
-            MsgBox(Message)
-            IncomingDataGridViewX.Rows.Clear()
+            If Done Then
+                Dim Message As String = "Item Incomed Succesfully"
+                MsgBox(Message)
+                IncomingDataGridViewX.Rows.Clear()
+            Else
+                For Removed As Integer = 1 To Counter
+                    IncomingDataGridViewX.Rows.RemoveAt(0)
+                Next
+                MsgBox("Not All Items Were Incomed", MsgBoxStyle.Exclamation)
+            End If
         End If
 
     End Sub
