@@ -160,6 +160,10 @@ Namespace AxWMPLib
             Return New WMPLib.WMPMedia(bstrURL)
         End Function
 
+        Public Function newPlaylist(bstrName As String, bstrURL As String) As WMPLib.IWMPPlaylist
+            Return New WMPLib.WMPPlaylist()
+        End Function
+
         Friend Sub SetPlayState(state As WMPLib.WMPPlayState)
             _playState = state
             ShowState()

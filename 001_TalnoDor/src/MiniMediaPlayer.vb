@@ -2,14 +2,15 @@ Imports WMPLib
 Public Class MiniMediaPlayer
     Public Playlist As IWMPPlaylist
     ''' <summary>
-    ''' When showme is True, this only shows the window; otherwise play is cast to a playlist and
+    ''' When showme is True, this only shows the window; otherwise play is placed in a new playlist and
     ''' started.
     ''' </summary>
     Public Sub showp(ByRef play As IWMPMedia, ByVal showme As Boolean)
         If showme = True Then
             Me.Show()
         Else
-            Playlist = CType(play, WMPLib.IWMPPlaylist)
+            Playlist = MyPlayerAxVLCPlugin21.newPlaylist("", "")
+            Playlist.appendItem(play)
             MyPlayerAxVLCPlugin21.currentPlaylist = Playlist
             MyPlayerAxVLCPlugin21.Ctlcontrols.play()
         End If
@@ -17,7 +18,9 @@ Public Class MiniMediaPlayer
     Private Sub MiniMediaPlayer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Reuses the control's own playlist so later appends go to the list it plays.
         Playlist = MyPlayerAxVLCPlugin21.currentPlaylist
-        Playlist.appendItem(MyPlayerAxVLCPlugin21.newMedia(OpenFileDialog2.FileName))
+        If System.IO.File.Exists(OpenFileDialog2.FileName) Then
+            Playlist.appendItem(MyPlayerAxVLCPlugin21.newMedia(OpenFileDialog2.FileName))
+        End If
     End Sub
     Private Sub AddToPlaylistButton_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddToPlaylistButton.Click
         OpenFileDialog2.Filter = "Media Files(*.mp3)|*.mp3|Other  Files(*.*)|*.*"
