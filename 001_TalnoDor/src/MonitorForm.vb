@@ -54,15 +54,20 @@ Public Class MonitorForm
         LastTime = DateConverter.ConvertToMySqlDate(Today)
         While True
             If User = "" Then
-                ADA = New MySqlDataAdapter("Select * From Events Where DateTime  > '" & LastTime.Year & "-" & LastTime.Month & "-" & LastTime.Day & " " & LastTime.Hour & ":" & LastTime.Minute & ":" & LastTime.Second & "'", My.Settings.OriginalConString)
+                ADA = New MySqlDataAdapter("Select * From Events Where DateTime  > '" & LastTime.Year & "-" & LastTime.Month & "-" & LastTime.Day & " " & LastTime.Hour & ":" & LastTime.Minute & ":" & LastTime.Second & "' Order By DateTime", My.Settings.OriginalConString)
             Else
-                ADA = New MySqlDataAdapter("Select * From Events Where DateTime  > '" & LastTime.Year & "-" & LastTime.Month & "-" & LastTime.Day & " " & LastTime.Hour & ":" & LastTime.Minute & ":" & LastTime.Second & "' And Username = @Username", My.Settings.OriginalConString)
+                ADA = New MySqlDataAdapter("Select * From Events Where DateTime  > '" & LastTime.Year & "-" & LastTime.Month & "-" & LastTime.Day & " " & LastTime.Hour & ":" & LastTime.Minute & ":" & LastTime.Second & "' And Username = @Username Order By DateTime", My.Settings.OriginalConString)
                 ' Only the user name is bound as a parameter; the time is part of the query text.
                 ADA.SelectCommand.Parameters.AddWithValue("@Username", User)
             End If
             DTable = New DataTable
             DTable.Clear()
-            ADA.Fill(DTable)
+            Try
+                ADA.Fill(DTable)
+            Catch ex As MySqlException
+                System.Threading.Thread.Sleep(500)
+                Continue While
+            End Try
 
             For Each DR As DataRow In DTable.Rows
                 SetText(vbNewLine & DR.Item("Username") & " " & DR.Item("EventName") & " " & DR.Item("DateTime").ToString)
