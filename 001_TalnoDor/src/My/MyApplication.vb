@@ -115,7 +115,10 @@ Namespace My
 
                                     fonty = New System.Drawing.Font(My.Settings.WSFontName, My.Settings.WSFontSize, FontStyle.Regular, GraphicsUnit.Point)
                                     Dim PrintD As New PrintDialog
-                                    PrintD.ShowDialog()
+                                    If PrintD.ShowDialog() <> Windows.Forms.DialogResult.OK Then
+                                        eventArgs.Cancel = True
+                                        Return False
+                                    End If
 
                                     Dim ThePrinter As New PrintMe(space, printarea, Heading(0), Heading(1), heading(2), PrintD.PrinterSettings.PrinterName, fonty, My.Resources.teadof, Nothing, onl)
 
