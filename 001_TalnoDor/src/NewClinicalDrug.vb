@@ -18,6 +18,7 @@ Public Class NewClinicalDrug
     ''' </summary>
     Private Function Assign() As Boolean
         NewPharmInfCode = GetNewPharmaCode()
+        If NewPharmInfCode = "" Then Return False
         MsgBox(NewPharmInfCode)
         If PharmaNameTextBox.Text <> "" Then
             PharmaCologicalName = PharmaNameTextBox.Text
@@ -83,6 +84,7 @@ Public Class NewClinicalDrug
                     If Acon.State <> ConnectionState.Open Then Acon.Open()
                     Acom.ExecuteNonQuery()
                     ClearAll()
+                    Me.Close()
 
                 Catch ex As Exception
                     ' A failure while logging is swallowed, so the user only sees the original
@@ -104,8 +106,7 @@ Public Class NewClinicalDrug
                 End Try
             End If
         End If
-        ' The form closes whatever the outcome, including a No answer or failed validation.
-        Me.Close()
+        ' The form closes only after a successful add; a No answer or failed validation keeps it open.
     End Sub
 
     Private Sub NewClinicalDrug_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -139,7 +140,7 @@ Public Class NewClinicalDrug
             Dim bb = 0
             Dim result = False
             ' Finds the first position where the rest is numeric and starts with a non-zero digit.
-            ' For "PHI0041", p = 5, "41" + 1 = 42, giving "PHI0042"; "PHI0099" gives "PHI00100".
+            ' For "PHI0041", p = 5, "41" + 1 = 42, giving "PHI0042"; "PHI0099" gives "PHI0100".
             While bb <> ClinicalFile.Length And result = False
                 If IsNumeric(ClinicalFile.Substring(bb)) AndAlso ClinicalFile.Substring(bb, 1) > 0 Then
                     p = bb
@@ -150,6 +151,7 @@ Public Class NewClinicalDrug
 
             Dim desiredStr = CStr(ClinicalFile.Substring(p))
             desiredStr = CInt(desiredStr) + 1
+            If desiredStr.Length > ClinicalFile.Substring(p).Length AndAlso p > 0 AndAlso ClinicalFile.Substring(p - 1, 1) = "0" Then p -= 1
             ClinicalFile = ClinicalFile.Remove(p)
             Dim nowthatIknowthelastEntry = ClinicalFile.Insert(p, desiredStr)
             Return nowthatIknowthelastEntry
@@ -159,6 +161,7 @@ Public Class NewClinicalDrug
                 MsgBox(er.Message, MsgBoxStyle.OkOnly, "User Error")
                 Acom.CommandText = Queries.InsertError(StaffUserName, er.Message, er.StackTrace, Now)
                 If Acon.State <> ConnectionState.Open Then Acon.Open()
+                Acom.ExecuteNonQuery()
             Catch ex As Exception
 
             End Try
