@@ -34,6 +34,10 @@ Public Class NewGenericDrug
     End Sub
     Private Function Assign() As Boolean
         NewGenericCode = GetNewCode()
+        If NewGenericCode = "" Then
+            MsgBox("Cannot AutoGenerate Generic Code", MsgBoxStyle.Critical, "Input error!")
+            Return False
+        End If
         If Not GenericNameTextBox.Text = "" Then
             GenericName = GenericNameTextBox.Text
         Else
@@ -48,6 +52,8 @@ Public Class NewGenericDrug
         End If
         If AdultDoseTextBox.Text <> "" Then
             AdultDose = AdultDoseTextBox.Text
+        Else
+            AdultDose = ""
         End If
         If ChildrenDoseTextBox.Enabled = True Then
             If ChildrenDoseTextBox.Text <> "" Then
@@ -180,6 +186,7 @@ Public Class NewGenericDrug
                 If Acon.State <> ConnectionState.Open Then
                     Acon.Open()
                 End If
+                Acom.ExecuteNonQuery()
             Catch
                 ' unable to connect to server so no logging into log file
             End Try
