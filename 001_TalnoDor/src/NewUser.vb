@@ -69,7 +69,7 @@ Public Class NewUser
             End If
             .Level = SLevelComboBox.SelectedItem
             If Trim(PWTextBox.Text) = Trim(PW2TextBox.Text) Then
-                .Password = PWTextBox.Text
+                .Password = Trim(PWTextBox.Text)
             Else
                 MsgBox("Password Not Identical Please reenter password", MsgBoxStyle.Critical, "PASSWORD ERROR")
                 Return False
@@ -77,7 +77,8 @@ Public Class NewUser
             If PrivComboBox.SelectedIndex >= 0 Then
                 .PrivilegeInt = PrivComboBox.SelectedIndex
             Else
-                .PrivilegeInt = PrivComboBox.SelectedIndex
+                MsgBox("Check all Feilds Please", MsgBoxStyle.Critical, "Empty feild")
+                Return False
             End If
 
             If HAddressTextBox.TextLength < 10 Then
@@ -291,7 +292,7 @@ Public Class NewUser
 
             End If
         ElseIf (e.NewValue = CheckState.Unchecked) Then
-            If (Staffs.CurrentStaff.PrivilegeString.IndexOf(test.Remove(0, 1)) >= 0) Then
+            If (PrivilegeString.IndexOf(test) >= 0) Then
                 PrivilegeString = PrivilegeString.Replace(test, "")
             Else
                 PrivilegeString = PrivilegeString
@@ -341,14 +342,23 @@ Public Class NewUser
         If AssignControlToObject(Staffs.CurrentStaff) = True Then
             Staffs.CreateRowsFromObject(Staffs.CurrentStaff)
             Staffs.UpdateDataSet()
-            With NewStaff
-                If Not NewStaff Is Nothing Then
-                    Acom.CommandText = Queries.InsertEvent("UpdatedExistingUserInformation for User of Username " & .Username & "Fullname " & .Surname & " " & .Firstname, StaffUserName, Now)
-                    If (Acon.State <> ConnectionState.Open) Then
-                        Acon.Open()
-                    End If
-                    Acom.ExecuteNonQuery()
-                    MsgBox("Staff Information has been Updated Succesfully", MsgBoxStyle.Information, Me.Text)
+            With Staffs.CurrentStaff
+                If Not Staffs.CurrentStaff Is Nothing Then
+                    Try
+                        Acom.CommandText = Queries.InsertEvent("UpdatedExistingUserInformation for User of Username " & .Username & "Fullname " & .Surname & " " & .Firstname, StaffUserName, Now)
+                        If (Acon.State <> ConnectionState.Open) Then
+                            Acon.Open()
+                        End If
+                        Acom.ExecuteNonQuery()
+                        MsgBox("Staff Information has been Updated Succesfully", MsgBoxStyle.Information, Me.Text)
+                    Catch ex As Exception
+                        MsgBox(ex.Message, MsgBoxStyle.Critical)
+                    Finally
+                        Try
+                            Acon.Close()
+                        Catch ex2 As Exception
+                        End Try
+                    End Try
                 End If
             End With
         End If
