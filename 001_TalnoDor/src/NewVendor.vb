@@ -17,6 +17,7 @@ Public Class NewVendor
                 If NameTextBox.Text <> "" And LocationTextBox.Text <> "" And PhoneNoTextBox.Text <> "" And (Val(PhoneNoTextBox.Text) > 100000000) Then
                     Try
                         VendorCode = GetNewCode()
+                        If VendorCode = "" Then Exit Sub
                         VendorName = NameTextBox.Text
                         VendorPhone = PhoneNoTextBox.Text
                         If LocationTextBox.Text <> "" Then
@@ -129,6 +130,7 @@ Public Class NewVendor
                 Acom.CommandText = Queries.InsertError(StaffUserName, ex.Message, ex.StackTrace, Now)
                 If Acon.State <> ConnectionState.Open Then : Acon.Open()
                 End If
+                Acom.ExecuteNonQuery()
             Catch ex1 As Exception
             End Try
             MsgBox(" Cannot AutoGenerate Restart Application", , ex.ToString)
