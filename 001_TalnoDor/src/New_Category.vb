@@ -29,7 +29,7 @@ Public Class New_Category
 
 
                         dateEntered = Today
-                        Acom.CommandText = Queries.InsertNewCategory(CategoryCode, CategoryName, categoryLocation, StaffUserName, Now)
+                        Acom.CommandText = Queries.InsertNewCategory(MySqlHelper.EscapeString(CategoryCode), MySqlHelper.EscapeString(CategoryName), MySqlHelper.EscapeString(categoryLocation), StaffUserName, Now)
                         If Not Acon.State = ConnectionState.Open Then
                             Acon.Open()
                         End If
@@ -38,7 +38,7 @@ Public Class New_Category
 
                         Me.DialogResult = MsgBox(ConfirmNewCategory)
 
-                        Acom.CommandText = Queries.InsertEvent("Added New Category of Name " + CategoryName + " & CategoryCode " + CategoryCode, StaffUserName, Now)
+                        Acom.CommandText = Queries.InsertEvent("Added New Category of Name " + MySqlHelper.EscapeString(CategoryName) + " & CategoryCode " + MySqlHelper.EscapeString(CategoryCode), StaffUserName, Now)
                         If Not Acon.State = ConnectionState.Open Then
                             Acon.Open()
                         End If
