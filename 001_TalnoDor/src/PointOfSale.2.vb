@@ -1954,7 +1954,7 @@ Partial Class PointOfSale
         '
         'Eigt5
         '
-        Me.Eigt5.Text = "8"
+        Me.Eigt5.Text = "8.5"
         '
         'Nine
         '
