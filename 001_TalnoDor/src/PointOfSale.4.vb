@@ -138,13 +138,17 @@ Partial Public Class PointOfSale
             StatusLabel.Text = "Selling Retail, Wholesale And Medicort Only"
         ElseIf WSCheckBox.Checked = False And RTLCheckBox.Checked = True And CSTNButton.Checked = True And SMKTCheckBox.Checked = True Then
             SaleMode = 7
-            StatusLabel.Text = "Selling Retail And Medicort Only"
+            StatusLabel.Text = "Selling Retail, Medicort And Supermarket Only"
 
         ElseIf WSCheckBox.Checked = True And RTLCheckBox.Checked = False And CSTNButton.Checked = True And SMKTCheckBox.Checked = False Then
             SaleMode = 8
             StatusLabel.Text = "Wholesale And Medicort Only"
 
         ElseIf WSCheckBox.Checked = True And RTLCheckBox.Checked = True And CSTNButton.Checked = True And SMKTCheckBox.Checked = True Then
+            SaleMode = 0
+            StatusLabel.Text = "Invalid Mode"
+
+        ElseIf WSCheckBox.Checked = False And RTLCheckBox.Checked = False And CSTNButton.Checked = True And SMKTCheckBox.Checked = False Then
             SaleMode = 0
             StatusLabel.Text = "Invalid Mode"
 
@@ -182,7 +186,7 @@ Partial Public Class PointOfSale
             StatusLabel.Text = "Selling Retail, Wholesale And Medicort Only"
         ElseIf WSCheckBox.Checked = False And RTLCheckBox.Checked = True And CSTNButton.Checked = True And SMKTCheckBox.Checked = True Then
             SaleMode = 7
-            StatusLabel.Text = "Selling Retail And Medicort Only"
+            StatusLabel.Text = "Selling Retail, Medicort And Supermarket Only"
 
         ElseIf WSCheckBox.Checked = True And RTLCheckBox.Checked = False And CSTNButton.Checked = True And SMKTCheckBox.Checked = False Then
             SaleMode = 8
@@ -191,6 +195,10 @@ Partial Public Class PointOfSale
         ElseIf WSCheckBox.Checked = True And RTLCheckBox.Checked = True And CSTNButton.Checked = True And SMKTCheckBox.Checked = True Then
             SaleMode = 0
             StatusLabel.Text = "Invalid Mode"""
+
+        ElseIf WSCheckBox.Checked = False And RTLCheckBox.Checked = False And CSTNButton.Checked = True And SMKTCheckBox.Checked = False Then
+            SaleMode = 0
+            StatusLabel.Text = "Invalid Mode"
 
         End If
         ' Ticking enables the Medicort list and makes the customer text read-only. Unticking
@@ -241,7 +249,7 @@ Partial Public Class PointOfSale
             StatusLabel.Text = "Selling Retail, Wholesale And Medicort Only"
         ElseIf WSCheckBox.Checked = False And RTLCheckBox.Checked = True And CSTNButton.Checked = True And SMKTCheckBox.Checked = True Then
             SaleMode = 7
-            StatusLabel.Text = "Selling Retail And Medicort Only"
+            StatusLabel.Text = "Selling Retail, Medicort And Supermarket Only"
 
         ElseIf WSCheckBox.Checked = True And RTLCheckBox.Checked = False And CSTNButton.Checked = True And SMKTCheckBox.Checked = False Then
             SaleMode = 8
@@ -290,7 +298,7 @@ Partial Public Class PointOfSale
             StatusLabel.Text = "Selling Retail, Wholesale And Medicort Only"
         ElseIf WSCheckBox.Checked = False And RTLCheckBox.Checked = True And CSTNButton.Checked = True And SMKTCheckBox.Checked = True Then
             SaleMode = 7
-            StatusLabel.Text = "Selling Retail And Medicort Only"
+            StatusLabel.Text = "Selling Retail, Medicort And Supermarket Only"
 
         ElseIf WSCheckBox.Checked = True And RTLCheckBox.Checked = False And CSTNButton.Checked = True And SMKTCheckBox.Checked = False Then
             SaleMode = 8
@@ -322,10 +330,10 @@ Partial Public Class PointOfSale
     Private Sub NewCustomerButtonItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewCustomerButtonItem.Click
         ' ShowDialog blocks, so FillCustomers runs only after the dialog closes and picks up any
         ' customer added there.
-        NewCustomer.ShowDialog()
         NewCustomer.ShowInTaskbar = False
         NewCustomer.MaximizeBox = False
         NewCustomer.MinimizeBox = False
+        NewCustomer.ShowDialog()
         FillCustomers()
     End Sub
 
@@ -377,16 +385,18 @@ Partial Public Class PointOfSale
 
     Private Sub SelectDateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectDateToolStripMenuItem.Click
         Try
-            ' InputBox returns an empty string on Cancel, and CDate cannot parse it. So Cancel and
-            ' malformed dates both end in the catch below with the same message. CDate reads the
-            ' text in the current culture's date order.
-            Dim InputDate As String = CDate(InputBox("Please Enter the Begining Date using the Format Below" & vbNewLine & "MM/DD/YYYY as in 1/1/2011"))
+            ' InputBox returns an empty string on Cancel, which cannot be parsed as a date. So Cancel and
+            ' malformed dates both end in the format catch below with the same message. The text is
+            ' read in the month-first order shown in the prompt.
+            Dim InputDate As Date = Date.Parse(InputBox("Please Enter the Begining Date using the Format Below" & vbNewLine & "MM/DD/YYYY as in 1/1/2011"), System.Globalization.CultureInfo.InvariantCulture)
             Dim Table As New DataTable
             ADA = New MySql.Data.MySqlClient.MySqlDataAdapter(Queries.GetCustPurchases(CDate(InputDate), Nothing), Acon)
             ADA.Fill(Table)
             SummaryDataGridView.DataSource = Table
-        Catch ex As Exception
+        Catch ex As FormatException
             MsgBox("You Entered an Invalid Input")
+        Catch ex As Exception
+            MsgBox(ex.Message)
 
         End Try
     End Sub
@@ -415,6 +425,7 @@ Partial Public Class PointOfSale
         Dim j As Integer
         i = e.RowIndex
         j = e.ColumnIndex
+        If i < 0 OrElse Not SummaryDataGridView.Columns.Contains("SaleCode") OrElse Not SummaryDataGridView.Columns.Contains("DateSold") Then Exit Sub
         ' This needs SaleCode and DateSold columns, which the purchase listings provide.
         Dim SaleCode As String = SummaryDataGridView.Item("SaleCode", i).Value
         Dim dateToConvert As Date = DateConverter.ConvertToRealDate(SummaryDataGridView.Item("DateSold", i).Value)
@@ -436,6 +447,7 @@ Partial Public Class PointOfSale
     End Sub
 
     Private Sub Remove1ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Remove1ToolStripMenuItem.Click
+        If SellingCartDataGridView.CurrentRow Is Nothing Then Exit Sub
         If MsgBox("Are You sure You want to Remove " & SellingCartDataGridView.CurrentRow.Cells("ItemName").Value & "From the Selling Cart", vbYesNo + vbQuestion) = vbYes Then
             SellingCartDataGridView.Rows.Remove(SellingCartDataGridView.CurrentRow)
             TotalItemsOnCartLabel.Text = "Total Number of Items on Cart:     " & SellingCartDataGridView.RowCount
@@ -477,7 +489,7 @@ Partial Public Class PointOfSale
             doc2.Height = doc.Height * 0.98
             doc2.Width = doc.Width * 0.98
 
-            PrintDialog1.ShowDialog()
+            If PrintDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
             PageWidth = 25
             Dim RpPrint As New PrintMe(doc, doc2, Rpheader, Rpfooter, (StaffName), PrintDialog1.PrinterSettings.PrinterName, printFont(PageWidth, FontStyle.Regular, 5), My.Resources.teadof, SoldDataGridView, Nothing)
             RpPrint.Print()
@@ -507,7 +519,7 @@ Partial Public Class PointOfSale
             doc2.Height = doc.Height * 0.98
             doc2.Width = doc.Width * 0.98
 
-            PrintDialog1.ShowDialog()
+            If PrintDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
             PageWidth = 25
             Dim RpPrint As New PrintMe(doc, doc2, Rpheader, Rpfooter, (StaffName), PrintDialog1.PrinterSettings.PrinterName, printFont(PageWidth, FontStyle.Regular, 5), My.Resources.teadof, Me.SummaryDataGridView, Nothing)
             RpPrint.Print()
