@@ -40,7 +40,7 @@ Partial Public Class PrintMe
         prntCustomer = CustomerName
         Me.TotalCost = TotalCost
         Me.TotalPaid = TotalPaid
-        Me.Balance = Balance
+        Me.Balance = Me.TotalPaid - Me.TotalCost
         hait = NoOfColumns
         prntString = SaleCode
         PrntSaleDateTime = SaleDateTime
