@@ -76,7 +76,7 @@ Public Class StaffTests
     Public Sub NewUserBrowsesAndUpdatesStaff()
         Dim user = Unique("0")
         Programs.Sql("INSERT INTO Users (Username, Surname, FirstName, Password, Sex, Level, Qualification, HomeAddress, Religion, EmployementDate, DateOfBirth, PhoneNumber1, PhoneNumber2, PrivilegeInt, `Date`, PrivilegeString, Updated, UpdatedBy) " &
-                     "SELECT @0, 'Zz', 'Last', 'x', 'Male', 'Staff', 'Other', 'Somewhere far away', 'None', NOW(), '1990-01-01', '1', '2', 1, NOW(), ',P001', NOW(), 'admin'", user)
+                     "SELECT @0, 'Zz', 'Last', 'x', 'Male', NULL, 'Other', 'Somewhere far away', 'None', NOW(), '1990-01-01', '1', '2', 1, NULL, ',P001', NOW(), 'admin'", user)
         Dim main = Programs.StartTalnoDor()
         Open(main, "New User")
         Dim f = OpenForm(Of TalnoDor.NewUser)()
@@ -94,6 +94,7 @@ Public Class StaffTests
         Ui.Click(f, "UpdatButtonX")
         Ui.AssertAllAnswered()
         Assert.Equal("40 New Layout, Enugu", Programs.Scalar("SELECT HomeAddress FROM Users WHERE Username = @0", user))
+        Assert.Equal(DBNull.Value, Programs.Scalar("SELECT `Date` FROM Users WHERE Username = @0", user))
     End Sub
 
     <Fact>

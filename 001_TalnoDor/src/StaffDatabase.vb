@@ -118,6 +118,7 @@ Public Class StaffDatabase
             GRows(0).Item("UpdatedBy") = .UpdatedBy
             GRows(0).Item("DateOfBirth") = ConvertToMySqlDate(.DateOfBirth)
             GRows(0).Item("Qualification") = .Qualification
+            GRows(0).Item("EmployementDate") = ConvertToMySqlDate(.Empdate)
 
         End With
 
@@ -167,6 +168,9 @@ Public Class StaffDatabase
         ' Out-of-range indexes throw IndexOutOfRangeException, which PreviousObject and NextObject
         ' catch.
         GRows(0) = Me.DataSet.Tables(0).Rows(CurrentRowIndex)
+        Dim wasUnchanged As Boolean = GRows(0).RowState = DataRowState.Unchanged
+        Me.RemoveNulls(GRows(0))
+        If wasUnchanged Then GRows(0).AcceptChanges()
 
     End Sub
 
@@ -226,6 +230,7 @@ Public Class StaffDatabase
 
         DataAdapter(0).Fill(DataSet, "Users")
         ComBuider(0) = New MySqlCommandBuilder(DataAdapter(0))
+        ComBuider(0).ConflictOption = ConflictOption.OverwriteChanges
 
     End Sub
 
@@ -236,9 +241,9 @@ Public Class StaffDatabase
 
     Public Sub FindKey(ByVal KeyToFind As String)
 
-        ' With no match Find gives Nothing and IndexOf yields -1.
+        ' With no match Find gives Nothing and the position is kept.
         Dim r As DataRow = DataSet.Tables(0).Rows.Find(KeyToFind)
-        CurrentRowIndex = DataSet.Tables(0).Rows.IndexOf(r)
+        If r IsNot Nothing Then CurrentRowIndex = DataSet.Tables(0).Rows.IndexOf(r)
 
     End Sub
 
