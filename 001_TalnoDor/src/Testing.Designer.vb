@@ -232,7 +232,7 @@ Partial Class Testing
         '
         'ComboItem35
         '
-        Me.ComboItem35.Text = "8"
+        Me.ComboItem35.Text = "8.5"
         '
         'ComboItem36
         '
