@@ -12,12 +12,17 @@ Public Class Testing
 
     Private Function GetAllFolder() As String
         Dim Fbd As New FolderBrowserDialog
-        Fbd.ShowDialog()
+        If Fbd.ShowDialog() <> DialogResult.OK Then
+            Folders = New System.Collections.ObjectModel.ReadOnlyCollection(Of String)(New String() {})
+            Return ""
+        End If
         Folders = My.Computer.FileSystem.GetDirectories(Fbd.SelectedPath)
     End Function
     Private Function SetAllInf(ByVal FileString As String) As String
         Dim Start As Integer = 0
         Dim Endof As Integer = 0
+        BrandName = Nothing : GenericName = Nothing : ClinicalName = Nothing : Pharmacology = Nothing : Dosage = Nothing : Contraindications = Nothing
+        SideEffect = Nothing : ImptInf = Nothing : DrugClass = Nothing : OtherInf = Nothing : ChemicalConstituent = Nothing : Indications = Nothing
         Start = FileString.IndexOf("<BrandName>")
         Endof = FileString.IndexOf("</BrandName>")
         If Endof = -1 Then
@@ -151,7 +156,9 @@ Public Class Testing
                 FileString = My.Computer.FileSystem.ReadAllText(Folders(i) & "\" & My.Computer.FileSystem.GetDirectoryInfo(Folders(i)).Name & ".txt")
                 FileString = FileString.Trim(Chars)
                 SetAllInf(FileString)
-                Acom.CommandText = Queries.InsertPharmaInf(GetNewPharmaCode(), ClinicalName, BrandName, GenericName, DrugClass, _
+                NewPharmaCode = GetNewPharmaCode()
+                If NewPharmaCode = "" Then Exit For
+                Acom.CommandText = Queries.InsertPharmaInf(NewPharmaCode, ClinicalName, BrandName, GenericName, DrugClass, _
                 ChemicalConstituent, Pharmacology, Indications, Contraindications, MissedDose, DrugInteraction, Dosage, StaffUserName, Now)
                 If Acon.State <> ConnectionState.Open Then Acon.Open()
                 Acom.ExecuteNonQuery()
@@ -180,19 +187,13 @@ Public Class Testing
                     Exit For
                 End If
 
-                If IsNumeric(LastCode.Substring(c)) Then
-
-
-                    If LastCode.Substring(c, 1) > 0 Then
-                        ind = c
-                        bool = True
-
-                    End If
-
+                If IsNumeric(LastCode.Substring(c)) AndAlso Char.IsDigit(LastCode(c)) Then
+                    ind = c
+                    bool = True
                 End If
             Next
             ovalue = LastCode.Substring(ind)
-            ovalue = CInt(ovalue) + 1
+            ovalue = CStr(CInt(ovalue) + 1).PadLeft(LastCode.Length - ind, "0"c)
             LastCode = LastCode.Remove(ind)
             Value = LastCode.Insert(ind, ovalue)
             Return Value
@@ -201,6 +202,7 @@ Public Class Testing
                 MsgBox(ex.Message, , "User Error")
                 Acom.CommandText = Queries.InsertError(StaffUserName, ex.Message, ex.StackTrace, Now)
                 If Acon.State <> ConnectionState.Open Then Acon.Open()
+                Acom.ExecuteNonQuery()
 
             Catch exx As Exception
             End Try
