@@ -272,6 +272,10 @@ Public Class StaffTests
         Ui.Click(f, "TransferButton")
         Assert.Equal((7.0, 5.0), (CDbl(Programs.Scalar("SELECT Store FROM CurrentStock WHERE ItemCode = @0", code)),
                                   CDbl(Programs.Scalar("SELECT StockQty FROM CurrentStock WHERE ItemCode = @0", code))))
+        ' A second transfer of the same item, not picked again, starts from the stock the first one left.
+        Ui.Run(Sub() Ui.Find(Of ComboBox)(f, "NumberComboBox").SelectedIndex = 2)
+        Ui.Click(f, "TransferButton")
+        Assert.Equal(4.0, CDbl(Programs.Scalar("SELECT Store FROM CurrentStock WHERE ItemCode = @0", code)))
         Dim before = Programs.Pdfs()
         Ui.Answer("Full name of the Report", "OK", "Transfer List")
         Ui.Answer("Print", "OK")

@@ -16,6 +16,7 @@ Public Class Transfer
     Private StoreQty, Department1Qty As Double
     Private Mode As Integer
     Private Sub LoadFromDB()
+        Dim Code As Object = NameComboBox.SelectedValue
         CbxItems.Clear()
         loaded = False
         ADA = New MySqlDataAdapter(queries.GetItems, Acon)
@@ -23,6 +24,7 @@ Public Class Transfer
         NameComboBox.DataSource = CbxItems
         NameComboBox.DisplayMember = "ItemName"
         NameComboBox.ValueMember = "ItemCode"
+        If Code IsNot Nothing Then NameComboBox.SelectedValue = Code
         loaded = True
     End Sub
 
@@ -67,12 +69,17 @@ Public Class Transfer
                 newDepartment1Qty = Department1Qty + NumberComboBox.SelectedItem
                 Acom.CommandText = queries.UpdateAllStock(NameComboBox.SelectedValue, newDepartment1Qty, StaffUserName, Now, "Transfer", newStoreQty)
                 If Acon.State <> ConnectionState.Open Then Acon.Open()
-                Acom.ExecuteNonQuery()
+                Try
+                    Acom.ExecuteNonQuery()
+                Finally
+                    Acon.Close()
+                End Try
                 TransferDataGridViewX1.Rows.Add(NameComboBox.Text, StoreQty, Department1Qty, newStoreQty, newDepartment1Qty)
             Case 2
         End Select
 
         LoadFromDB()
+        NameComboBox_SelectedIndexChanged(NameComboBox, EventArgs.Empty)
     End Sub
 
 
@@ -92,7 +99,7 @@ Public Class Transfer
 
             Dim PrReports As New PrintDialog
 
-            PrReports.ShowDialog()
+            If PrReports.ShowDialog() <> DialogResult.OK Then Exit Sub
             Dim newpagesize As PaperSize = New PaperSize("POS", 827, 1169)
 
             Dim PageM As New PrintMe(PageSize, LabelSize, RCaption, Footer, StaffName, PrReports.PrinterSettings.PrinterName, printFont(FontSize, Drawing.FontStyle.Regular, 5), My.Resources.Resources.teadof, Me.TransferDataGridViewX1, Nothing)
