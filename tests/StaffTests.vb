@@ -215,6 +215,8 @@ Public Class StaffTests
                                     SetText(f, "PasswordTextBox", "secret")
                                     Ui.Answer("Please Select Provider")
                                     Ui.Click(f, "VerifyButton")
+                                    Assert.True(f.Visible)
+                                    Ui.Click(f, "ExitButton")
                                 End Sub)
         Open(main, "Verify Mail")
         Ui.AssertAllAnswered()

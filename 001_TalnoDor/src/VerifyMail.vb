@@ -22,7 +22,7 @@ Public Class VerifyMail
             MsgBox("Check all Feilds Please", vbCritical, "Empty feild")
             Return False
         End If
-        If ProvoderComboBox.Text <> "" Then
+        If ProvoderComboBox.SelectedIndex >= 0 Then
         Else
             MsgBox("Please Select Provider", vbCritical, "Empty feild")
             Return False
@@ -64,7 +64,7 @@ Public Class VerifyMail
             Try
 
 
-                Dim mySmtpClient As New SmtpClient(SMTPName(ProvoderComboBox.SelectedIndex), SMTPPort(Me.ProvoderComboBox.SelectedIndex))
+                Using mySmtpClient As New SmtpClient(SMTPName(ProvoderComboBox.SelectedIndex), SMTPPort(Me.ProvoderComboBox.SelectedIndex))
                 ' Create the credentials to send username and password.
                 Dim myCredentials = New System.Net.NetworkCredential(Email, Password)
 
@@ -74,6 +74,7 @@ Public Class VerifyMail
                 ' Sender and recipient are the same address, so a send without an exception means
                 ' the server accepted these credentials.
                 mySmtpClient.Send(Email, Email, "noreply@mailcheck.example", "")
+                End Using
                 ' Account and server details are passed on only after the test send succeeded.
                 SendSMS.setMailDetails(Email, Password)
                 SendSMS.setSMTPDetails(SMTPName(Me.ProvoderComboBox.SelectedIndex), SMTPPort(Me.ProvoderComboBox.SelectedIndex))
@@ -95,8 +96,8 @@ Public Class VerifyMail
             End Try
 
         End If
-        ' Runs on every path, so rejected input or a failed send also closes the dialog.
-        Me.Close()
+        ' Closes only after a successful test send; otherwise the user can correct input or retry.
+        If Me.DialogResult = Windows.Forms.DialogResult.Yes Then Me.Close()
     End Sub
 
 
