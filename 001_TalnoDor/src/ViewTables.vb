@@ -29,6 +29,7 @@ Partial Public Class Views
                         Number = ViewSearchTextBox.Text
                     Catch ex As Exception
                         MsgBox("Number Input Error", MsgBoxStyle.Critical, "Input Error")
+                        Exit Sub
                     End Try
                     Dim Rows As Integer
                     Dim ColumCount As Integer
@@ -40,17 +41,18 @@ Partial Public Class Views
                         While KeepGoing = True
                             If ViewAllDataGridView.Item(SelectedColumIndex, ColumCount).Value Is DBNull.Value Then
                                 ViewAllDataGridView.Rows.RemoveAt(ColumCount)
-                                KeepGoing = True
+                                KeepGoing = ColumCount < ViewAllDataGridView.RowCount
                             Else
                                 KeepGoing = False
                             End If
                         End While
+                        If ColumCount >= ViewAllDataGridView.RowCount Then Exit While
                         Dim itemvaluetype As Type
                         itemvaluetype = ViewAllDataGridView.Columns(0).ValueType
                         Try
                             itemValue = CDbl(ViewAllDataGridView.Item(SelectedColumIndex, ColumCount).Value)
                         Catch ex As Exception
-
+                            itemValue = Double.NaN
                         End Try
 
                         If itemValue = Number Then
@@ -83,6 +85,7 @@ Partial Public Class Views
                         Number = ViewSearchTextBox.Text
                     Catch ex As Exception
                         MsgBox("Error in Converting to Number", MsgBoxStyle.Critical, "Convertion error")
+                        Exit Sub
                     End Try
                     Dim Rows As Integer
                     Dim ColumCount As Integer
@@ -137,6 +140,7 @@ Partial Public Class Views
                         Number = ViewSearchTextBox.Text
                     Catch ex As Exception
                         MsgBox("Error in Converting to Number", MsgBoxStyle.Critical, "Convertion error")
+                        Exit Sub
                     End Try
                     Dim Rows As Integer
                     Dim ColumCount As Integer
@@ -236,7 +240,12 @@ Partial Public Class Views
                 If ViewSearchTextBox.Text <> "" Then
                     Dim WantedNotfound As Boolean = True
                     Dim Number As Date
-                    Number = CDate(ViewSearchTextBox.Text)
+                    Try
+                        Number = CDate(ViewSearchTextBox.Text)
+                    Catch ex As Exception
+                        MsgBox("Entered Value not a date")
+                        Exit Sub
+                    End Try
                     Dim Rows As Integer
                     Dim ColumCount As Integer
                     Rows = ViewAllDataGridView.RowCount
@@ -281,7 +290,12 @@ Partial Public Class Views
                 If ViewSearchTextBox.Text <> "" Then
                     Dim WantedNotfound As Boolean = True
                     Dim Number As Date
-                    Number = CDate(ViewSearchTextBox.Text)
+                    Try
+                        Number = CDate(ViewSearchTextBox.Text)
+                    Catch ex As Exception
+                        MsgBox("Entered Value not a date")
+                        Exit Sub
+                    End Try
                     Dim Rows As Integer
                     Dim ColumCount As Integer
                     Rows = ViewAllDataGridView.RowCount
@@ -416,6 +430,7 @@ Partial Public Class Views
     Public Sub GetItemActivity(ByVal ItemCode As String)
         Dim WaitThread As New Thread(AddressOf Database.Wait)
         WaitThread.Start()
+        Try
         ds.Clear()
         ADA = New MySqlDataAdapter(Queries.GetItemActivity(ItemCode), Acon)
         ADA.Fill(ds, "Items")
@@ -430,7 +445,12 @@ Partial Public Class Views
         ViewingsPanel.Visible = True
         ReportsPanelEx.Visible = False
         ViewingsBar.Show()
-        WaitThread.Abort()
+        Catch ex As Exception
+            If Acon.State = ConnectionState.Open Then Acon.Close()
+            Throw
+        Finally
+            WaitThread.Abort()
+        End Try
         Me.ShowDialog()
     End Sub
 
@@ -445,6 +465,7 @@ Partial Public Class Views
         ds.Clear()
         Dim WaitThread As New Thread(AddressOf Database.Wait)
         WaitThread.Start()
+        Try
         ADA = New MySqlDataAdapter(Queries.GetCustPurcahses(Nothing), Acon)
         ADA.Fill(ds, "Items")
         Viewing = ds.Tables("Items")
@@ -454,7 +475,9 @@ Partial Public Class Views
         ViewingsPanel.Visible = True
         ReportsPanelEx.Visible = False
         ViewingsBar.Show()
-        WaitThread.Abort()
+        Finally
+            WaitThread.Abort()
+        End Try
     End Sub
 #End Region
 
