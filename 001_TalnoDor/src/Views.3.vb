@@ -33,7 +33,7 @@ Partial Public Class Views
     Private Sub InByDateButtonItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InByDateButtonItem.Click
         MonthPicker.ChoosingDay = True
         If MonthPicker.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            Dim NDate As Date = MonthPicker.MonthChosen & "/" & MonthPicker.DayChosen & "/" & MonthPicker.YearChosen
+            Dim NDate As Date = New Date(MonthPicker.YearChosen, MonthPicker.MonthChosen, MonthPicker.DayChosen)
             ViewInflow(NDate, NDate, "ALL", "ALL")
             FinaliseCombo()
         End If
@@ -152,8 +152,8 @@ Partial Public Class Views
         Try
             MonthPicker.ChoosingYear = True
             If (MonthPicker.ShowDialog = Windows.Forms.DialogResult.OK) Then
-                Dim FirstDate As Date = "1/1/" & MonthPicker.YearChosen
-                Dim SecondDate As Date = "12/31/" & MonthPicker.YearChosen
+                Dim FirstDate As Date = New Date(MonthPicker.YearChosen, 1, 1)
+                Dim SecondDate As Date = New Date(MonthPicker.YearChosen, 12, 31)
                 ViewOutflowReport(FirstDate, SecondDate, "ALL", "ALL")
             End If
         Catch ex As Exception
@@ -273,7 +273,9 @@ Partial Public Class Views
             PkgSize.Width = 820
             PkgMse.Height = PkgSize.Height * 0.97
             PkgMse.Width = PkgSize.Width * 0.9
-            PrintDialog1.ShowDialog()
+            If PrintDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK Then
+                Exit Sub
+            End If
 
             Dim Pkg As New Drawing.Printing.PaperSize("POS", 827, 1169)
             Dim prt As New PrintMe(PkgSize, PkgMse, Wstr2, Wstr3, StaffName, PrintDialog1.PrinterSettings.PrinterName, printFont(PSize, FontStyle.Regular, 5), My.Resources.RX_logo, ViewAllDataGridView, Nothing)
