@@ -11,6 +11,7 @@ Partial Public Class Views
         ChooseCategryComboBoxItem2.Items.Clear()
         ChooseCategryComboBoxItem3.Items.Clear()
         InflowCatComboBoxItem.Items.Clear()
+        OutflowCatComboBoxItem.Items.Clear()
         OOSComboBoxItem.Items.Clear()
 
         Dim Tbl As New DataTable
@@ -193,6 +194,8 @@ Partial Public Class Views
     End Sub
 
     Private Sub CheckSalesButtonItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles CheckSalesButtonItem.Click
+        MonthPicker.ChoosingDay = True
+        If MonthPicker.ShowDialog <> Windows.Forms.DialogResult.OK Then Exit Sub
         If ViewAllDataGridView.Columns.Count > 1 Then
             For i As Integer = 0 To ViewAllDataGridView.Columns.Count - 1
                 Viewing.Columns.RemoveAt(0)
@@ -202,6 +205,7 @@ Partial Public Class Views
 
         ds.Clear()
         Dim dateString As Date
+        dateString = New Date(MonthPicker.YearChosen, MonthPicker.MonthChosen, MonthPicker.DayChosen)
         ADA = New MySqlDataAdapter(Queries.GetDateSales(dateString), Acon)
         ADA.Fill(ds, "Items")
         Viewing = ds.Tables("Items")
@@ -212,6 +216,7 @@ Partial Public Class Views
     Private Sub YDaySalesButtonItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles YDaySalesButtonItem.Click
         Try
             YSales()
+            FinaliseCombo()
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Sorry")
@@ -352,6 +357,7 @@ Partial Public Class Views
             Catch ex As Exception
                 ' If parsing or the fill fails, the method returns before any data source is
                 ' added, leaving the viewer cleared.
+                MsgBox(ex.Message, MsgBoxStyle.Critical, "Sorry")
                 Exit Sub
             End Try
 
@@ -374,7 +380,7 @@ Partial Public Class Views
         Clear()
 
         ViewsReportViewer.LocalReport.ReportEmbeddedResource = "TalnoDor.Finance.rdlc"
-        TA = New MySql.Data.MySqlClient.MySqlDataAdapter(Queries.FillFinanceBySalesDate(Date1, Date2), Acon)
+        TA = New MySql.Data.MySqlClient.MySqlDataAdapter(Queries.FillFinanceBySalesDate(Date1, Date2.AddDays(1)), Acon)
         TA.Fill(DTFinance)
         FinanceBindingSource.DataMember = "DailySales"
         FinanceBindingSource.DataSource = DTFinance
@@ -400,7 +406,7 @@ Partial Public Class Views
         Clear()
 
         ViewsReportViewer.LocalReport.ReportEmbeddedResource = "TalnoDor.Finance.rdlc"
-        TA = New MySql.Data.MySqlClient.MySqlDataAdapter(Queries.FillFinanceBySalesDate(Date1, Date3), Acon)
+        TA = New MySql.Data.MySqlClient.MySqlDataAdapter(Queries.FillFinanceBySalesDate(Date1, Date3.AddDays(1)), Acon)
         TA.Fill(DTFinance)
         Try
 
@@ -420,7 +426,7 @@ Partial Public Class Views
         ViewsReportViewer.BackColor = Color.Yellow
         MonthPicker.ChoosingMonth = True
         MonthPicker.ShowInTaskbar = False
-        MonthPicker.ShowDialog()
+        If MonthPicker.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
 
         ' Like the other month-first strings, this depends on the current culture's date order.
         Dim Date1 As Date = CDate(MonthPicker.MonthChosen & "/1/" & MonthPicker.YearChosen)
@@ -431,7 +437,7 @@ Partial Public Class Views
         Clear()
 
         ViewsReportViewer.LocalReport.ReportEmbeddedResource = "TalnoDor.Finance.rdlc"
-        TA = New MySql.Data.MySqlClient.MySqlDataAdapter(Queries.FillFinanceBySalesDate(Date1.Date, Date2.Date), Acon)
+        TA = New MySql.Data.MySqlClient.MySqlDataAdapter(Queries.FillFinanceBySalesDate(Date1.Date, Date2.Date.AddDays(1)), Acon)
         TA.Fill(DTFinance)
         FinanceBindingSource.DataMember = "DailySales"
         FinanceBindingSource.DataSource = DTFinance
@@ -451,11 +457,12 @@ Partial Public Class Views
 
             Clear()
 
-            TA = New MySql.Data.MySqlClient.MySqlDataAdapter(Queries.FillFinanceBySalesDate(Date1, Date2), Acon)
+            TA = New MySql.Data.MySqlClient.MySqlDataAdapter(Queries.FillFinanceBySalesDate(Date1, Date2.AddDays(1)), Acon)
             TA.Fill(DTFinance)
             ViewsReportViewer.LocalReport.ReportEmbeddedResource = "TalnoDor.Finance.rdlc"
         Catch ex As Exception
-            ' A parse or fill failure returns silently with the viewer already cleared.
+            ' A parse or fill failure is shown in a message box and returns with the viewer already cleared.
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Sorry")
             Exit Sub
         End Try
         FinanceBindingSource.DataMember = "DailySales"
