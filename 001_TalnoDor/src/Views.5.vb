@@ -12,13 +12,14 @@ Partial Public Class Views
         Dim EndDate As Date
         Try
 
-            StartDate = CDate("1/1/" & Today.Year).AddYears(-1)
-            EndDate = CDate("12/31/" & Today.Year).AddYears(-1)
+            StartDate = New Date(Today.Year, 1, 1).AddYears(-1)
+            EndDate = New Date(Today.Year, 12, 31).AddYears(-1)
             Clear()
-            TA = New MySqlDataAdapter(Queries.FillFinanceBySalesDate(StartDate.Date, EndDate.Date), Acon)
+            TA = New MySqlDataAdapter(Queries.FillFinanceBySalesDate(StartDate.Date, EndDate.Date.AddDays(1)), Acon)
             TA.Fill(DTFinance)
             ViewsReportViewer.LocalReport.ReportEmbeddedResource = "TalnoDor.Finance.rdlc"
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
             Exit Sub
 
         End Try
@@ -356,6 +357,7 @@ Partial Public Class Views
         Try
             LikeHolder = "%TalnoDorSeequel%"
             VDA = New MySqlDataAdapter(Queries.GetVariables(LikeHolder), Acon)
+            Vdt.Clear()
             VDA.Fill(Vdt)
             With ComboBoxItem1.ComboBoxEx
                 .DataSource = Vdt
@@ -426,7 +428,7 @@ Partial Public Class Views
                     RowCount = ViewAllDataGridView.RowCount
                     checkpoint = 0
                     While checkpoint < RowCount
-                        ITem = ViewAllDataGridView.Item(SelectedColumIndex(), checkpoint).Value
+                        ITem = Convert.ToString(ViewAllDataGridView.Item(SelectedColumIndex(), checkpoint).Value)
                         If UCase(ITem).Contains(UCase(SearchCriteria)) Then
                             checkpoint += 1
                         Else
