@@ -133,6 +133,16 @@ Public Class PosSellTests
     End Sub
 
     <Fact>
+    Public Sub SellingAnItemWithNoStockLeftSaysSo()
+        Dim pos = StartWithCart(NewItem(100, 10), NewItem(50, 0))
+        Ui.Run(Sub() Ctl(Of Button)(pos, "CalcTotalButton").PerformClick())
+        Ui.Answer("Cornfirm Money Collected", "Yes")
+        Ui.Answer("Item is Finished in Stock, Please Remove")
+        Ui.Run(Sub() Ctl(Of Button)(pos, "SellOnlyButton").PerformClick())
+        Ui.AssertAllAnswered()
+    End Sub
+
+    <Fact>
     Public Sub SellAndPrintPrintsTheReceipt()
         Dim code = NewItem(20, 10)
         Dim pos = StartWithCart(code)

@@ -291,7 +291,7 @@ Partial Public Class POS
         TopItemName = ""
         Percentage = 0
         Try
-            ADA = New MySqlDataAdapter(Queries.GetSalesbyDateBySUN(LowDate, HighDate, StaffUserName, SaleCode), Acon)
+            ADA = New MySqlDataAdapter(Queries.GetSalesbyDateBySUN(LowDate, HighDate, StaffName, SaleCode), Acon)
             Sold.Clear()
             ADA.Fill(Sold)
             For Each SaleRow In Sold.Rows
@@ -307,7 +307,9 @@ Partial Public Class POS
             Me.SoldDataGridViewX.DataSource = Sold
             Me.TotalSalesLabelX.Text = FormatCurrency(TotalSales)
             Me.TotalProfitLabelX.Text = FormatCurrency(NetProfit)
-            Percentage = (NetProfit / TotalSales) * 100
+            If TotalSales <> 0 Then
+                Percentage = (NetProfit / TotalSales) * 100
+            End If
             Me.HighestPurLabelX.Text = TopItemName & Chr(13) & Chr(10) & FormatCurrency(HighestPurchase)
             Me.TotalPurCountLabelX.Text = CStr(Me.SoldDataGridViewX.Rows.Count) & " Items"
             Me.NetProfitLabelX.Text = FormatCurrency(CDbl(Me.TotalSalesLabelX.Text) - (CDbl(Me.TotalSalesLabelX.Text) * My.Settings.VAT)) & Chr(13) & Chr(10) & FormatNumber(Percentage) & "%"
@@ -362,7 +364,7 @@ Partial Public Class POS
                 Catch ex As Exception
                 End Try
             End Try
-        ElseIf NumInC < 0 Then
+        ElseIf NumInC <= 0 Then
             MsgBox(" Item is Finished in Stock, Please Remove", MsgBoxStyle.Exclamation)
         End If
     End Function
