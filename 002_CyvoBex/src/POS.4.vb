@@ -313,7 +313,8 @@ Partial Public Class POS
             CustomerTextBox.Enabled = True
         ElseIf DiscountCheckBoxItem.Checked = False Then
             CustomerTextBox.Enabled = False
-        ElseIf WSCheckBox.Checked = False And RTLCheckBox.Checked = False And DiscountCheckBoxItem.Checked = True _
+        End If
+        If WSCheckBox.Checked = False And RTLCheckBox.Checked = False And DiscountCheckBoxItem.Checked = True _
             And SMKTCheckBox.Checked = False Then
             SaleMode = 0
             StatusLabel.Text = "Invalid Mode"
@@ -497,6 +498,7 @@ Partial Public Class POS
 
     Private Sub Remove1ToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Remove1ToolStripMenuItem.Click
         Dim reply As MsgBoxResult
+        If SellingCartDataGridView.CurrentRow Is Nothing Then Exit Sub
         ' Needs a current row; the name shown comes from its ItemName cell.
         reply = MsgBox("Are You sure You want to Remove " & SellingCartDataGridView.CurrentRow.Cells("ItemName").Value & " From the Selling Cart", MsgBoxStyle.Question + MsgBoxStyle.YesNo)
         If reply = vbYes Then
