@@ -230,10 +230,9 @@ Public Class PosSellTests
         Dim code = NewItem(20, 10)
         Dim pos = StartWithCart(code)
         Dim receipt = SellOne(pos)
-        Dim dialog = Ctl(Of OpenFileDialog)(pos, "OpenFileDialog1")
         Ui.OnForm("DialogForm", Sub(f)
-                                         dialog.FileName = receipt
-                                         f.DialogResult = DialogResult.Cancel
+                                         Ui.All(Of ComboBox)(f).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = receipt
+                                         Ui.All(Of Button)(f).First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
                                      End Sub)
         Dim before = Programs.Pdfs()
         Ui.Answer("Reprint this Sale?", "Yes")

@@ -54,12 +54,12 @@ Partial Public Class POS
             ' separator.
             Dim dir As String = DDir & "\" & Today.DayOfYear & Today.Year
             Dim myFiles As ReadOnlyCollection(Of String) = My.Computer.FileSystem.GetFiles(dir)
-            ' Only n from 1 to 9 passes the check below, so files at positions 1 to 9 fill
+            ' Up to nine files, at positions 0 to 8, fill
             ' ButtonItem01 to ButtonItem09.
-            For n As Integer = 1 To 10
+            For n As Integer = 0 To Math.Min(myFiles.Count, 9) - 1
                 If n < 10 Then
-                    GalleryContainer1.SubItems("ButtonItem0" & n).Text = My.Computer.FileSystem.GetName(myFiles(n))
-                    GalleryContainer1.SubItems("ButtonItem0" & n).Tooltip = myFiles(n)
+                    GalleryContainer1.SubItems("ButtonItem0" & (n + 1)).Text = My.Computer.FileSystem.GetName(myFiles(n))
+                    GalleryContainer1.SubItems("ButtonItem0" & (n + 1)).Tooltip = myFiles(n)
                 End If
             Next
         Catch ex As Exception
@@ -72,8 +72,9 @@ Partial Public Class POS
 
     Private Sub OpenSalesButtonItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenSalesButtonItem.Click
         OpenFileDialog1.InitialDirectory = DDir
-        OpenFileDialog1.ShowDialog()
-        PrintSale(OpenFileDialog1.FileName)
+        If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            PrintSale(OpenFileDialog1.FileName)
+        End If
     End Sub
 
     Private Sub CloseButtonItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseButtonItem.Click
