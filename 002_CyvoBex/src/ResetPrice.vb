@@ -49,6 +49,7 @@ Public Class ResetPrice
         StaffPrivilegeString = My.Settings.PrivilegeString
         StaffLoggedIn = False
         Loaded = True
+        ItemNameComboBox_SelectedIndexChanged(ItemNameComboBox, EventArgs.Empty)
     End Sub
 
     Private Sub ItemNameComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ItemNameComboBox.SelectedIndexChanged
