@@ -47,6 +47,7 @@ Public Class ResetStockQuantity
         StaffPrivilegeString = My.Settings.PrivilegeString
         StaffLoggedIn = False
         Loaded = True
+        ItemNameComboBox_SelectedIndexChanged(ItemNameComboBox, EventArgs.Empty)
     End Sub
 
     Private Sub ItemNameComboBox_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ItemNameComboBox.SelectedIndexChanged
