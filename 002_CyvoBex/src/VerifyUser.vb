@@ -26,6 +26,11 @@ Public Class VerifyUser
     Public LoggedIn As Boolean
 
     Private Sub LoginButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoginButton.Click
+        If Acon Is Nothing Then
+            MsgBox("Cannot connect to the database" & vbNewLine & UnConnectReason)
+            Me.DialogResult = Windows.Forms.DialogResult.None
+            Exit Sub
+        End If
         If UnTextBox.Text <> "" And PsWTextBox.Text <> "" Then
             '*********getting the users informations out
             ADA = New MySqlDataAdapter(Queries.GetUserInf(UnTextBox.Text, True), Acon)
@@ -114,6 +119,7 @@ Public Class VerifyUser
         Try
             Acon = New MySql.Data.MySqlClient.MySqlConnection(My.Settings.OriginalConString)
         Catch ex As Exception
+            UnConnectReason = ex.Message
 
         End Try
 
