@@ -34,9 +34,8 @@ Public Class ExToExcel
                 ' Sheet row 1 holds the headers, so grid row dr goes to sheet row dr + 2.
                 For r = 1 To DGView.RowCount
                     For c = 0 To DGView.ColumnCount - 1
-                        ' A cell whose Value is Nothing throws here and ends the export through
-                        ' the Catch below.
-                        xlsheet.Cells(r + 1, c + 1) = DGView.Item(c, dr).Value.ToString()
+                        ' A cell whose Value is Nothing is written as an empty string.
+                        xlsheet.Cells(r + 1, c + 1) = Convert.ToString(DGView.Item(c, dr).Value)
                     Next
                     dr += 1
                     PBar.Value += 1
