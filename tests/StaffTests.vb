@@ -226,6 +226,12 @@ Public Class StaffTests
     Public Sub InflowRecordsStockAndAddsAVendor()
         Dim code = NewItem()
         Dim vendor = Unique("Vendor ")
+        ' The last vendor code ends in nines: the new one carries into its zeros and keeps its width.
+        Dim last = CInt(CStr(Programs.Scalar("SELECT MAX(VendorCode) FROM Vendors")).Substring(2)), nines = 9
+        While nines <= last
+            nines = nines * 10 + 9
+        End While
+        Programs.Sql("INSERT INTO Vendors (VendorCode, VendorName, UpdatedBy, UpDated) VALUES (@0, 'Nines', 'admin', NOW())", "VN" & nines.ToString("0000"))
         Dim main = Programs.StartTalnoDor()
         Open(main, "Stock Inflow")
         Dim f = OpenForm(Of TalnoDor.Inflow)()
@@ -240,6 +246,7 @@ Public Class StaffTests
                                End Sub)
         Ui.Click(f, "NewVendorButton")
         Dim vendorCode = CStr(Programs.Scalar("SELECT VendorCode FROM Vendors WHERE VendorName = @0", vendor))
+        Assert.Equal("VN" & (nines + 1).ToString("0000"), vendorCode)
         Ui.Run(Sub()
                    Ui.Find(Of ComboBox)(f, "ItmNameComboBox").SelectedIndex = -1
                    Ui.Find(Of ComboBox)(f, "ItmNameComboBox").SelectedValue = code

@@ -116,6 +116,7 @@ Public Class NewManufacturer
             End While
             Dim NewItemManufacturerCode As Object = LastManufacturerCode.Substring(Index)
             NewItemManufacturerCode = CInt(NewItemManufacturerCode) + 1
+            If CStr(NewItemManufacturerCode).Length > LastManufacturerCode.Length - Index AndAlso Index > 0 AndAlso LastManufacturerCode.Substring(Index - 1, 1) = "0" Then Index -= 1
             LastManufacturerCode = LastManufacturerCode.Remove(Index)
             Dim ItemCode As String = LastManufacturerCode.Insert(Index, CStr(NewItemManufacturerCode))
             Return ItemCode

@@ -120,6 +120,7 @@ Public Class NewVendor
             End While
             c = d.Substring(y)
             c = CInt(c) + 1
+            If CStr(c).Length > d.Length - y AndAlso y > 0 AndAlso d.Substring(y - 1, 1) = "0" Then y -= 1
             d = d.Remove(y)
             Dim Ad As String = d.Insert(y, c)
             Return Ad
