@@ -16,6 +16,7 @@ Public Class NewManufacturer
                     Try
                         'generate code
                         ManufacturerCode = GetNewCode()
+                        If ManufacturerCode = "" Then Exit Sub
                         ManufacturerName = NameTextBox.Text
                         If LocationTextBox.Text <> "" Then
                             ManufacturerLocation = LocationTextBox.Text
@@ -125,6 +126,7 @@ Public Class NewManufacturer
                 MsgBox(ex.Message, , "User Error")
                 Acom.CommandText = Queries.InsertError(StaffUserName, ex.Message, ex.StackTrace, Now)
                 If Acon.State <> ConnectionState.Open Then Acon.Open()
+                Acom.ExecuteNonQuery()
             Catch exc As Exception
             End Try
             MsgBox(" Cannot AutoGenerate Restart Application", , ex.ToString)
