@@ -195,11 +195,11 @@ Public Module SaleCart
     ''' <summary>Asks for two dates and shows the customer purchases between them in the grid.</summary>
     Public Sub ShowPurchasesInRange(ByVal Acon As MySqlConnection, ByVal Queries As Sqltexts, ByVal CSalesSummaryDataGridView As DataGridView)
         Try
-            ' CDate throws on unparsable or empty input, and the catch reports it as an invalid
-            ' date. The parsed date is turned back into a string in the current culture before it
-            ' reaches the query.
-            Dim Date1 As String = CDate(InputBox("Please Enter the Begining Date using the Format Below" & vbNewLine & "MM/DD/YYYY as in 1/1/2011"))
-            Dim Date2 As String = CDate(InputBox("Please Enter the Begining Date using the Format Below" & vbNewLine & "MM/DD/YYYY as in 12/31/2011"))
+            ' Date.Parse reads the month first, as the prompt shows, and throws on unparsable or
+            ' empty input, which the catch reports as an invalid date. The parsed date is turned
+            ' back into a string in the current culture before it reaches the query.
+            Dim Date1 As String = Date.Parse(InputBox("Please Enter the Begining Date using the Format Below" & vbNewLine & "MM/DD/YYYY as in 1/1/2011"), System.Globalization.CultureInfo.InvariantCulture)
+            Dim Date2 As String = Date.Parse(InputBox("Please Enter the Begining Date using the Format Below" & vbNewLine & "MM/DD/YYYY as in 12/31/2011"), System.Globalization.CultureInfo.InvariantCulture)
             Dim CPur As New DataTable
             Dim ADA As New MySqlDataAdapter(Queries.GetCustPurchases(Date1, Date2), Acon)
             ADA.Fill(CPur)

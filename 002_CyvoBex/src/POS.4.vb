@@ -469,8 +469,8 @@ Partial Public Class POS
 
     Private Sub SelectDateToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SelectDateToolStripMenuItem.Click
         Try
-            ShowCustPurchases(CDate(InputBox("Please Enter the Date using the Format Below" & vbNewLine & "MM/DD/YYYY as in 1/1/2011")))
-        Catch ex As InvalidCastException
+            ShowCustPurchases(Date.Parse(InputBox("Please Enter the Date using the Format Below" & vbNewLine & "MM/DD/YYYY as in 1/1/2011"), System.Globalization.CultureInfo.InvariantCulture))
+        Catch ex As FormatException
             MsgBox("You Entered an Invalid Date")
         End Try
     End Sub
