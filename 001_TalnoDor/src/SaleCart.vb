@@ -160,7 +160,7 @@ Public Module SaleCart
                         PrintTP.Width = 827
                         PInvoice.Height = PrintTP.Height * 0.98
                         PInvoice.Width = PrintTP.Width * 0.98
-                        PrintDialog1.ShowDialog()
+                        If PrintDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
                         PrinterFont = New Font(My.Settings.WSFontName, My.Settings.WSFontSize, FontStyle.Regular, GraphicsUnit.Point)
                         Dim PTobePrinted As New PrintMe(PrintTP, PInvoice, VarArray(0), VarArray(1), VarArray(2), PrintDialog1.PrinterSettings.PrinterName, PrinterFont, My.Resources.teadof, Nothing, ItsSold)
                         PTobePrinted.Print()

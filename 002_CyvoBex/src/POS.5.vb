@@ -226,7 +226,7 @@ Partial Public Class POS
             PInvoice.Height = RxPrint.Height * 0.97
             PInvoice.Width = RxPrint.Width * 0.9
 
-            PrintDialog1.ShowDialog()
+            If PrintDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
             Dim CustomPaper As New PaperSize("POS", 827, 1169)
             Dim PTobePrinted As New PrintMe(RxPrint, PInvoice, PHead, PDescrip, Summary, PrintDialog1.PrinterSettings.PrinterName, printFont(PFontSize, FontStyle.Regular, 5, My.Settings.WSFontName), My.Resources.teadof, SoldDataGridViewX)
             PTobePrinted.Print()
@@ -258,7 +258,7 @@ Partial Public Class POS
             PInvoice.Height = RxPrint.Height * 0.97
             PInvoice.Width = RxPrint.Width * 0.9
 
-            PrintDialog1.ShowDialog()
+            If PrintDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
             Dim CustomPaper As New PaperSize("POS", 827, 1169)
             Dim PTobePrinted As New PrintMe(RxPrint, PInvoice, PHead, PDescrip, Summary, PrintDialog1.PrinterSettings.PrinterName, printFont(PFontSize, FontStyle.Regular, 5, My.Settings.WSFontName), My.Resources.teadof, CSalesSummaryDataGridView)
             PTobePrinted.Print()
