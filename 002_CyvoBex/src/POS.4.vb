@@ -249,7 +249,7 @@ Partial Public Class POS
         ElseIf WSCheckBox.Checked = False And RTLCheckBox.Checked = True And DiscountCheckBoxItem.Checked = True _
             And SMKTCheckBox.Checked = True Then
             SaleMode = 7
-            StatusLabel.Text = "Selling Retail And Medicort Only"
+            StatusLabel.Text = "Selling Retail, Medicort And Supermarket Only"
         ElseIf WSCheckBox.Checked = True And RTLCheckBox.Checked = False And DiscountCheckBoxItem.Checked = True _
             And SMKTCheckBox.Checked = False Then
             SaleMode = 8
@@ -257,6 +257,11 @@ Partial Public Class POS
 
         ElseIf WSCheckBox.Checked = True And RTLCheckBox.Checked = True And DiscountCheckBoxItem.Checked = True _
             And SMKTCheckBox.Checked = True Then
+            SaleMode = 0
+            StatusLabel.Text = "Invalid Mode"
+
+        ElseIf WSCheckBox.Checked = False And RTLCheckBox.Checked = False And DiscountCheckBoxItem.Checked = True _
+            And SMKTCheckBox.Checked = False Then
             SaleMode = 0
             StatusLabel.Text = "Invalid Mode"
 
@@ -297,7 +302,7 @@ Partial Public Class POS
         ElseIf WSCheckBox.Checked = False And RTLCheckBox.Checked = True And DiscountCheckBoxItem.Checked = True _
             And SMKTCheckBox.Checked = True Then
             SaleMode = 7
-            StatusLabel.Text = "Selling Retail And Medicort Only"
+            StatusLabel.Text = "Selling Retail, Medicort And Supermarket Only"
         ElseIf WSCheckBox.Checked = True And RTLCheckBox.Checked = False And DiscountCheckBoxItem.Checked = True _
             And SMKTCheckBox.Checked = False Then
             SaleMode = 8
@@ -357,7 +362,7 @@ Partial Public Class POS
         ElseIf WSCheckBox.Checked = False And RTLCheckBox.Checked = True And DiscountCheckBoxItem.Checked = True _
             And SMKTCheckBox.Checked = True Then
             SaleMode = 7
-            StatusLabel.Text = "Selling Retail And Medicort Only"
+            StatusLabel.Text = "Selling Retail, Medicort And Supermarket Only"
         ElseIf WSCheckBox.Checked = True And RTLCheckBox.Checked = False And DiscountCheckBoxItem.Checked = True _
             And SMKTCheckBox.Checked = False Then
             SaleMode = 8
@@ -409,7 +414,7 @@ Partial Public Class POS
         ElseIf WSCheckBox.Checked = False And RTLCheckBox.Checked = True And DiscountCheckBoxItem.Checked = True _
             And SMKTCheckBox.Checked = True Then
             SaleMode = 7
-            StatusLabel.Text = "Selling Retail And Medicort Only"
+            StatusLabel.Text = "Selling Retail, Medicort And Supermarket Only"
         ElseIf WSCheckBox.Checked = True And RTLCheckBox.Checked = False And DiscountCheckBoxItem.Checked = True _
             And SMKTCheckBox.Checked = False Then
             SaleMode = 8
