@@ -240,6 +240,8 @@ Partial Public Class PointOfSale
 
                 End Try
             End Try
+        Else
+            MsgBox(" Item is Finished in Stock, Please Remove", MsgBoxStyle.Exclamation)
         End If
     End Function
     Private Sub DisplayPurchases()
