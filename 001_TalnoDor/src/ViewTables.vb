@@ -97,17 +97,18 @@ Partial Public Class Views
                         While KeepGoing = True
                             If ViewAllDataGridView.Item(SelectedColumIndex, ColumCount).Value Is DBNull.Value Then
                                 ViewAllDataGridView.Rows.RemoveAt(ColumCount)
-                                KeepGoing = True
+                                KeepGoing = ColumCount < ViewAllDataGridView.RowCount
                             Else
                                 KeepGoing = False
                             End If
                         End While
+                        If ColumCount >= ViewAllDataGridView.RowCount Then Exit While
                         Dim itemvaluetype As Type
                         itemvaluetype = ViewAllDataGridView.Columns(0).ValueType
                         Try
                             itemValue = CDbl(ViewAllDataGridView.Item(SelectedColumIndex, ColumCount).Value)
                         Catch ex As Exception
-
+                            itemValue = Double.NaN
                         End Try
 
                         If itemValue > Number Then
@@ -152,17 +153,18 @@ Partial Public Class Views
                         While KeepGoing = True
                             If ViewAllDataGridView.Item(SelectedColumIndex, ColumCount).Value Is DBNull.Value Then
                                 ViewAllDataGridView.Rows.RemoveAt(ColumCount)
-                                KeepGoing = True
+                                KeepGoing = ColumCount < ViewAllDataGridView.RowCount
                             Else
                                 KeepGoing = False
                             End If
                         End While
+                        If ColumCount >= ViewAllDataGridView.RowCount Then Exit While
                         Dim itemvaluetype As Type
                         itemvaluetype = ViewAllDataGridView.Columns(0).ValueType
                         Try
                             itemValue = CDbl(ViewAllDataGridView.Item(SelectedColumIndex, ColumCount).Value)
                         Catch ex As Exception
-
+                            itemValue = Double.NaN
                         End Try
 
                         If itemValue < Number Then
@@ -206,11 +208,12 @@ Partial Public Class Views
                         While KeepGoing = True
                             If ViewAllDataGridView.Item(SelectedColumIndex, ColumCount).Value Is DBNull.Value Then
                                 ViewAllDataGridView.Rows.RemoveAt(ColumCount)
-                                KeepGoing = True
+                                KeepGoing = ColumCount < ViewAllDataGridView.RowCount
                             Else
                                 KeepGoing = False
                             End If
                         End While
+                        If ColumCount >= ViewAllDataGridView.RowCount Then Exit While
                         Dim itemvaluetype As Type
                         itemvaluetype = ViewAllDataGridView.Columns(0).ValueType
                         Dim itemValue As Object = CDate(ViewAllDataGridView.Item(SelectedColumIndex, ColumCount).Value)
@@ -255,11 +258,12 @@ Partial Public Class Views
                         While KeepGoing = True
                             If ViewAllDataGridView.Item(SelectedColumIndex, ColumCount).Value Is DBNull.Value Then
                                 ViewAllDataGridView.Rows.RemoveAt(ColumCount)
-                                KeepGoing = True
+                                KeepGoing = ColumCount < ViewAllDataGridView.RowCount
                             Else
                                 KeepGoing = False
                             End If
                         End While
+                        If ColumCount >= ViewAllDataGridView.RowCount Then Exit While
                         Dim itemvaluetype As Type
                         itemvaluetype = ViewAllDataGridView.Columns(0).ValueType
                         Dim itemValue As Date
@@ -305,11 +309,12 @@ Partial Public Class Views
                         While KeepGoing = True
                             If ViewAllDataGridView.Item(SelectedColumIndex, ColumCount).Value Is DBNull.Value Then
                                 ViewAllDataGridView.Rows.RemoveAt(ColumCount)
-                                KeepGoing = True
+                                KeepGoing = ColumCount < ViewAllDataGridView.RowCount
                             Else
                                 KeepGoing = False
                             End If
                         End While
+                        If ColumCount >= ViewAllDataGridView.RowCount Then Exit While
                         Dim itemvaluetype As Type
                         itemvaluetype = ViewAllDataGridView.Columns(0).ValueType
                         Dim itemValue As Object = CDate(ViewAllDataGridView.Item(SelectedColumIndex, ColumCount).Value)
