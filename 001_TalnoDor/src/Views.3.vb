@@ -42,7 +42,7 @@ Partial Public Class Views
     Private Sub InflowCatComboBoxItem_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InflowCatComboBoxItem.SelectedIndexChanged
         MonthPicker.ChoosingDay = True
         If MonthPicker.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            Dim NDate As Date = MonthPicker.MonthChosen & "/" & MonthPicker.DayChosen & "/" & MonthPicker.YearChosen
+            Dim NDate As Date = New Date(MonthPicker.YearChosen, MonthPicker.MonthChosen, MonthPicker.DayChosen)
             ViewInflow(NDate, NDate, Category(InflowCatComboBoxItem.SelectedIndex, 0), "ALL")
             FinaliseCombo()
         End If
@@ -66,7 +66,7 @@ Partial Public Class Views
         Try
             MonthPicker.ChoosingDay = True
             If MonthPicker.ShowDialog() = Windows.Forms.DialogResult.OK Then
-                Dim NDate As Date = MonthPicker.MonthChosen & "/" & MonthPicker.DayChosen & "/" & MonthPicker.YearChosen
+                Dim NDate As Date = New Date(MonthPicker.YearChosen, MonthPicker.MonthChosen, MonthPicker.DayChosen)
                 ViewOutFlow(NDate, NDate, "ALL", "ALL")
                 FinaliseCombo()
             End If
@@ -90,7 +90,7 @@ Partial Public Class Views
     Private Sub OutflowComboBoxItem_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OutflowCatComboBoxItem.SelectedIndexChanged
         MonthPicker.ChoosingDay = True
         If MonthPicker.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            Dim NDate As Date = MonthPicker.MonthChosen & "/" & MonthPicker.DayChosen & "/" & MonthPicker.YearChosen
+            Dim NDate As Date = New Date(MonthPicker.YearChosen, MonthPicker.MonthChosen, MonthPicker.DayChosen)
             Dim tempo As String = OutflowCatComboBoxItem.ComboBoxEx.SelectedValue
             ViewOutFlow(NDate, NDate, Category(OutflowCatComboBoxItem.SelectedIndex, 0), "ALL")
             FinaliseCombo()
@@ -166,8 +166,8 @@ Partial Public Class Views
         Try
             MonthPicker.ChoosingMonth = True
             If (MonthPicker.ShowDialog = Windows.Forms.DialogResult.OK) Then
-                Dim FirstDate As Date = MonthPicker.MonthChosen & "/1/" & MonthPicker.YearChosen
-                Dim SecondDate As Date = MonthPicker.MonthChosen & "/" & DateTime.DaysInMonth(MonthPicker.YearChosen, MonthPicker.MonthChosen) & "/" & MonthPicker.YearChosen
+                Dim FirstDate As Date = New Date(MonthPicker.YearChosen, MonthPicker.MonthChosen, 1)
+                Dim SecondDate As Date = New Date(MonthPicker.YearChosen, MonthPicker.MonthChosen, DateTime.DaysInMonth(MonthPicker.YearChosen, MonthPicker.MonthChosen))
                 ViewOutflowReport(FirstDate, SecondDate, "ALL", "ALL")
             End If
         Catch ex As Exception
@@ -179,8 +179,8 @@ Partial Public Class Views
         Try
             MonthPicker.ChoosingDay = True
             If (MonthPicker.ShowDialog = Windows.Forms.DialogResult.OK) Then
-                Dim FirstDate As Date = MonthPicker.MonthChosen & "/" & MonthPicker.DayChosen & "/" & MonthPicker.YearChosen
-                Dim SecondDate As Date = MonthPicker.MonthChosen & "/" & MonthPicker.DayChosen & "/" & MonthPicker.YearChosen
+                Dim FirstDate As Date = New Date(MonthPicker.YearChosen, MonthPicker.MonthChosen, MonthPicker.DayChosen)
+                Dim SecondDate As Date = New Date(MonthPicker.YearChosen, MonthPicker.MonthChosen, MonthPicker.DayChosen)
                 ViewOutflowReport(FirstDate, SecondDate, "ALL", "ALL")
             End If
         Catch ex As Exception
@@ -192,8 +192,8 @@ Partial Public Class Views
         Try
             MonthPicker.ChoosingYear = True
             If (MonthPicker.ShowDialog = Windows.Forms.DialogResult.OK) Then
-                Dim FirstDate As Date = "1/1/" & MonthPicker.YearChosen
-                Dim SecondDate As Date = "12/31/" & MonthPicker.YearChosen
+                Dim FirstDate As Date = New Date(MonthPicker.YearChosen, 1, 1)
+                Dim SecondDate As Date = New Date(MonthPicker.YearChosen, 12, 31)
                 ViewInflowReport(FirstDate, SecondDate, "ALL", "ALL")
             End If
         Catch ex As Exception
@@ -205,8 +205,8 @@ Partial Public Class Views
         Try
             MonthPicker.ChoosingMonth = True
             If (MonthPicker.ShowDialog = Windows.Forms.DialogResult.OK) Then
-                Dim FirstDate As Date = MonthPicker.MonthChosen & "/1/" & MonthPicker.YearChosen
-                Dim SecondDate As Date = MonthPicker.MonthChosen & "/" & DateTime.DaysInMonth(MonthPicker.YearChosen, MonthPicker.MonthChosen) & "/" & MonthPicker.YearChosen
+                Dim FirstDate As Date = New Date(MonthPicker.YearChosen, MonthPicker.MonthChosen, 1)
+                Dim SecondDate As Date = New Date(MonthPicker.YearChosen, MonthPicker.MonthChosen, DateTime.DaysInMonth(MonthPicker.YearChosen, MonthPicker.MonthChosen))
                 ViewInflowReport(FirstDate, SecondDate, "ALL", "ALL")
             End If
         Catch ex As Exception
@@ -218,8 +218,8 @@ Partial Public Class Views
         Try
             MonthPicker.ChoosingDay = True
             If (MonthPicker.ShowDialog = Windows.Forms.DialogResult.OK) Then
-                Dim FirstDate As Date = MonthPicker.MonthChosen & "/" & MonthPicker.DayChosen & "/" & MonthPicker.YearChosen
-                Dim SecondDate As Date = MonthPicker.MonthChosen & "/" & MonthPicker.DayChosen & "/" & MonthPicker.YearChosen
+                Dim FirstDate As Date = New Date(MonthPicker.YearChosen, MonthPicker.MonthChosen, MonthPicker.DayChosen)
+                Dim SecondDate As Date = New Date(MonthPicker.YearChosen, MonthPicker.MonthChosen, MonthPicker.DayChosen)
                 ViewInflowReport(FirstDate, SecondDate, "ALL", "ALL")
             End If
         Catch ex As Exception

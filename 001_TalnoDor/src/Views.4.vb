@@ -350,7 +350,7 @@ Partial Public Class Views
             Try
                 ' CDate parses using the current culture, so this month/day/year string only reads
                 ' correctly where the short date puts the month first.
-                Date1 = CDate(MonthPicker.MonthChosen & "/" & MonthPicker.DayChosen & "/" & MonthPicker.YearChosen)
+                Date1 = New Date(MonthPicker.YearChosen, MonthPicker.MonthChosen, MonthPicker.DayChosen)
                 ViewsReportViewer.LocalReport.ReportEmbeddedResource = "TalnoDor.Finance.rdlc"
                 TA = New MySql.Data.MySqlClient.MySqlDataAdapter(Queries.FillFinanceBySalesDate(Date1, Date1.AddDays(1)), Acon)
                 TA.Fill(DTFinance)
@@ -374,8 +374,8 @@ Partial Public Class Views
     Private Sub SaleTMButtonItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SaleTMButtonItem.Click
         ViewsReportViewer.BackColor = Color.Yellow
         ' Example: in March 2024, Date1 is 3/1/2024 and Date2 is 3/31/2024, both at midnight.
-        Dim Date1 As Date = CDate(Now.Month & "/1/" & Now.Year)
-        Dim Date2 As Date = CDate(Now.Month & "/" & Date.DaysInMonth(Now.Year, Now.Month) & "/" & Now.Year)
+        Dim Date1 As Date = New Date(Now.Year, Now.Month, 1)
+        Dim Date2 As Date = New Date(Now.Year, Now.Month, Date.DaysInMonth(Now.Year, Now.Month))
 
         Clear()
 
@@ -395,7 +395,7 @@ Partial Public Class Views
         ViewsReportViewer.BackColor = Color.Yellow
         ' Date0 is the first of the current month. The previous month runs from a month before it
         ' to the day before it.
-        Dim Date0 As Date = CDate(Now.Month & "/1/" & Today.Year)
+        Dim Date0 As Date = New Date(Today.Year, Now.Month, 1)
         ' AddMonths handles the year change. Example: in January 2024, Date1 is 12/1/2023 and
         ' Date3 is 12/31/2023.
         Dim Date1 As Date = Date0.AddMonths(-1)
@@ -429,10 +429,10 @@ Partial Public Class Views
         If MonthPicker.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
 
         ' Like the other month-first strings, this depends on the current culture's date order.
-        Dim Date1 As Date = CDate(MonthPicker.MonthChosen & "/1/" & MonthPicker.YearChosen)
+        Dim Date1 As Date = New Date(MonthPicker.YearChosen, MonthPicker.MonthChosen, 1)
         ' DaysInMonth gives the last day of the chosen month. Example: month 2 of 2023 gives
         ' 2/28/2023.
-        Dim Date2 As Date = CDate(MonthPicker.MonthChosen & "/" & Date.DaysInMonth(MonthPicker.YearChosen, MonthPicker.MonthChosen) & "/" & MonthPicker.YearChosen)
+        Dim Date2 As Date = New Date(MonthPicker.YearChosen, MonthPicker.MonthChosen, Date.DaysInMonth(MonthPicker.YearChosen, MonthPicker.MonthChosen))
 
         Clear()
 
@@ -452,8 +452,8 @@ Partial Public Class Views
         ViewsReportViewer.BackColor = Color.Yellow
         ' The year range ends on the last day of the current month, not at year end. Example: in
         ' May 2024 it is 1/1/2024 to 5/31/2024.
-        Try : Dim Date1 As Date = CDate("1/1/" & Today.Year)
-            Dim Date2 As Date = CDate(Now.Month & "/" & Date.DaysInMonth(Now.Year, Now.Month) & "/" & Today.Year)
+        Try : Dim Date1 As Date = New Date(Today.Year, 1, 1)
+            Dim Date2 As Date = New Date(Today.Year, Now.Month, Date.DaysInMonth(Now.Year, Now.Month))
 
             Clear()
 

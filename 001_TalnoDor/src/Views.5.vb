@@ -48,8 +48,8 @@ Partial Public Class Views
         If MonthPicker.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Dim PrevYear As Date
             Dim NxtYear As Date
-            PrevYear = "1/1/" & MonthPicker.YearChosen
-            NxtYear = "12/31/" & MonthPicker.YearChosen
+            PrevYear = New Date(MonthPicker.YearChosen, 1, 1)
+            NxtYear = New Date(MonthPicker.YearChosen, 12, 31)
             Clear()
 
             ViewsReportViewer.LocalReport.ReportEmbeddedResource = "TalnoDor.Finance.rdlc"
@@ -119,8 +119,8 @@ Partial Public Class Views
         Try
             Clear()
 
-            StartDate = Now.Month & "/1/" & Now.Year
-            EndDate = Now.Month & "/" & Date.DaysInMonth(Now.Year, Now.Month) & "/" & Now.Year
+            StartDate = New Date(Now.Year, Now.Month, 1)
+            EndDate = New Date(Now.Year, Now.Month, Date.DaysInMonth(Now.Year, Now.Month))
             ViewStockReport(StartDate, EndDate)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
@@ -136,8 +136,8 @@ Partial Public Class Views
             Clear()
 
             Dim LastMonth As Date = Now.AddMonths(-1)
-            StartDate = LastMonth.Month & "/1/" & LastMonth.Year
-            EndDate = LastMonth.Month & "/" & Date.DaysInMonth(LastMonth.Year, LastMonth.Month) & "/" & LastMonth.Year
+            StartDate = New Date(LastMonth.Year, LastMonth.Month, 1)
+            EndDate = New Date(LastMonth.Year, LastMonth.Month, Date.DaysInMonth(LastMonth.Year, LastMonth.Month))
             ViewStockReport(StartDate, EndDate)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
@@ -390,9 +390,9 @@ Partial Public Class Views
             MonthPicker.ChoosingMonth = True
             MonthPicker.ShowInTaskbar = False
             If MonthPicker.ShowDialog() = Windows.Forms.DialogResult.OK Then
-                StartDate = MonthPicker.MonthChosen & "/1/" & MonthPicker.YearChosen
-                EndDate = MonthPicker.MonthChosen & "/" & Date.DaysInMonth(MonthPicker.YearChosen, _
-            MonthPicker.MonthChosen) & "/" & MonthPicker.YearChosen
+                StartDate = New Date(MonthPicker.YearChosen, MonthPicker.MonthChosen, 1)
+                EndDate = New Date(MonthPicker.YearChosen, MonthPicker.MonthChosen, Date.DaysInMonth(MonthPicker.YearChosen, _
+            MonthPicker.MonthChosen))
                 ViewStockReport(StartDate, EndDate)
             End If
 
