@@ -53,7 +53,7 @@ Partial Public Class Views
             Clear()
 
             ViewsReportViewer.LocalReport.ReportEmbeddedResource = "TalnoDor.Finance.rdlc"
-            TA = New MySqlDataAdapter(Queries.FillFinanceBySalesDate(PrevYear, NxtYear), Acon)
+            TA = New MySqlDataAdapter(Queries.FillFinanceBySalesDate(PrevYear, NxtYear.AddDays(1)), Acon)
             TA.Fill(DTFinance)
 
             '
