@@ -135,6 +135,12 @@ Public Class StaffTests
             Thread.Sleep(1100)
             Dim other = Unique("o")
             Programs.Sql("INSERT INTO Events (EventName, Username, DateTime) VALUES ('by someone else', @0, NOW())", other)
+            ' The monitor then reads only events of a later second than the last one it showed.
+            For i = 1 To 40
+                If Ui.Run(Function() Ui.Find(Of Control)(monitors(0), "MonitorTextBoxX").Text).Contains(other) Then Exit For
+                Thread.Sleep(250)
+            Next
+            Thread.Sleep(1100)
             ' Another job writes an event: a user renamed in EditUsers.
             Open(main, "Edit Users")
             Dim f = OpenForm(Of TalnoDor.EditUsers)()
