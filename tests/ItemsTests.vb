@@ -2,7 +2,7 @@ Imports System.IO
 Imports Xunit
 Imports TalnoDor
 
-''' <summary>Issue 8: items, categories, generics, clinical entries, manufacturers, their search and deletion, from TalnoDor's main window.</summary>
+''' <summary>Items, categories, generics, clinical entries, manufacturers, their search and deletion, from TalnoDor's main window.</summary>
 Public Class ItemsTests
     Private Shared ReadOnly Rnd As New Random()
 

@@ -1,7 +1,7 @@
 Imports Xunit
 Imports DevComponents.DotNetBar
 
-''' <summary>TalnoDor's Point of Sale from its start (log in, main window, Point of Sale): issue 6.</summary>
+''' <summary>TalnoDor's Point of Sale from its start (log in, main window, Point of Sale).</summary>
 Public Class PointOfSaleTests
     Public Sub New()
         Ui.Reset()

@@ -1,6 +1,6 @@
 Imports Xunit
 
-''' <summary>CyvoBex's point of sale from its start: the login, the sale, the cart, selling, receipts, search (issue 4).</summary>
+''' <summary>CyvoBex's point of sale from its start: the login, the sale, the cart, selling, receipts, search.</summary>
 Public Class PosSellTests
     Public Sub New()
         Ui.Reset()
