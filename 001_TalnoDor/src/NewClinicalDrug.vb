@@ -127,34 +127,34 @@ Public Class NewClinicalDrug
 
     Private Function GetNewPharmaCode() As String
 
-        Dim ClinicalFile As String
+        Dim LastCode As String
 
         Try
             Acom.CommandText = Queries.GetLastPharmInfCode
             If Acon.State <> ConnectionState.Open Then Acon.Open()
             ' Nothing or DBNull from the scalar makes the Length check below throw, which lands in
             ' the Catch.
-            ClinicalFile = Acom.ExecuteScalar
+            LastCode = Acom.ExecuteScalar
 
             Dim p As Integer
-            Dim bb = 0
+            Dim i = 0
             Dim result = False
             ' Finds the first position where the rest is numeric and starts with a non-zero digit.
             ' For "PHI0041", p = 5, "41" + 1 = 42, giving "PHI0042"; "PHI0099" gives "PHI0100".
-            While bb <> ClinicalFile.Length And result = False
-                If IsNumeric(ClinicalFile.Substring(bb)) AndAlso ClinicalFile.Substring(bb, 1) > 0 Then
-                    p = bb
+            While i <> LastCode.Length And result = False
+                If IsNumeric(LastCode.Substring(i)) AndAlso LastCode.Substring(i, 1) > 0 Then
+                    p = i
                     result = True
                 End If
-                bb += 1
+                i += 1
             End While
 
-            Dim desiredStr = CStr(ClinicalFile.Substring(p))
-            desiredStr = CInt(desiredStr) + 1
-            If desiredStr.Length > ClinicalFile.Substring(p).Length AndAlso p > 0 AndAlso ClinicalFile.Substring(p - 1, 1) = "0" Then p -= 1
-            ClinicalFile = ClinicalFile.Remove(p)
-            Dim nowthatIknowthelastEntry = ClinicalFile.Insert(p, desiredStr)
-            Return nowthatIknowthelastEntry
+            Dim Number = LastCode.Substring(p)
+            Number = CInt(Number) + 1
+            If Number.Length > LastCode.Substring(p).Length AndAlso p > 0 AndAlso LastCode.Substring(p - 1, 1) = "0" Then p -= 1
+            LastCode = LastCode.Remove(p)
+            Dim NextCode = LastCode.Insert(p, Number)
+            Return NextCode
 
         Catch er As Exception
             Try

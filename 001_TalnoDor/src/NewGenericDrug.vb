@@ -158,7 +158,7 @@ Public Class NewGenericDrug
         Try
 
             Dim PrevGenericCode As String
-            Dim LastChar As Integer
+            Dim FirstDigit As Integer
             Acom.CommandText = Queries.GetLastGenericCode
             If Acon.State <> ConnectionState.Open Then
                 Acon.Open()
@@ -166,17 +166,17 @@ Public Class NewGenericDrug
             If Not Acom.ExecuteScalar() Is DBNull.Value Then
                 If Acom.ExecuteScalar() IsNot DBNull.Value Then
                     PrevGenericCode = Acom.ExecuteScalar()
-                    Do While LastChar <> PrevGenericCode.Length
-                        If IsNumeric(PrevGenericCode.Substring(LastChar, 1)) Then
+                    Do While FirstDigit <> PrevGenericCode.Length
+                        If IsNumeric(PrevGenericCode.Substring(FirstDigit, 1)) Then
                             Exit Do
                         End If
-                        LastChar += 1
+                        FirstDigit += 1
                     Loop
-                    PrevGenericCode = PrevGenericCode.Substring(0, LastChar) & 1 & PrevGenericCode.Substring(LastChar)
-                    Dim Durrrr As String = PrevGenericCode.Substring(LastChar) + 1
-                    Durrrr = Durrrr.Substring(1)
-                    Durrrr = PrevGenericCode.Substring(0, LastChar) + Durrrr
-                    Return Durrrr
+                    PrevGenericCode = PrevGenericCode.Substring(0, FirstDigit) & 1 & PrevGenericCode.Substring(FirstDigit)
+                    Dim NextCode As String = PrevGenericCode.Substring(FirstDigit) + 1
+                    NextCode = NextCode.Substring(1)
+                    NextCode = PrevGenericCode.Substring(0, FirstDigit) + NextCode
+                    Return NextCode
                 End If
             End If
         Catch ex As Exception
