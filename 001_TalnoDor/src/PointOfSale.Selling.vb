@@ -42,10 +42,10 @@ Partial Public Class PointOfSale
                     While SN <> SellingCartDataGridView.RowCount
                         If Post(SellingCartDataGridView.Rows(SN), ItemId(SN), NameOfItem(SN), Num(SN)) = True Then
                             Acom.CommandText = Queries.InsertSales((Now.DayOfYear & Now.Year), SCode, ItemId(SN), CostPrices(SN), Cost(SN), Num(SN), StaffUserName, Now) ' Preserves History of Sold Items
-                            If Acon.State <> 1 Then Acon.Open()
+                            If Acon.State <> ConnectionState.Open Then Acon.Open()
                             Acom.ExecuteNonQuery() 'Runs the Query
                             Acom.CommandText = Queries.InsertOutflow(ItemId(SN), "Point Of Sale", Num(SN), Now, StaffUserName, Now)
-                            If Acon.State <> 1 Then Acon.Open()
+                            If Acon.State <> ConnectionState.Open Then Acon.Open()
                             Acom.ExecuteNonQuery() ' Tabulates amount of each IemsCode used
                         End If
                         SN = SN + 1
@@ -56,7 +56,7 @@ Partial Public Class PointOfSale
                     End If
                     SN = 0
                     Acom.CommandText = Queries.InsertCustomerPurchase(CustomerTextBox.Text, Count, SCode, SaleType, Today, MoneyBack, Debt, ComeHere, Action)
-                    If Acon.State <> 1 Then Acon.Open()
+                    If Acon.State <> ConnectionState.Open Then Acon.Open()
                     Acom.ExecuteNonQuery() 'Runs the Query
                     'Run Query to Display Purchases
                     DisplayPurchases()
@@ -68,7 +68,7 @@ Partial Public Class PointOfSale
 
                     ' Stores the next sale number
                     Acom.CommandText = Queries.UpdateNxtPOSNo(SaleNo + 1)
-                    If Acon.State <> 1 Then Acon.Open()
+                    If Acon.State <> ConnectionState.Open Then Acon.Open()
                     Acom.ExecuteNonQuery() 'Runs the Query
                     Return WriteSalesText()
 
@@ -91,10 +91,10 @@ Partial Public Class PointOfSale
                     While SN <> SellingCartDataGridView.RowCount
                         If Post(SellingCartDataGridView.Rows(SN), ItemId(SN), NameOfItem(SN), Num(SN)) = True Then
                             Acom.CommandText = Queries.InsertSales((Now.DayOfYear & Now.Year), SCode, ItemId(SN), CostPrices(SN), Cost(SN), Num(SN), StaffUserName, Now) ' Preserves History of Sold Items
-                            If Acon.State <> 1 Then Acon.Open()
+                            If Acon.State <> ConnectionState.Open Then Acon.Open()
                             Acom.ExecuteNonQuery() 'Runs the Query
                             Acom.CommandText = Queries.InsertOutflow(ItemId(SN), "Point Of Sale", Num(SN), Now, StaffUserName, Now)
-                            If Acon.State <> 1 Then Acon.Open()
+                            If Acon.State <> ConnectionState.Open Then Acon.Open()
                             Acom.ExecuteNonQuery() ' Tabulates amount of each IemsCode used
                         End If
                         SN = SN + 1
@@ -105,7 +105,7 @@ Partial Public Class PointOfSale
                     End If
                     SN = 0
                     Acom.CommandText = Queries.InsertCustomerPurchase(CustomerTextBox.Text, Count, SCode, SaleType, Today, MoneyBack, Debt, ComeHere, Action)
-                    If Acon.State <> 1 Then Acon.Open()
+                    If Acon.State <> ConnectionState.Open Then Acon.Open()
                     Acom.ExecuteNonQuery() 'Runs the Query
 
                     'Run Query to Display Purchases
@@ -117,7 +117,7 @@ Partial Public Class PointOfSale
 
                     ' Stores the next sale number
                     Acom.CommandText = Queries.UpdateNxtPOSNo(SaleNo + 1)
-                    If Acon.State <> 1 Then Acon.Open()
+                    If Acon.State <> ConnectionState.Open Then Acon.Open()
                     Acom.ExecuteNonQuery() 'Runs the Query
                     Return WriteSalesText()
 
@@ -143,14 +143,14 @@ Partial Public Class PointOfSale
                         While SN <> SellingCartDataGridView.RowCount
                             If Post(SellingCartDataGridView.Rows(SN), ItemId(SN), NameOfItem(SN), Num(SN)) = True Then
                                 Acom.CommandText = Queries.InsertSales((Now.DayOfYear & Now.Year), SCode, ItemId(SN), CostPrices(SN), Cost(SN), Num(SN), StaffUserName, Now) ' Preserves History of Sold Items
-                                If Acon.State <> 1 Then Acon.Open()
+                                If Acon.State <> ConnectionState.Open Then Acon.Open()
                                 Acom.ExecuteNonQuery() 'Runs the Query
                                 Acom.CommandText = Queries.InsertOutflow(ItemId(SN), "Point Of Sale", Num(SN), Now, StaffUserName, Now)
-                                If Acon.State <> 1 Then Acon.Open()
+                                If Acon.State <> ConnectionState.Open Then Acon.Open()
                                 Acom.ExecuteNonQuery() ' Tabulates amount of each IemsCode used
 
                                 Acom.CommandText = Queries.InsertEvent("Point of Sales of Item " + NameOfItem(SN) + " ItemCode - " + ItemId(SN), StaffUserName, Now)
-                                If Acon.State <> 1 Then Acon.Open()
+                                If Acon.State <> ConnectionState.Open Then Acon.Open()
                                 Acom.ExecuteNonQuery() 'Runs the Query
                             End If
                             SN = SN + 1
@@ -161,7 +161,7 @@ Partial Public Class PointOfSale
                         End If
                         SN = 0
                         Acom.CommandText = Queries.InsertCustomerPurchase(CustomerTextBox.Text, Count, SCode, SaleType, Today, MoneyBack, Debt, ComeHere, Action)
-                        If Acon.State <> 1 Then Acon.Open()
+                        If Acon.State <> ConnectionState.Open Then Acon.Open()
                         Acom.ExecuteNonQuery() 'Runs the Query
                         'Run Query to Display Purchases
                         DisplayPurchases()
@@ -174,7 +174,7 @@ Partial Public Class PointOfSale
 
                         ' Stores the next sale number
                         Acom.CommandText = Queries.UpdateNxtPOSNo(SaleNo + 1)
-                        If Acon.State <> 1 Then Acon.Open()
+                        If Acon.State <> ConnectionState.Open Then Acon.Open()
                         Acom.ExecuteNonQuery() 'Runs the Query
                         Return WriteSalesText()
 
@@ -220,16 +220,16 @@ Partial Public Class PointOfSale
             Try
                 'Gets value before and after the change and assign to num
                 Acom.CommandText = Queries.UpdateNumInCurently(State, Num, Reason, StaffUserName, Now)
-                If Acon.State <> 1 Then Acon.Open()
+                If Acon.State <> ConnectionState.Open Then Acon.Open()
                 Acom.ExecuteNonQuery() 'Runs the Query
                 Acom.CommandText = Queries.InsertEvent("Updated the Amount in Stock for " + State + "by Point Of Sale to " + CStr(Num), StaffUserName, Now)
-                If Acon.State <> 1 Then Acon.Open()
+                If Acon.State <> ConnectionState.Open Then Acon.Open()
                 Acom.ExecuteNonQuery() 'Runs the Query
                 Return True
             Catch ex As Exception
                 Try
                     Acom.CommandText = Queries.InsertError(StaffUserName, ex.Message, ex.StackTrace, Now)
-                    If Acon.State <> 1 Then Acon.Open()
+                    If Acon.State <> ConnectionState.Open Then Acon.Open()
                     Acom.ExecuteNonQuery()
                 Catch er As Exception
                 End Try
