@@ -348,8 +348,6 @@ Partial Public Class Views
         If MonthPicker.ShowDialog = Windows.Forms.DialogResult.OK Then
             Dim Date1 As Date
             Try
-                ' CDate parses using the current culture, so this month/day/year string only reads
-                ' correctly where the short date puts the month first.
                 Date1 = New Date(MonthPicker.YearChosen, MonthPicker.MonthChosen, MonthPicker.DayChosen)
                 ViewsReportViewer.LocalReport.ReportEmbeddedResource = "TalnoDor.Finance.rdlc"
                 TA = New MySql.Data.MySqlClient.MySqlDataAdapter(Queries.FillFinanceBySalesDate(Date1, Date1.AddDays(1)), Acon)
@@ -428,7 +426,6 @@ Partial Public Class Views
         MonthPicker.ShowInTaskbar = False
         If MonthPicker.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
 
-        ' Like the other month-first strings, this depends on the current culture's date order.
         Dim Date1 As Date = New Date(MonthPicker.YearChosen, MonthPicker.MonthChosen, 1)
         ' DaysInMonth gives the last day of the chosen month. Example: month 2 of 2023 gives
         ' 2/28/2023.
