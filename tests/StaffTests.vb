@@ -231,6 +231,7 @@ Public Class StaffTests
     <Fact>
     Public Sub InflowRecordsStockAndAddsAVendor()
         Dim code = NewItem()
+        Programs.Sql("UPDATE Items SET ItemName = CONCAT(ItemName, '''s') WHERE ItemCode = @0", code)
         Dim vendor = Unique("Vendor ")
         ' The last vendor code ends in nines: the new one carries into its zeros and keeps its width.
         Dim last = CInt(CStr(Programs.Scalar("SELECT MAX(VendorCode) FROM Vendors")).Substring(2)), nines = 9

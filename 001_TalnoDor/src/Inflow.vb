@@ -53,7 +53,7 @@ Public Class Inflow
                     Acom.ExecuteNonQuery()
 
                     Message = "You have Succcesfully Incomed and Item" & vbCr & "Item Code = : " & ItemCode & vbCr & "Item Name = : " & ItemName
-                    Acom.CommandText = Queries.InsertEvent(("INCOMED AN ITEM OF NAME " & ItemName & " & ItemCode " & ItemCode) _
+                    Acom.CommandText = Queries.InsertEvent(("INCOMED AN ITEM OF NAME " & MySqlHelper.EscapeString(ItemName) & " & ItemCode " & ItemCode) _
                                                            , StaffUserName, Now)
                     If Acon.State <> ConnectionState.Open Then
                         Acon.Open()
@@ -160,9 +160,10 @@ Public Class Inflow
                         If Acon.State <> ConnectionState.Open Then
                             Acon.Open()
                         End If
+                        Acom.Transaction = Acon.BeginTransaction()
                         Acom.ExecuteNonQuery()
 
-                        Acom.CommandText = Queries.InsertEvent("Updated the Stock Quantity for " & ItemCode & ItemName & " during Inflow", _
+                        Acom.CommandText = Queries.InsertEvent("Updated the Stock Quantity for " & ItemCode & MySqlHelper.EscapeString(ItemName) & " during Inflow", _
                                                                 StaffUserName, Date.Now)
                         If Acon.State <> ConnectionState.Open Then
                             Acon.Open()
@@ -175,7 +176,7 @@ Public Class Inflow
                         End If
                         Acom.ExecuteNonQuery()
 
-                        Acom.CommandText = Queries.InsertEvent("Updated the Price for " & ItemCode & ItemName & " during Inflow to " & TotalCost _
+                        Acom.CommandText = Queries.InsertEvent("Updated the Price for " & ItemCode & MySqlHelper.EscapeString(ItemName) & " during Inflow to " & TotalCost _
                                                                     , StaffUserName, Date.Now)
                         If Acon.State <> ConnectionState.Open Then
                             Acon.Open()
@@ -189,14 +190,20 @@ Public Class Inflow
                         End If
                         Acom.ExecuteNonQuery()
 
-                        Acom.CommandText = Queries.InsertEvent("Updated the Industry Inf For for " & ItemCode & ItemName, StaffUserName, Date.Now)
+                        Acom.CommandText = Queries.InsertEvent("Updated the Industry Inf For for " & ItemCode & MySqlHelper.EscapeString(ItemName), StaffUserName, Date.Now)
                         If Acon.State <> ConnectionState.Open Then
                             Acon.Open()
                         End If
                         Acom.ExecuteNonQuery()
-
+                        Acom.Transaction.Commit()
+                        Acom.Transaction = Nothing
 
                     Catch ex As Exception
+                        Try
+                            Acom.Transaction.Rollback()
+                        Catch exr As Exception
+                        End Try
+                        Acom.Transaction = Nothing
                         Try
                             MsgBox(ex.Message, , "User Error")
 
