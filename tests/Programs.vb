@@ -71,7 +71,8 @@ Public NotInheritable Class Programs
     ''' <summary>
     ''' Waits for the first PDF printed since <paramref name="before"/> was taken and checks that its text, as
     ''' pdftotext reads it in the order drawn, holds every part. White space and hyphens do not count: narrow
-    ''' cells wrap their text, and break a long word with a hyphen that may read as a control character.
+    ''' cells wrap their text, and break a long word with a hyphen that may read as a control character. Nor do
+    ''' the letters that the printer's font joins into one ligature (ff, fi, fl), which also read as one.
     ''' </summary>
     Public Shared Sub AssertPrinted(before As String(), ParamArray parts As String())
         Dim deadline = Date.Now.AddSeconds(30)
@@ -96,7 +97,7 @@ Public NotInheritable Class Programs
     End Sub
 
     Private Shared Function Squeeze(text As String) As String
-        Return System.Text.RegularExpressions.Regex.Replace(text, "[\s\p{C}-]", "")
+        Return System.Text.RegularExpressions.Regex.Replace(text, "[\s\p{C}-]|ff[il]?|f[il]", "")
     End Function
 
     ''' <summary>Runs the program's own OnStartup (with the given command line) and returns its result.</summary>
