@@ -97,7 +97,7 @@ Public NotInheritable Class Programs
     End Sub
 
     Private Shared Function Squeeze(text As String) As String
-        Return System.Text.RegularExpressions.Regex.Replace(text, "[\s\p{C}-]|ff[il]?|f[il]", "")
+        Return System.Text.RegularExpressions.Regex.Replace(text, "[\s\p{C}\uFB00-\uFB04-]|ff[il]?|f[il]", "")
     End Function
 
     ''' <summary>Runs the program's own OnStartup (with the given command line) and returns its result.</summary>
