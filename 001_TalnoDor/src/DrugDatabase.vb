@@ -54,7 +54,11 @@ Public Class DrugDatabase
             Select Case Dataset
             End Select
         Next
-        CreateObjectFromRows(GRows)
+        ' The new rows hold only nulls, which CreateObjectFromRows cannot read, so CurrentDrug
+        ' starts empty with the new codes.
+        CurrentDrug = New Drug(New GenericName, New Price, New Stock, New IndustryInformation, New Manufacturer, True)
+        CurrentDrug.CategoryCode = GRows(0)("CategoryCode")
+        CurrentDrug.DrugCode = GRows(0)("ItemCode")
         Return True
     End Function
     ''' <summary>
@@ -85,25 +89,30 @@ Public Class DrugDatabase
             GRows(0)("GenericCode") = .DrugGenericName.GenericCode
             GRows(0)("IsActive") = .IsActive
             '-------------------------------------------------------------------
+            GRows(1)("GenericCode") = .DrugGenericName.GenericCode
             GRows(1)("GenericName") = .DrugGenericName.GenericName
-            GRows(1)("Firstname") = .DrugGenericName.AdultDose
-            GRows(1)("ChildrenDose") = .DrugGenericName.ChildrenDose
+            GRows(1)("AdultDosageByWeight") = .DrugGenericName.AdultDose
+            GRows(1)("ChildrenDosage") = .DrugGenericName.ChildrenDose
             GRows(1)("GeneralUse") = .DrugGenericName.GeneralUse
             GRows(1)("PharmaCode") = .DrugGenericName.Pharmacology
             GRows(1)("Updated") = .DrugGenericName.Updated
             GRows(1)("UpdatedBy") = .DrugGenericName.UpdatedBy
             '------------------------------------------------------------------------
-            GRows(2)("ManufacturerName") = .Manufacturer.ManufacturerName
-            GRows(2)("ManufacturerAddress") = .Manufacturer.ManufacturerAddress
-            GRows(2)("Updated") = .Manufacturer.Updated
-            GRows(2)("UpdatedBy") = .Manufacturer.UpdatedBy
+            GRows(2)("ItemCode") = .DrugCode
+            GRows(5)("ManufacturerCode") = .Manufacturer.ManufacturerCode
+            GRows(5)("ManufacturerName") = .Manufacturer.ManufacturerName
+            GRows(5)("ManufacturerAddress") = .Manufacturer.ManufacturerAddress
+            GRows(5)("Updated") = .Manufacturer.Updated
+            GRows(5)("UpdatedBy") = .Manufacturer.UpdatedBy
             '--------------------------------------------------------------------------
+            GRows(3)("ItemCode") = .DrugCode
             GRows(3)("UpdatedBy") = .DrugPrice.UpdatedBy
             GRows(3)("Updated") = .DrugPrice.Updated
             GRows(3)("CostPrice") = .DrugPrice.CostPrice
             GRows(3)("RetailPrice") = .DrugPrice.RetailPrice
             GRows(3)("WholesalePrice") = .DrugPrice.WholesalePrice
             '--------------------------------------------------------------------------
+            GRows(4)("ItemCode") = .DrugCode
             GRows(4)("StockQty") = .DrugStock.StockQty
             GRows(4)("StockLimit") = .DrugStock.StockLimit
             GRows(4)("Store") = .DrugStock.Store
@@ -390,13 +399,13 @@ Public Class DrugDatabase
 
     End Sub
     ''' <summary>
-    ''' Only the Items row is touched, and the rows in the other tables stay. Rows.Remove detaches
-    ''' the row without a Deleted state, so UpdateDataSet has no delete to send for it.
+    ''' Only the Items row is touched, and the rows in the other tables stay. The row is marked
+    ''' Deleted, so UpdateDataSet sends its delete.
     ''' </summary>
     Public Function Delete() As Boolean
 
         Dim row As DataRow = Dataset.Tables("Items").Rows.Find(CurrentDrug.DrugCode)
-        Dataset.Tables("Items").Rows.Remove(row)
+        row.Delete()
 
 
     End Function
