@@ -118,6 +118,7 @@ CREATE TABLE Generics (
   GeneralUse           TEXT,
   AdultDosageByWeight  TEXT,
   ChildrenDosage       TEXT,
+  OtherInfo            TEXT,
   UpdatedBy            VARCHAR(50),
   UpDated              DATETIME,
   PRIMARY KEY (GenericCode)

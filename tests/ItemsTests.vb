@@ -207,7 +207,7 @@ Public Class ItemsTests
                       Ui.Click(g, "AddPharmaNameButton")
                       pharmaCode = CStr(Programs.Scalar("SELECT PharmaCode FROM PharmInf WHERE ClinicalName = @0", "Clin " & t))
                       Choose(g, "PharmacologicalNameComboBox", pharmaCode)
-                      SetText(g, "GenericNameTextBox", "Gen " & t, "GenericUseTextBox", "Use " & t, "AdultDoseTextBox", "Adult " & t)
+                      SetText(g, "GenericNameTextBox", "Gen's " & t, "GenericUseTextBox", "Use " & t, "AdultDoseTextBox", "Adult " & t, "OtherInfoTextBox", "Other " & t)
                       Ui.Answer("Are You Sure All Fields", "OK")
                       Ui.Answer("Succcesfully added A New Generic Drug")
                       Ui.Click(g, "AddNewGButtonX")
@@ -220,7 +220,7 @@ Public Class ItemsTests
                      {Programs.Scalar("SELECT Pharmacology FROM PharmInf WHERE PharmaCode = @0", pharmaCode), Programs.Scalar("SELECT Indications FROM PharmInf WHERE PharmaCode = @0", pharmaCode),
                       Programs.Scalar("SELECT ComBName FROM PharmInf WHERE PharmaCode = @0", pharmaCode), Programs.Scalar("SELECT Dosage FROM PharmInf WHERE PharmaCode = @0", pharmaCode)})
         Dim nextCode = "GN" & (CInt(lastCode.Substring(2)) + 1).ToString("00000")
-        Assert.Equal("Gen " & t, Programs.Scalar("SELECT GenericName FROM Generics WHERE GenericCode = @0 AND PharmaCode = @1 AND GeneralUse = @2", nextCode, pharmaCode, "Use " & t))
+        Assert.Equal("Gen's " & t, Programs.Scalar("SELECT GenericName FROM Generics WHERE GenericCode = @0 AND PharmaCode = @1 AND GeneralUse = @2 AND OtherInfo = @3", nextCode, pharmaCode, "Use " & t, "Other " & t))
         Assert.Contains(nextCode, Ui.Run(Function() DirectCast(Ui.Find(Of ComboBox)(form, "GenericNameComboBox").DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("GenericCode"))).ToList()))
     End Sub
 
@@ -293,6 +293,7 @@ Public Class ItemsTests
     Public Sub DeletesAnItemAGenericAStaffMemberAndACustomer()
         Dim t = Tag()
         Dim code = NewItem(t)
+        Dim ofGeneric = NewItem(t & "G", "GA" & t)
         Programs.Sql("INSERT INTO Generics (GenericCode, GenericName, PharmaCode, GeneralUse, AdultDosageByWeight, ChildrenDosage, UpdatedBy, UpDated) VALUES (@0, @1, 'PHI0001', 'Use', 'One', 'Half', 'admin', NOW())", "GA" & t, "Gen " & t)
         Programs.Sql("INSERT INTO Users (Username, Surname, FirstName, Password, PrivilegeInt) VALUES (@0, 'Staff', @0, 'x', 1)", "u" & t)
         Programs.Sql("INSERT INTO Customers (CustomerName, UpdatedBy, UpDated) VALUES (@0, 'admin', NOW())", "Cust " & t)
@@ -308,6 +309,7 @@ Public Class ItemsTests
         Ui.AssertAllAnswered()
         Assert.Equal(0L, Programs.Scalar("SELECT (SELECT COUNT(*) FROM Items WHERE ItemCode = @0) + (SELECT COUNT(*) FROM Prices WHERE ItemCode = @0) + (SELECT COUNT(*) FROM Generics WHERE GenericCode = @1) + (SELECT COUNT(*) FROM Users WHERE Username = @2) + (SELECT COUNT(*) FROM Customers WHERE CustomerID = @3)", code, "GA" & t, "u" & t, customer))
         Assert.Equal(1, Events("ItemCode" & code))
+        Assert.Equal("GN00001", Programs.Scalar("SELECT GenericCode FROM Items WHERE ItemCode = @0", ofGeneric))
     End Sub
 
     <Fact>

@@ -8,6 +8,8 @@ Public Class PosStartTests
 
     <Fact>
     Public Sub LogsInAndOpensThePointOfSale()
+        Ui.OnForm("VerifyUser", Sub(f) Programs.LogIn(f, "UnTextBox", "PsWTextBox", "o'neil", "admin"))
+        Ui.Answer("Username or Password for :  o'neil is Not valid")
         Dim pos = Programs.StartCyvoBex()
         Ui.AssertAllAnswered()
         Assert.Equal("CyvoBex.POS", pos.GetType().FullName)

@@ -47,7 +47,7 @@ Public Class StartTests
 
     <Fact>
     Public Sub RefusesAWrongPasswordAndAnEmptyFieldThenAcceptsTheRightOne()
-        Dim clerk = "c" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim clerk = "o'c" & Guid.NewGuid().ToString("N").Substring(0, 8)
         Programs.Sql("INSERT INTO Users (Username, Surname, FirstName, Password, PrivilegeInt, PrivilegeString, EmployementDate, DateOfBirth, Updated) VALUES (@0, 'Clerk', 'Only', 'pw', 1, ',P001', NOW(), NOW(), NOW())", clerk)
         LogIn("admin", "wrong")
         Ui.Answer("Username or Password for :  admin is Not valid")

@@ -133,7 +133,8 @@ Public Class Choose_Database
 
 
             If UnTextBox.Text <> "" And PsWTextBox.Text <> "" Then
-                ADA = New MySqlDataAdapter(Queries.GetUserInf(UnTextBox.Text, True), Acon)
+                ADA = New MySqlDataAdapter(Queries.GetUserInf(True), Acon)
+                ADA.SelectCommand.Parameters.AddWithValue("@Value", UnTextBox.Text)
                 UsersDT.Clear()
                 ADA.Fill(UsersDT)
                 If UsersDT.Rows.Count >= 1 Then
@@ -251,7 +252,8 @@ Public Class Choose_Database
             Exit Sub
         End If
         If UnTextBox.Text <> "" And PsWTextBox.Text <> "" Then
-            ADA = New MySqlDataAdapter(Queries.GetUserInf(UCase(UnTextBox.Text), True), Acon)
+            ADA = New MySqlDataAdapter(Queries.GetUserInf(True), Acon)
+            ADA.SelectCommand.Parameters.AddWithValue("@Value", UCase(UnTextBox.Text))
             UsersDT.Clear()
             ADA.Fill(UsersDT)
             If UsersDT.Rows.Count >= 1 Then

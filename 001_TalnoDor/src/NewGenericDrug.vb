@@ -109,15 +109,24 @@ Public Class NewGenericDrug
         If VResult = MsgBoxResult.Ok Then
             If Assign() = True Then
                 Try
-                    Acom.CommandText = Queries.InsertGenerics(NewGenericCode, GenericName, PharmaCode,
-                                                              GeneralUse, AdultDose, ChildrenDose, StaffUserName, Now)
+                    Acom.CommandText = Queries.InsertGenerics()
+                    Acom.Parameters.Clear()
+                    Acom.Parameters.AddWithValue("@GCode", NewGenericCode)
+                    Acom.Parameters.AddWithValue("@GName", GenericName)
+                    Acom.Parameters.AddWithValue("@PCode", PharmaCode)
+                    Acom.Parameters.AddWithValue("@GenUse", GeneralUse)
+                    Acom.Parameters.AddWithValue("@AWDose", AdultDose)
+                    Acom.Parameters.AddWithValue("@CDose", ChildrenDose)
+                    Acom.Parameters.AddWithValue("@OtherInfo", OtherInfo)
+                    Acom.Parameters.AddWithValue("@UpBy", StaffUserName)
+                    Acom.Parameters.AddWithValue("@UpDate", Now)
                     If Acon.State <> ConnectionState.Open Then
                         Acon.Open()
                     End If
                     Acom.ExecuteNonQuery()
                     Dim S As String = "You have Succcesfully added A New Generic Drug" + vbCr + "Generic Code = : " + NewGenericCode + vbCr + "Category Name = : " + GenericName
                     MsgBox(S)
-                    Acom.CommandText = Queries.InsertEvent("Added NewGeneric Item " + GenericName + "& GenericCode " + NewGenericCode, StaffUserName, Now)
+                    Acom.CommandText = Queries.InsertEvent("Added NewGeneric Item " + MySqlHelper.EscapeString(GenericName) + "& GenericCode " + NewGenericCode, StaffUserName, Now)
                     If Acon.State <> ConnectionState.Open Then
                         Acon.Open()
                     End If

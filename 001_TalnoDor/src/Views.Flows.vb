@@ -10,6 +10,8 @@ Partial Public Class Views
         T1.Start()
         ds.Clear()
         ADA = New MySqlDataAdapter(Queries.GetStock(LDate, HDate, CategoryCode, ItemCode), Acon)
+        ADA.SelectCommand.Parameters.AddWithValue("@ItemCode", ItemCode)
+        ADA.SelectCommand.Parameters.AddWithValue("@CategoryCode", CategoryCode)
         ADA.Fill(ds, "Items")
         Viewing = ds.Tables("Items")
         ViewAllDataGridView.DataSource = Viewing

@@ -17,14 +17,14 @@ Public Class Sqltexts
     Public GetPosting As String = "SELECT  Items.ItemName, Categories.CategoryName, Outgoing.Quantity AS NumberPostedOut,Outgoing.OutMode, Outgoing.UpdatedBy, Outgoing.DateOut, Outgoing.UpDated FROM ((Items INNER JOIN Outgoing ON Items.ItemCode = Outgoing.ItemCode) LEFT OUTER JOIN Categories ON Items.CategoryCode = Categories.CategoryCode)"
     Public GetNumberRemaining As String = "SELECT Items.ItemName, StockQty FROM Items LEFT OUTER JOIN CurrentStock ON Items.ItemCode = CurrentStock.ItemCode "
     Public GetIncoming As String = "SELECT  Items.ItemName, Incoming.QuantityBought, Categories.CategoryName, Incoming.UnitCostPrice, Incoming.TotalCostPrice, Incoming.NewUnitPrice,     Incoming.BoughtBy, Vendors.VendorName, Incoming.UpdatedBy AS IncomedBY, Incoming.Updated AS TimeIncomed  FROM  Incoming LEFT OUTER JOIN     Vendors ON Incoming.VendorCode = Vendors.VendorCode LEFT OUTER JOIN    Items ON Incoming.ItemCode = Items.ItemCode LEFT OUTER JOIN    Categories ON Categories.CategoryCode = Items.CategoryCode"
-    Public GetAllStock As String = "SELECT Items.ItemCode, Items.ItemName, Categories.CategoryName, CurrentStock.StockQty, Generics.GenericName, StockSummary.FormerStockValue, TotalIn, ExpectedStockValue, StockSummary. FROM (((Items LEFT OUTER JOIN Categories ON Items.CategoryCode = Categories.CategoryCode) LEFT OUTER JOIN CurrentStock ON Items.ItemCode = CurrentStock.ItemCode) LEFT OUTER JOIN Generics ON Items.GenericCode = Generics.GenericCode) LEFT OUTER JOIN StockSummary ON Items.ItemCode = StockSummary.ItemCode"
+    Public GetAllStock As String = "SELECT Items.ItemCode, Items.ItemName, Categories.CategoryName, CurrentStock.StockQty, Generics.GenericName, StockSummary.FormerStockValue, TotalIn, ExpectedStockValue FROM (((Items LEFT OUTER JOIN Categories ON Items.CategoryCode = Categories.CategoryCode) LEFT OUTER JOIN CurrentStock ON Items.ItemCode = CurrentStock.ItemCode) LEFT OUTER JOIN Generics ON Items.GenericCode = Generics.GenericCode) LEFT OUTER JOIN StockSummary ON Items.ItemCode = StockSummary.ItemCode"
     Public GetAllCustomers As String = "SELECT  CustomerID, CustomerName, AgeRange, Sex, SMSNumber, PhoneNumber2, ContactAddress, OfficeAddress, UpdatedBy, UpDated FROM  Customers ORDER BY CustomerName"
     Public GetAllItemCodes As String = "Select ItemCode From Items"
     Public GetAllStaff As String = "Select * From Users"
     Public GetAllUsers As String = "Select CONCAT( `Surname` , ' ', `FirstName` ) AS Name, Username  From Users"
     Public GetAllStockByMonth As String = "Select MonthYear, StockDay From Stock"
     Public GetApmts As String = "Select * From Appointments"
-    Public GetSales As String = "SELECT  Items.ItemName, DailySales.DayOfYear, DailySales.SaleCode, DailySales.Price, DailySales.NumberSold, DailySales.TotalCost, DailySales.StaffName, DailySales.'Date`, Categories.CategoryName FROM  ((DailySales INNER JOIN Items ON DailySales.ItemCode = Items.ItemCode) INNER JOIN Categories ON Items.CategoryCode = Categories.CategoryCode)"
+    Public GetSales As String = "SELECT  Items.ItemName, DailySales.DayOfYear, DailySales.SaleCode, DailySales.Price, DailySales.NumberSold, DailySales.TotalCost, DailySales.StaffName, DailySales.`Date`, Categories.CategoryName FROM  ((DailySales INNER JOIN Items ON DailySales.ItemCode = Items.ItemCode) INNER JOIN Categories ON Items.CategoryCode = Categories.CategoryCode)"
     Public GetCustomerPurchases As String = "SELECT CustomerName, NoOfItemSold, SaleCode, SaleType, DateSold, Credit, Debit, Purpose, Complaint FROM CustPurchases"
     Public GetSaleBy As String = "SELECT Items.ItemName, DailySales.DayOfYear, DailySales.SaleCode, DailySales.Price, DailySales.NumberSold, DailySales.TotalCost, DailySales.StaffName,DailySales.`Date`, CustPurchases.CustomerName FROM            ((DailySales INNER JOIN Items ON DailySales.ItemCode = Items.ItemCode) LEFT OUTER JOIN CustPurchases ON DailySales.SaleCode = CustPurchases.SaleCode)"
     Public GetInOutItems As String = "SELECT Items.ItemCode, Items.ItemName, Incoming.QuantityBought, Incoming.DateBought AS DateIn, Outgoing.Quantity, Outgoing.DateOut, DailySales.NumberSold, DailySales.Date AS DateSold FROM     ((((Items LEFT OUTER JOIN  Incoming ON Items.ItemCode = Incoming.ItemCode) LEFT OUTER JOIN    Outgoing ON Items.ItemCode = Outgoing.ItemCode) LEFT OUTER JOIN     DailySales ON Items.ItemCode = DailySales.ItemCode) LEFT OUTER JOIN   Prices ON Items.ItemCode = Prices.ItemCode)"
@@ -118,12 +118,12 @@ Public Class Sqltexts
         Dim theSQL As String = "Select RetailPrice FROM Prices WHERE (ItemCode = '" & Code & "')"
         Return theSQL
     End Function
-    Public Function GetUserInf(ByVal Value As String, ByVal Username As Boolean?) As String
+    Public Function GetUserInf(ByVal Username As Boolean?) As String
         If Username = True Then
-            Dim theSQL As String = "Select * From Users Where Username = '" & Value & "'"
+            Dim theSQL As String = "Select * From Users Where Username = @Value"
             Return theSQL
         ElseIf Username = False Then
-            Dim theSQL As String = "Select * From Users Where Password = '" & Value & "'"
+            Dim theSQL As String = "Select * From Users Where Password = @Value"
             Return theSQL
         End If
         Return Nothing
@@ -142,9 +142,9 @@ Public Class Sqltexts
     End Function
     Public Function GetIncomingBy(ByRef LwDate As Date, ByRef HhrDate As Date, ByVal ItemCode As String) As String
         If ItemCode Is Nothing Or ItemCode = "" Then
-            Return "SELECT  Items.ItemName, Incoming.QuantityBought, Categories.CategoryName, Incoming.UnitCostPrice, Incoming.TotalCostPrice, Incoming.NewUnitPrice,     Incoming.BoughtBy, Vendors.VendorName, Incoming.UpdatedBy AS IncomedBY, Incoming.Updated AS TimeIncomed  FROM  Incoming LEFT OUTER JOIN     Vendors ON Incoming.VendorCode = Vendors.VendorCode LEFT OUTER JOIN    Items ON Incoming.ItemCode = Items.ItemCode LEFT OUTER JOIN    Categories ON Categories.CategoryCode = Items.CategoryCode WHERE (Incoming.Updated >= '" & LwDate.Year & "-" & LwDate.Month & "-" & LwDate.Day & " " & 23 & ":" & 59 & ":" & 59 & "') AND (Incoming.Updated <= '" & HhrDate.Year & "-" & HhrDate.Month & "-" & HhrDate.Day & " " & 23 & ":" & 59 & ":" & 59 & " ')"
+            Return "SELECT  Items.ItemName, Incoming.QuantityBought, Categories.CategoryName, Incoming.UnitCostPrice, Incoming.TotalCostPrice, Incoming.NewUnitPrice,     Incoming.BoughtBy, Vendors.VendorName, Incoming.UpdatedBy AS IncomedBY, Incoming.Updated AS TimeIncomed  FROM  Incoming LEFT OUTER JOIN     Vendors ON Incoming.VendorCode = Vendors.VendorCode LEFT OUTER JOIN    Items ON Incoming.ItemCode = Items.ItemCode LEFT OUTER JOIN    Categories ON Categories.CategoryCode = Items.CategoryCode WHERE (Incoming.Updated >= '" & LwDate.Year & "-" & LwDate.Month & "-" & LwDate.Day & " " & 0 & ":" & 0 & ":" & 0 & "') AND (Incoming.Updated <= '" & HhrDate.Year & "-" & HhrDate.Month & "-" & HhrDate.Day & " " & 23 & ":" & 59 & ":" & 59 & " ')"
         Else
-            Return "SELECT  Items.ItemName, Incoming.QuantityBought, Categories.CategoryName, Incoming.UnitCostPrice, Incoming.TotalCostPrice, Incoming.NewUnitPrice,     Incoming.BoughtBy, Vendors.VendorName, Incoming.UpdatedBy AS IncomedBY, Incoming.Updated AS TimeIncomed  FROM  Incoming LEFT OUTER JOIN     Vendors ON Incoming.VendorCode = Vendors.VendorCode LEFT OUTER JOIN    Items ON Incoming.ItemCode = Items.ItemCode LEFT OUTER JOIN    Categories ON Categories.CategoryCode = Items.CategoryCode WHERE (Incoming.ItemCode = '" & ItemCode & "') AND (Incoming.Updated >= '" & LwDate.Year & "-" & LwDate.Month & "-" & LwDate.Day & " " & 23 & ":" & 59 & ":" & 59 & "') AND (Incoming.Updated <= '" & HhrDate.Year & "-" & HhrDate.Month & "-" & HhrDate.Day & " " & 23 & ":" & 59 & ":" & 59 & " ')"
+            Return "SELECT  Items.ItemName, Incoming.QuantityBought, Categories.CategoryName, Incoming.UnitCostPrice, Incoming.TotalCostPrice, Incoming.NewUnitPrice,     Incoming.BoughtBy, Vendors.VendorName, Incoming.UpdatedBy AS IncomedBY, Incoming.Updated AS TimeIncomed  FROM  Incoming LEFT OUTER JOIN     Vendors ON Incoming.VendorCode = Vendors.VendorCode LEFT OUTER JOIN    Items ON Incoming.ItemCode = Items.ItemCode LEFT OUTER JOIN    Categories ON Categories.CategoryCode = Items.CategoryCode WHERE (Incoming.ItemCode = '" & ItemCode & "') AND (Incoming.Updated >= '" & LwDate.Year & "-" & LwDate.Month & "-" & LwDate.Day & " " & 0 & ":" & 0 & ":" & 0 & "') AND (Incoming.Updated <= '" & HhrDate.Year & "-" & HhrDate.Month & "-" & HhrDate.Day & " " & 23 & ":" & 59 & ":" & 59 & " ')"
         End If
     End Function
     Public Function GetOutflowBy(ByRef LwDate As Date, ByRef HhrDate As Date, ByVal ItemCode As String) As String
@@ -399,7 +399,7 @@ Public Class Sqltexts
     "IOP.Updated AS Expr1, IOP.OutItemCode, IOP.OutMode, IOP.Quantity, IOP.DateOut, IOP.OutUpdatedBy, IOP.OutUpdated, IOP.BoughtBy, IOP.DateBought, IOP.QuantityBought" & _
     " FROM            (CurrentStock INNER JOIN " & _
      "(SELECT        ITINC.ItemsCode, ITINC.ItemName, ITINC.CategoryCode, ITINC.GenericCode, ITINC.UpdatedBy AS BUpdatedBy, ITINC.Updated,  ITINC.OutItemCode, ITINC.OutMode, ITINC.Quantity, ITINC.DateOut, ITINC.OutUpdatedBy, ITINC.OutUpdated, Incoming.BoughtBy, Incoming.DateBought, Incoming.QuantityBought" & _
-    " FROM  ((SELECT        ItemCode, QuantityBought, UnitCostPrice, TotalCostPrice, NewUnitPrice, BoughtBy, VendorCode, BoughtBy, DateBought, UpdatedBy, Updated" & _
+    " FROM  ((SELECT        ItemCode, QuantityBought, UnitCostPrice, TotalCostPrice, NewUnitPrice, BoughtBy, VendorCode, DateBought, UpdatedBy, Updated" & _
      " FROM  Incoming Incoming_1 WHERE        (DateBought >= '" & FirstDate.Year & "-" & FirstDate.Month & "-" & FirstDate.Day & " " & FirstDate.Hour & ":" & FirstDate.Minute & ":" & FirstDate.Second & "' ) AND (DateBought <= '" & LastDate.Year & "-" & LastDate.Month & "-" & LastDate.Day & " " & LastDate.Hour & ":" & LastDate.Minute & ":" & LastDate.Second & "' )) Incoming RIGHT OUTER JOIN " & _
     "(SELECT        Items.ItemCode AS ItemsCode, Items.ItemName, Items.CategoryCode, Items.GenericCode, Items.ManufacturerCode, Items.UpdatedBy, Items.Updated, Outgoing.ItemCode AS OutItemCode, Outgoing.OutMode, Outgoing.Quantity, " & _
      " Outgoing.DateOut, Outgoing.UpdatedBy AS OutUpdatedBy, Outgoing.Updated AS OutUpdated" & _
@@ -411,7 +411,7 @@ Public Class Sqltexts
        Return theSQL
     End Function
     Public Function ViewStockByMonth(ByVal StockDay As String) As String
-        Return "Select * From '" & StockDay & "'"
+        Return "Select * From `" & StockDay.Replace("`", "``") & "`"
     End Function
     Public SelectAllDrugs As String = "Select * From Items ORDER BY CategoryCode ASC, ItemName ASC"
     Public SelectAllGenerics As String = "Select * From Generics"

@@ -33,7 +33,8 @@ Public Class VerifyUser
         End If
         If UnTextBox.Text <> "" And PsWTextBox.Text <> "" Then
             '*********getting the users informations out
-            ADA = New MySqlDataAdapter(Queries.GetUserInf(UnTextBox.Text, True), Acon)
+            ADA = New MySqlDataAdapter(Queries.GetUserInf(True), Acon)
+            ADA.SelectCommand.Parameters.AddWithValue("@Value", UnTextBox.Text)
             UsersDT.Clear()
             ADA.Fill(UsersDT)
             '********* chcekingf if they actually exist
