@@ -1,3 +1,5 @@
+Imports MySql.Data.MySqlClient
+
 Public Class Sqltexts
 
 #Region "Respective Module Data"
@@ -27,7 +29,7 @@ Public Function GetCustPurcahses(Optional ByVal CustomerName As String = Nothing
         Return "SELECT * FROM `custpurchases` where customername NOT LIKE 'Customer%'"
 
     Else
-        Return "SELECT * FROM `custpurchases`  where customername = '" & CustomerName
+        Return "SELECT * FROM `custpurchases`  where customername = '" & CustomerName & "'"
     End If
 
 End Function
@@ -266,7 +268,7 @@ Public Function InsertNewCategory(ByRef CCode As String, ByRef CName As String, 
 
 End Function
 Public Function InsertError(ByRef UName As String, ByRef EMsg As String, ByRef ETS As String, ByRef UpDate As Date) As String
-    Return "INSERT INTO Errors (Username, ErrorMessage, ErrorToString, ErrorStackTrace, `DateTime`) VALUES ('" & UName & "','" & EMsg & "','" & ETS & "','" & UpDate.Year & "-" & UpDate.Month & "-" & UpDate.Day & " " & Now.Hour & ":" & Now.Minute & ":" & Now.Second & "')"
+    Return "INSERT INTO Errors (Username, ErrorMessage, ErrorStackTrace, `DateTime`) VALUES ('" & UName & "','" & MySqlHelper.EscapeString(EMsg) & "','" & MySqlHelper.EscapeString(ETS) & "','" & UpDate.Year & "-" & UpDate.Month & "-" & UpDate.Day & " " & Now.Hour & ":" & Now.Minute & ":" & Now.Second & "')"
 
 End Function
 Public Function InsertEvent(ByRef EName As String, ByRef UName As String, ByRef UpDate As Date) As String

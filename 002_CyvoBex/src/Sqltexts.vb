@@ -1,3 +1,5 @@
+Imports MySql.Data.MySqlClient
+
 Public Class Sqltexts
     Public NewCategory As String = "INSERT INTO 'Categories' ('CategoryCode', 'CategoryName', Location', 'UpdatedBy', 'UpDated') VALUES (?, ?, ?, ?, ?)"
     Public GetPharmInfs As String = "SELECT PharmaCode, ClinicalName  FROM PharmInf"
@@ -284,7 +286,7 @@ Public Class Sqltexts
         Return "INSERT INTO Categories (CategoryCode, CategoryName, Location, UpdatedBy, UpDated) VALUES ('" & CCode & "','" & CName & "','" & Location & "','" & UpBy & "','" & Update.Year & "-" & Update.Month & "-" & Update.Day & " " & Now.Hour & ":" & Now.Minute & ":" & Now.Second & "')"
     End Function
     Public Function InsertError(ByRef UName As String, ByRef EMsg As String, ByRef ETS As String, ByRef UpDate As Date) As String
-        Return "INSERT INTO Errors (Username, ErrorMessage, ErrorToString, ErrorStackTrace, `DateTime`) VALUES ('" & UName & "','" & EMsg & "','" & ETS & "','" & UpDate.Year & "-" & UpDate.Month & "-" & UpDate.Day & " " & Now.Hour & ":" & Now.Minute & ":" & Now.Second & "')"
+        Return "INSERT INTO Errors (Username, ErrorMessage, ErrorStackTrace, `DateTime`) VALUES ('" & UName & "','" & MySqlHelper.EscapeString(EMsg) & "','" & MySqlHelper.EscapeString(ETS) & "','" & UpDate.Year & "-" & UpDate.Month & "-" & UpDate.Day & " " & Now.Hour & ":" & Now.Minute & ":" & Now.Second & "')"
     End Function
     Public Function InsertEvent(ByRef EName As String, ByRef UName As String, ByRef UpDate As Date) As String
         Return "INSERT INTO Events (EventName, Username, `DateTime`) VALUES ('" & EName & "','" & UName & "','" & UpDate.Year & "-" & UpDate.Month & "-" & UpDate.Day & " " & Now.Hour & ":" & Now.Minute & ":" & Now.Second & "')"
